@@ -1,0 +1,59 @@
+Partial Class Main
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents lblAd As System.Windows.Forms.Label
+    Friend WithEvents btnTBRotate As System.Windows.Forms.Button
+    Friend WithEvents TableLayoutPanel2 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents Button12 As System.Windows.Forms.Button
+    Friend WithEvents tlpTools4 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnTBsendback As System.Windows.Forms.Button
+    Friend WithEvents btnTBbringforward As System.Windows.Forms.Button
+    Friend WithEvents btnTBleft As System.Windows.Forms.Button
+    Friend WithEvents btnTBlineColor As System.Windows.Forms.Button
+    Friend WithEvents btnTBcenter As System.Windows.Forms.Button
+    Friend WithEvents btnTBright As System.Windows.Forms.Button
+    Friend WithEvents btnTBfillColor As System.Windows.Forms.Button
+    Friend WithEvents tBarTest As AxTBARCODE5Lib.AxTBarCode5
+    Friend WithEvents Button13 As System.Windows.Forms.Button
+    Friend WithEvents Lock3 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock2 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock14 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock4 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock5 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock6 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock7 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock8 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock9 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock10 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock11 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock12 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock13 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock15 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock18 As System.Windows.Forms.PictureBox
+    Friend WithEvents Lock19 As System.Windows.Forms.PictureBox
+    Friend WithEvents lblMiddle As System.Windows.Forms.Label
+    Friend WithEvents lblRight As System.Windows.Forms.Label
+    Friend WithEvents Button4 As System.Windows.Forms.Button
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents Button2 As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents dtpMfgExp As System.Windows.Forms.DateTimePicker
+    Friend WithEvents txtLine19 As System.Windows.Forms.TextBox
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents txtLine18 As System.Windows.Forms.TextBox
+    Friend WithEvents tlpTools7 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents cboSort3 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSort2 As System.Windows.Forms.ComboBox
+    Friend WithEvents cboSort1 As System.Windows.Forms.ComboBox
+    Friend WithEvents txtStatus As System.Windows.Forms.TextBox
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents Button8 As System.Windows.Forms.Button
+    Friend WithEvents MetaDraw2 As WELRONEX.MetaDraw.MetaDraw
+    Friend WithEvents chkMultiSelect As System.Windows.Forms.CheckBox
+    Friend WithEvents tlpTools8 As System.Windows.Forms.TableLayoutPanel
+    Friend WithEvents btnTBexpand As System.Windows.Forms.Button
+    Friend WithEvents btnTBmulti As System.Windows.Forms.Button
+    Friend WithEvents PrintDialog1 As System.Windows.Forms.PrintDialog
+
+End Class
