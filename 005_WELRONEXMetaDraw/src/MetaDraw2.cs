@@ -1720,6 +1720,12 @@ namespace WELRONEX.MetaDraw
 				// pf turns the native string pointer into a managed string.
 				return ((pOldDraw != null)? Module1.pf(Module1.aal((TMetaDraw*)pOldDraw)) : null);
 			}
+			set
+			{
+				CMDrawWrapper* pOldDraw = m_pMDraw;
+				if (pOldDraw != null)
+					Module1.SetText((TMetaDraw*)pOldDraw, value);
+			}
 		}
 
 		[Description("Specifies the style of a text object")]
@@ -1888,6 +1894,12 @@ namespace WELRONEX.MetaDraw
 			{
 				CMDrawWrapper *pOldDraw = m_pMDraw;
                 return ((pOldDraw != null) ? Module1.pf(Module1.tj((TMetaDraw *)pOldDraw)) : null);
+			}
+			set
+			{
+				CMDrawWrapper *pOldDraw = m_pMDraw;
+				if (pOldDraw != null)
+					Module1.SetFontName((TMetaDraw *)pOldDraw, value);
 			}
 		}
 

@@ -22,7 +22,9 @@ namespace WELRONEX.MetaDraw {
 		Dots = 0,
 		Solid = 1,
 		Dotted = 2,
-		Dashed = 3
+		Dashed = 3,
+		// Names the program uses for the members above.
+		Lines = Solid
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -127,6 +129,17 @@ namespace WELRONEX.MetaDraw {
 		Hexagon = 34,
 		Octagon = 35,
 		Triangle = 30,
+		// Names the program uses for the members above.
+		otBanner = Text, otText = Text, mdText = Text, moTextBox = Text, btiText = Text, ObjText = Text, Field = Text,
+		otImage = Image, mdObjImage = Image, moDevice = Image,
+		otPicture = Picture, mdPicture = Picture, PictureObject = Picture,
+		otRectangle = Rectangle, mdRect = Rectangle, mdRectangle = Rectangle,
+		otRoundRect = RoundRect, mdRRect = RoundRect, mdRoundRect = RoundRect,
+		otEllipse = Ellipse, mdEllipse = Ellipse,
+		otLine = Line, mdLine = Line,
+		otTriangle = Triangle, mdTriangle = Triangle, mdTriangleN = Triangle,
+		otStar = Star, mdStar = Star, mdPentagramN = Star,
+		otFreehand = Polyline
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -134,7 +147,9 @@ namespace WELRONEX.MetaDraw {
 	public enum GridView {
 		None = 0,
 		Under = 1,
-		Above = 2
+		Above = 2,
+		// Names the program uses for the members above.
+		NoMenu = None
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -202,7 +217,9 @@ namespace WELRONEX.MetaDraw {
 		DimLine = 22,
 		LinkLine = 23,
 		Zoom = 24,
-		LinkPoly = 25
+		LinkPoly = 25,
+		// Names the program uses for the members above.
+		Hand = Select
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -231,7 +248,9 @@ namespace WELRONEX.MetaDraw {
 		Default = 4,
 		Image = 6,
 		MainContainer = 5,
-		Valid = 10
+		Valid = 10,
+		// Names the program uses for the members above.
+		ohCurrent = Current
 	}
 
 	//------------------------------------------------------------------
@@ -327,7 +346,13 @@ namespace WELRONEX.MetaDraw {
 		ImageCopy = 11,
 		ImagePicture = 12,
 		ImageSwap = 13,
-		Duplicate = 14
+		Duplicate = 14,
+		// Names the program uses for the members above.
+		Rotate90 = RotateRight, mdRotate = RotateRight, Rotate = RotateRight, aRotate90CW = RotateRight,
+		SendBackward = OneDown, BringForward = OneUp,
+		// Selects the current object, and makes the current text bold.
+		btiSelect = 15,
+		Bold = 16
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Link styles")]
@@ -351,7 +376,9 @@ namespace WELRONEX.MetaDraw {
 	{
 		Left = 0,
 		Center = 1,
-		Right = 2
+		Right = 2,
+		// Names the program uses for the members above.
+		thaLeft = Left, mdLeftHoriz = Left, thaCenter = Center, mdCenterHoriz = Center, thaRight = Right, mdRightHoriz = Right
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Constants for vertcal text alignment")]
@@ -360,7 +387,9 @@ namespace WELRONEX.MetaDraw {
 		Top = 0,
 		Center = 1,
 		Bottom = 2,
-		Baseline = 3
+		Baseline = 3,
+		// Names the program uses for the members above.
+		Middle = Center, VA_TOP = Top, mdTopVert = Top, vaBaseLine = Baseline
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Constants for container drawing styles")]
@@ -426,7 +455,9 @@ namespace WELRONEX.MetaDraw {
 		User = 0,
 		Resize = 1,
 		FitToWindow = 2,
-		Original = 3
+		Original = 3,
+		// Names the program uses for the members above.
+		Stretched = FitToWindow, amTwips = User
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Constants for drawing modes")]
@@ -485,7 +516,9 @@ namespace WELRONEX.MetaDraw {
 		PNG = 20,                // PNG image (.png)
 		TIFF = 21,               // Tiff image (.tif)
 		DXF = 13,                // AutoCAD format DXF
-		MetaDraw = 10
+		MetaDraw = 10,
+		// Names the program uses for the members above.
+		ptBmpColor = Bitmap, mdTypeBitmap = Bitmap, btiPosterPicture = Bitmap, mdMetaFile = Metafile
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Additional flags for picture manipulating")]
@@ -522,7 +555,9 @@ namespace WELRONEX.MetaDraw {
 		Bitmap = 0x80,		// if printing show as bitmap
 		Visible = 0x100,		// export only visible objects
 		Background = 0x200,	// export with background objects for only visible
-		Zoom = 0x0008
+		Zoom = 0x0008,
+		// Names the program uses for the members above.
+		hideribbon = Default
 									// you may combine constants for supporting another format properties.
 	};
 	//------------------------------------------------------------------
@@ -540,7 +575,9 @@ namespace WELRONEX.MetaDraw {
 		Logical		= 0x0000,
 		LocalLogic	= 0x0002,
 		Pixels		= 0x0004,
-		Add			= 0x0010
+		Add			= 0x0010,
+		// Names the program uses for the members above.
+		sfRoundRectSize = Logical
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Objects In Rect options")]
@@ -616,7 +653,9 @@ namespace WELRONEX.MetaDraw {
 		Rotated = 10,			// objects was rotated (not resized), object number = target
 		Completed = 11,		// last editing action was finished
 		Edited = 12,			// last end editing operation or deleting			
-		Canceled = 13			// last action was canceled					
+		Canceled = 13,			// last action was canceled					
+		// Names the program uses for the members above.
+		ChangeObjPos = Moved, ChangeObjSize = Resized, ChangeObjText = Changed
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Clipboard Formats")]
@@ -628,7 +667,10 @@ namespace WELRONEX.MetaDraw {
 		CheckClbrFormats = 0x0003,	// check clipboard formats before use
 		BackPicture = 0x0004,		// source is layer background image
 		FillPattern = 0x0005,		// source is layer fill pattern image
-		MouseCursor = 0x0006
+		MouseCursor = 0x0006,
+		// Names the program uses for the members above.
+		File = Picture, psFile = Picture, btiFromFile = Picture, Content = Picture, mdSourceAuto = Picture,
+		FromFile = PictureImage, Resource = PictureImage, psObject = PictureImage, mdSourceFile = PictureImage
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Clipboard Formats")]
@@ -717,7 +759,9 @@ namespace WELRONEX.MetaDraw {
 	public enum RotateType {
 		ToLeft = 0,
 		ToRight = 1,
-		To180 = 2
+		To180 = 2,
+		// Names the program uses for the members above.
+		rtLeft = ToLeft, rtRight = ToRight, rt180 = To180
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
