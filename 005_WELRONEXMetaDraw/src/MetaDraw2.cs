@@ -1881,8 +1881,8 @@ namespace WELRONEX.MetaDraw
 		}
 
 		/// <summary>
-		/// FontName and the Web strings have only getters, so the MDSerializable attribute has
-		/// nothing to set them through here.
+		/// The Web strings have only getters, so the MDSerializable attribute has nothing to set
+		/// them through here.
 		/// </summary>
 		[DefaultValue(typeof(String), "Arial")]
 		[Category("Font")]

@@ -1,0 +1,154 @@
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Drives the program as a user would: every form lives on one UI thread, each test class gets a
+''' fresh data folder laid out by the start script, and the modal dialogs and message boxes the
+''' program shows are answered here, not by changing the program.
+''' </summary>
+Public Module Ui
+    Private uiThread As Thread
+    Private marshal As Control
+    Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    ''' <summary>The text of every message box shown since the last Reset.</summary>
+    Public ReadOnly Messages As New List(Of String)
+    ''' <summary>How a message box nobody asked for is answered (the first button when Nothing).</summary>
+    Public DefaultAnswer As DialogResult = DialogResult.None
+
+    ''' <summary>The repository's top folder, wherever the tests were built to.</summary>
+    Public ReadOnly Property Top As String
+        Get
+            Return TopOf()
+        End Get
+    End Property
+
+    Private Function TopOf(<System.Runtime.CompilerServices.CallerFilePath> Optional ByVal source As String = "") As String
+        Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(source), "..", ".."))
+    End Function
+
+    ''' <summary>Runs the action on the UI thread and waits; its exception is thrown here.</summary>
+    Public Sub Run(ByVal action As Action)
+        If uiThread Is Nothing Then
+            Dim ready As New ManualResetEventSlim
+            uiThread = New Thread(Sub()
+                                      marshal = New Control
+                                      marshal.CreateControl()
+                                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                                      AddHandler timer.Tick, AddressOf AnswerDialogs
+                                      timer.Start()
+                                      ready.Set()
+                                      Application.Run()
+                                  End Sub)
+            uiThread.IsBackground = True
+            uiThread.SetApartmentState(ApartmentState.STA)
+            uiThread.Start()
+            ready.Wait()
+        End If
+        Dim failure As Exception = Nothing
+        marshal.Invoke(New MethodInvoker(Sub()
+                                             Try
+                                                 action()
+                                             Catch ex As Exception
+                                                 failure = ex
+                                             End Try
+                                         End Sub))
+        If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
+    End Sub
+
+    ''' <summary>Runs the function on the UI thread and returns its value.</summary>
+    Public Function [Get](Of T)(ByVal fn As Func(Of T)) As T
+        Dim value As T
+        Run(Sub() value = fn())
+        Return value
+    End Function
+
+    ''' <summary>
+    ''' Queues the answer for the next modal form whose Name, or message box whose text, contains
+    ''' the key. Answers are used once, in order.
+    ''' </summary>
+    Public Sub Answer(ByVal key As String, ByVal handler As Action(Of Form))
+        SyncLock answers
+            answers.Add(New KeyValuePair(Of String, Action(Of Form))(key, handler))
+        End SyncLock
+    End Sub
+
+    ''' <summary>Queues a button press for the next message box whose text contains the key.</summary>
+    Public Sub AnswerBox(ByVal key As String, ByVal result As DialogResult)
+        Answer(key, Sub(f) f.DialogResult = result)
+    End Sub
+
+    Public Sub Reset()
+        SyncLock answers
+            answers.Clear()
+        End SyncLock
+        Messages.Clear()
+        DefaultAnswer = DialogResult.None
+    End Sub
+
+    Public Function Pending() As Integer
+        SyncLock answers
+            Return answers.Count
+        End SyncLock
+    End Function
+
+    Private Function BoxText(ByVal f As Form) As String
+        Dim fi = f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If fi Is Nothing Then Return Nothing
+        Return CStr(fi.GetValue(f))
+    End Function
+
+    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+        Dim forms As New List(Of Form)
+        For Each f As Form In Application.OpenForms
+            forms.Add(f)
+        Next
+        For i = forms.Count - 1 To 0 Step -1
+            Dim f = forms(i)
+            If Not f.Modal OrElse Not f.Visible Then Continue For
+            Dim text = BoxText(f)
+            Dim key = If(text, f.Name)
+            Dim handler As Action(Of Form) = Nothing
+            SyncLock answers
+                For j = 0 To answers.Count - 1
+                    If key.IndexOf(answers(j).Key, StringComparison.OrdinalIgnoreCase) >= 0 Then
+                        handler = answers(j).Value
+                        answers.RemoveAt(j)
+                        Exit For
+                    End If
+                Next
+            End SyncLock
+            If text IsNot Nothing Then
+                Messages.Add(text)
+                If handler Is Nothing Then
+                    If DefaultAnswer <> DialogResult.None Then
+                        f.DialogResult = DefaultAnswer
+                    Else
+                        Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+                        f.DialogResult = buttons(0).DialogResult
+                    End If
+                End If
+            End If
+            If handler IsNot Nothing Then handler(f)
+            Exit For
+        Next
+    End Sub
+
+    ''' <summary>Presses a button as a user would.</summary>
+    Public Sub Click(ByVal button As Control)
+        CType(button, Object).PerformClick()
+    End Sub
+
+    ''' <summary>Finds a control by name anywhere on a form.</summary>
+    Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
+        Return CType(parent.Controls.Find(name, True)(0), T)
+    End Function
+
+    ''' <summary>Lets the UI thread handle pending messages and timers for a while.</summary>
+    Public Sub Pump(Optional ByVal milliseconds As Integer = 200)
+        Dim until = Date.Now.AddMilliseconds(milliseconds)
+        Do While Date.Now < until
+            Application.DoEvents()
+            Thread.Sleep(10)
+        Loop
+    End Sub
+End Module
