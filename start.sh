@@ -22,8 +22,7 @@ if [ ! -f "$milt/MILT30.cfg" ]; then
   for db in MILT30.mdb MDNDC.mdb MILT30.mpd; do
     rm -f "$milt/$db"; sqlite3 "$milt/$db" < "$src/$db.sql"
   done
-  cp -r "$top/001_WindowsApplication1/src/Resource" "$milt/Resource"
-  cp "$top/001_WindowsApplication1/src/Resource/BLANK.jpg" "$milt/Log/BLANK.jpg"
+  cp -r "$src/Log" "$src/Resource" "$milt/"
   sed "s#@DATA@#$milt/#" "$src/MILT30.cfg" > "$milt/MILT30.cfg"
 fi
 [ "$layout_only" = 1 ] && exit 0
