@@ -23,7 +23,7 @@ if [ ! -f "$milt/MILT30.cfg" ]; then
     rm -f "$milt/$db"; sqlite3 "$milt/$db" < "$src/$db.sql"
   done
   cp -r "$src/Log" "$src/Resource" "$milt/"
-  sed "s#@DATA@#$milt/#" "$src/MILT30.cfg" > "$milt/MILT30.cfg"
+  sed "s#@DATA@\\\\#$milt/#" "$src/MILT30.cfg" > "$milt/MILT30.cfg"
 fi
 [ "$layout_only" = 1 ] && exit 0
 

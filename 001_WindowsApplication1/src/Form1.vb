@@ -101,7 +101,7 @@ Public Class Form1
         Dim blnIsArtic2_125Label As Boolean 'Used to Identify Artic15G Labels
         ' A strName ending in "T" marks the 2 x 5.25 label type. Only these skip the margin shift
         ' below and keep the report's own margins.
-        If Right(Main.strName, 1) = "T" Then
+        If Strings.Right(Main.strName, 1) = "T" Then
             blnIsArtic2_125Label = True
         Else
             blnIsArtic2_125Label = False

@@ -248,7 +248,7 @@ Partial Public Class Main
                 MetaDraw1.FontBold = lstFields(i).FontBold
                 MetaDraw1.FontItalic = lstFields(i).FontItalic
                 MetaDraw1.FontUnderline = lstFields(i).FontUnderline
-                MetaDraw1.TextColor = lstFields(i)(lstFields(i).FontColor)
+                MetaDraw1.TextColor = GetSystemColor(lstFields(i).FontColor)
 
                 ' The rotation is replayed as repeated 90 degree turns, because the new object
                 ' starts unrotated.

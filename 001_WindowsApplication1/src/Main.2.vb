@@ -51,14 +51,14 @@ Partial Public Class Main
         End If
     End Sub
     ''' <summary>
-    ''' Returns the path up to and including the last backslash, e.g. "C:\MILT\Local.mdb" gives
+    ''' Returns the path up to and including the last backslash (or the system's separator), e.g. "C:\MILT\Local.mdb" gives
     ''' "C:\MILT\". Input must contain a backslash, or Strings.Left gets a negative length and
     ''' throws.
     ''' </summary>
     Private Function FindPath(ByVal str As String) As String
         Dim strChar As String
         strChar = Strings.Right(str, 1)
-        Do Until strChar = "\"
+        Do Until strChar = "\" Or strChar = Path.DirectorySeparatorChar
             str = Strings.Left(str, Len(str) - 1)
             strChar = Strings.Right(str, 1)
         Loop
@@ -74,7 +74,7 @@ Partial Public Class Main
         Dim strDir As DirectoryInfo
         strFile = ""
         strChar = Strings.Right(str, 1)
-        Do While strChar <> "\"
+        Do While strChar <> "\" And strChar <> Path.DirectorySeparatorChar
             strFile = Strings.Right(str, 1) & strFile
             str = Strings.Left(str, Len(str) - 1)
             strChar = Strings.Right(str, 1)
@@ -250,7 +250,7 @@ Partial Public Class Main
             Button14.Text = TranslateText("Training" & vbNewLine & "Movies")
             Button14.Tag = "Demo"
         End If
-        strUserAuthority = "High"
+        strUserAuthority = "HIGH"
         Load_WorkflowSteps()
         ApplyColor("Blue")
         Load_DateTimeFormat()

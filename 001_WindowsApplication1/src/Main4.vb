@@ -237,7 +237,7 @@ ErrTrapColumn:
                 MetaDraw1.FontBold = lstFields.Item(i).FontBold
                 MetaDraw1.FontItalic = lstFields.Item(i).FontItalic
                 MetaDraw1.FontUnderline = lstFields.Item(i).FontUnderline
-                MetaDraw1.TextColor = lstFields.Item(i)(lstFields.Item(i).FontColor)
+                MetaDraw1.TextColor = GetSystemColor(lstFields.Item(i).FontColor)
                 ' Rotation is built from 90-degree clockwise steps. Any other value, including 0,
                 ' leaves the text unrotated.
                 Select Case lstFields.Item(i).Rotate
