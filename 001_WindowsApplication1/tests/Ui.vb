@@ -9,6 +9,7 @@ Imports System.Threading
 Public Module Ui
     Private uiThread As Thread
     Private marshal As Control
+    Private ReadOnly errors As New List(Of Exception)
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     ''' <summary>The text of every message box shown since the last Reset.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -31,6 +32,7 @@ Public Module Ui
         If uiThread Is Nothing Then
             Dim ready As New ManualResetEventSlim
             uiThread = New Thread(Sub()
+                                      AddHandler Application.ThreadException, Sub(s, e) errors.Add(e.Exception)
                                       marshal = New Control
                                       marshal.CreateControl()
                                       Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
@@ -52,6 +54,8 @@ Public Module Ui
                                                  failure = ex
                                              End Try
                                          End Sub))
+        If failure Is Nothing AndAlso errors.Count > 0 Then failure = errors(0)
+        errors.Clear()
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
