@@ -96,10 +96,8 @@ Partial Public Class Main
         'this button will set the working type
         SetStep(sender, e)
 
-        ' Stopping before starting restarts the 5000 ms countdown from zero on every tab change.
-        TimeOut.Stop()
-        TimeOut.Interval = 5000
-        TimeOut.Start()
+        ' A tab change counts as activity and restarts the idle countdown.
+        ResetTimeOut()
 
     End Sub
 

@@ -276,10 +276,8 @@ ErrTrapColumn:
             Do_ActionButton(Button11)
         End If
         Me.tlpMain.Visible = True
-        ' Interval accepts only positive Integer values, so a nonzero lngTimeOut must lie between
-        ' 1 and Integer.MaxValue milliseconds.
-        TimeOut.Interval = lngTimeOut
-        TimeOut.Start()
+        ' The user logged in after a logout may have no time-out, which keeps the timer off.
+        ResetTimeOut()
     End Sub
 
     ''' <summary>

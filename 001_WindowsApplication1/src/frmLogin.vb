@@ -223,6 +223,7 @@ Public Class frmLogin
 
         ' The workflow tabs, rights, sorts and locks follow the new user.
         Main.Load_WorkflowSteps()
+        Main.tlpMain.Visible = True
         Main.ResetTimeOut()
         If drUser("Introduction") = True Then
             frm123.ShowDialog()

@@ -39,9 +39,6 @@ Public Class frmTools
             ctlButton.Text = Main.TranslateText(ctlButton.Text)
             ctlButton.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
             ctlButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
-            ' The administration tools are for HIGH users, as the NDC Assign/Update buttons in
-            ' frmLookup; Help is always there.
-            ctlButton.Enabled = (Main.strUserAuthority = "HIGH" Or ctlButton Is Button9)
         Next
 
         'Set header colors
@@ -81,7 +78,9 @@ Public Class frmTools
             Case "Export"
                 frmExport.ShowDialog()
             Case "Patterns"
-                frmPattern.ShowDialog()
+                ' Not modal: frmPattern closes itself with Dispose, and under Mono a form disposed in
+                ' ShowDialog leaves the form that opened it disabled.
+                frmPattern.Show()
             Case "Help"
                 Help.ShowHelp(Me, Main.strEXEPath & "help\MILT30.chm", HelpNavigator.Topic, "ToolsMenu.htm")
         End Select
