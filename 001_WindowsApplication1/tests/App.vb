@@ -47,8 +47,13 @@ Public Module App
         If Data Is Nothing Then NewData()
         If user IsNot Nothing Then AnswerLogin(user, password)
         Return Ui.Get(Function()
-                          Main.Show()
-                          Return Main
+                          Dim form = Main
+                          Try
+                              form.Show()
+                          Catch ex As ObjectDisposedException When form.IsDisposed
+                              ' Main_Load closed the program (Me.Close) before Show was over.
+                          End Try
+                          Return form
                       End Function)
     End Function
 

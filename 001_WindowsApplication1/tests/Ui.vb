@@ -128,7 +128,7 @@ Public Module Ui
                         f.DialogResult = DefaultAnswer
                     Else
                         Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
-                        f.DialogResult = buttons(0).DialogResult
+                        buttons(0).PerformClick()
                     End If
                 End If
             End If
