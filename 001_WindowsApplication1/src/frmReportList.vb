@@ -93,6 +93,8 @@ Public Class frmReportList
                 Create_Data()
                 frmReport.ConfigureCrystalReports()
                 frmReport.CrystalReportViewer1.PrintReport()
+                ' Emptied as frmReport's closing does, so the next report does not repeat these rows.
+                dsReport.Clear()
 
             Case "Preview"
                 Create_Data()
