@@ -139,12 +139,12 @@ ErrTrapColumn:
             System.IO.File.Copy(strEXEPath & "MILT30.cfg", Environ("ALLUSERSPROFILE") & "\Application Data\Zalnotra\MILT30\MILT30.cfg")
             'We need to immediately re-read to get strPath options.
             CFG_Read()
-            ' With AllDialogs, the user sees progress and overwrite prompts. Cancelling throws,
-            ' and CFG_Write is then never reached.
-            My.Computer.FileSystem.CopyFile(strPathLocal & "MILT30.mdb", strLogsPath & "MILT30.mdb", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
-            My.Computer.FileSystem.CopyFile(strPathLocal & "MDNDC.mdb", strLogsPath & "MDNDC.mdb", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
-            My.Computer.FileSystem.CopyFile(strPathLocal & "MILT30.mpd", strLogsPath & "MILT30.mpd", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
-            My.Computer.FileSystem.CopyDirectory(strPathLocal & "Log", strLogsPath & "Log", Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
+            ' The copies overwrite without dialogs (the UIOption overloads throw under Mono). If
+            ' one throws, CFG_Write is never reached.
+            My.Computer.FileSystem.CopyFile(strPathLocal & "MILT30.mdb", strLogsPath & "MILT30.mdb", True)
+            My.Computer.FileSystem.CopyFile(strPathLocal & "MDNDC.mdb", strLogsPath & "MDNDC.mdb", True)
+            My.Computer.FileSystem.CopyFile(strPathLocal & "MILT30.mpd", strLogsPath & "MILT30.mpd", True)
+            My.Computer.FileSystem.CopyDirectory(strPathLocal & "Log", strLogsPath & "Log", True)
             ' A network path equal to the local one (compared case-insensitively) follows it to
             ' the shared folder. A different network path is kept.
             If UCase(strPathNet) = UCase(strPathLocal) Then strPathNet = strLogsPath

@@ -10,6 +10,8 @@ Public Module Ui
     Private uiThread As Thread
     Private marshal As Control
     Private ReadOnly errors As New List(Of Exception)
+    ''' <summary>Dialogs whose answer is queued to run once the current timer tick is over.</summary>
+    Private ReadOnly answering As New HashSet(Of Form)
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     ''' <summary>The text of every message box shown since the last Reset.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -108,7 +110,7 @@ Public Module Ui
         Next
         For i = forms.Count - 1 To 0 Step -1
             Dim f = forms(i)
-            If Not f.Modal OrElse Not f.Visible Then Continue For
+            If Not f.Modal OrElse Not f.Visible OrElse answering.Contains(f) Then Continue For
             Dim text = BoxText(f)
             Dim key = If(text, f.Name)
             Dim handler As Action(Of Form) = Nothing
@@ -132,7 +134,20 @@ Public Module Ui
                     End If
                 End If
             End If
-            If handler IsNot Nothing Then handler(f)
+            ' Run after this Tick returns: the timer does not tick again while its handler runs, so
+            ' a dialog the answer opens would wait for ever.
+            If handler IsNot Nothing Then
+                answering.Add(f)
+                f.BeginInvoke(New MethodInvoker(Sub()
+                                                    Try
+                                                        handler(f)
+                                                    Catch ex As Exception
+                                                        errors.Add(ex)
+                                                    Finally
+                                                        answering.Remove(f)
+                                                    End Try
+                                                End Sub))
+            End If
             Exit For
         Next
     End Sub

@@ -1,0 +1,129 @@
+Imports WindowsApplication1
+
+''' <summary>
+''' Jobs 4, 5 and the Tools menu: the workflow tabs switch the step and its tree, the sort boxes
+''' are kept per user and step, and each Tools button opens its form.
+''' </summary>
+Public Class WorkflowTests
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        ' Lets the answering timer see the login closed before the next start shows it again.
+        Threading.Thread.Sleep(300)
+        App.Stop()
+    End Sub
+
+    ''' <summary>Runs SQL on MILT30.mdb of the data folder.</summary>
+    Private Shared Sub Execute(ByVal sql As String)
+        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
+            db.Open()
+            Using cmd = db.CreateCommand()
+                cmd.CommandText = sql
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>One item in each step's table, named after the step's tree.</summary>
+    Private Shared Function StartWithItems() As Main
+        App.NewData()
+        Execute("INSERT INTO tblLabel (Medication, Line2, Line3) VALUES ('Alpha', '1 mg', 'Gamma')")
+        Execute("INSERT INTO tblLabelApprove (Medication, Line2, Line3) VALUES ('Bravo', '1 mg', 'Gamma')")
+        Execute("INSERT INTO tblLabelPrint (Medication, Line2, Line3) VALUES ('Charlie', '1 mg', 'Gamma')")
+        Execute("INSERT INTO tblLog (Medication, Line2, Line3, Approved, Rejected) VALUES ('Delta', '1 mg', 'Gamma', 1, 0)")
+        Execute("INSERT INTO tblLog (Medication, Line2, Line3, Approved, Rejected) VALUES ('Echo', '1 mg', 'Gamma', 0, 0)")
+        Return App.Start()
+    End Function
+
+    Private Shared Function Tab(ByVal main As Main, ByVal number As Integer) As Button
+        Return Ui.Find(Of Button)(main, "btnTab" & number)
+    End Function
+
+    <Theory>
+    <InlineData(1, "Create", "1. Create", "Alpha")>
+    <InlineData(2, "Pre-Check", "2. Pre-Check (1)", "Bravo")>
+    <InlineData(3, "Print", "3. Print (1)", "Charlie")>
+    <InlineData(4, "Post-Check", "4. Post-Check (1)", "Echo")>
+    <InlineData(5, "Report", "5. Report", "Delta")>
+    Public Sub Tab_SwitchesTheStepAndItsTree(ByVal number As Integer, ByVal mode As String, ByVal caption As String, ByVal item As String)
+        Dim main = StartWithItems()
+        Ui.Run(Sub()
+                   If number = 1 Then main.btnTab2.PerformClick()
+                   Tab(main, number).PerformClick()
+                   Assert.Equal(mode, main.strMode)
+                   Assert.Equal(caption, Tab(main, number).Text)
+                   Assert.Equal(1, main.TreeView1.Nodes.Count)
+                   Assert.Equal(item, main.TreeView1.Nodes(0).Text)
+                   Assert.Equal("1 mg", main.TreeView1.Nodes(0).Nodes(0).Text)
+               End Sub)
+    End Sub
+
+    ''' <summary>A sort choice regroups the tree, is saved for the user and step, and comes back with the step.</summary>
+    <Theory>
+    <InlineData(1, "Create")>
+    <InlineData(2, "Pre-Check")>
+    Public Sub Sort_IsSavedForTheUserAndStep(ByVal number As Integer, ByVal mode As String)
+        Dim main = StartWithItems()
+        Ui.Run(Sub()
+                   Tab(main, number).PerformClick()
+                   main.cboSort1.SelectedIndex = 2
+                   Assert.Equal("Gamma", main.TreeView1.Nodes(0).Text)
+                   main.btnTab5.PerformClick()
+                   Assert.Equal(0, main.cboSort1.SelectedIndex)
+                   Tab(main, number).PerformClick()
+                   Assert.Equal(2, main.cboSort1.SelectedIndex)
+                   Assert.Equal("Gamma", main.TreeView1.Nodes(0).Text)
+               End Sub)
+        Assert.Equal(2L, App.Scalar("SELECT [" & mode & "Sort1] FROM tblUsers WHERE UserID = 'SUP'"))
+        Assert.Equal(0L, App.Scalar("SELECT ReportSort1 FROM tblUsers WHERE UserID = 'SUP'"))
+    End Sub
+
+    ''' <summary>Create has no Pkgd. On / Pkgd. By: choosing them falls back to the first field.</summary>
+    <Fact>
+    Public Sub Sort_CreateRefusesThePackagedFields()
+        Dim main = StartWithItems()
+        Ui.Run(Sub()
+                   main.cboSort1.SelectedIndex = 2
+                   main.cboSort1.SelectedIndex = 15
+                   Assert.Equal(0, main.cboSort1.SelectedIndex)
+                   Assert.Equal("Alpha", main.TreeView1.Nodes(0).Text)
+               End Sub)
+        Assert.Equal(0L, App.Scalar("SELECT CreateSort1 FROM tblUsers WHERE UserID = 'SUP'"))
+    End Sub
+
+    <Theory>
+    <InlineData("Button1", "frmUsers")>
+    <InlineData("Button2", "frmWorkflow")>
+    <InlineData("Button3", "frmLabels")>
+    <InlineData("Button4", "frmDates")>
+    <InlineData("Button5", "frmFile")>
+    <InlineData("Button6", "frmNetwork")>
+    <InlineData("Button8", "frmPattern")>
+    Public Sub Tools_ButtonOpensItsForm(ByVal button As String, ByVal form As String)
+        Dim main = App.Start()
+        Dim opened As String = Nothing
+        Ui.Answer("frmTools", Sub(f)
+                                  Dim pressed = Ui.Find(Of Button)(f, button)
+                                  ' Pressed once this answer has returned, so the form it opens is answered:
+                                  ' whichever it is, it is noted and closed.
+                                  pressed.BeginInvoke(New MethodInvoker(Sub()
+                                                                            Ui.Answer("frm", Sub(opens)
+                                                                                                 opened = opens.Name
+                                                                                                 Ui.Find(Of Button)(opens, "btnTitle").PerformClick()
+                                                                                             End Sub)
+                                                                            pressed.PerformClick()
+                                                                            f.Close()
+                                                                        End Sub))
+                              End Sub)
+        Ui.Run(Sub()
+                   main.Button7.PerformClick()
+                   ' frmPattern is shown modeless: it is still open once the menu has closed.
+                   Dim pattern = Application.OpenForms("frmPattern")
+                   If pattern IsNot Nothing Then
+                       opened = pattern.Name
+                       Ui.Find(Of Button)(pattern, "btnTitle").PerformClick()
+                   End If
+               End Sub)
+        Assert.Equal(form, opened)
+    End Sub
+End Class
