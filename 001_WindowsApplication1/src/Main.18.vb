@@ -287,7 +287,8 @@ Partial Public Class Main
         intTime = CInt(strTime)
 
         'Get the available backups
-        For Each strFiles In My.Computer.FileSystem.GetFiles(strBackupSchedulePath, FileIO.SearchOption.SearchTopLevelOnly, "MILT30-SBU-*.mbu")
+        ' Listed in name order, that is date order (Linux lists a folder in no set order).
+        For Each strFiles In System.Linq.Enumerable.OrderBy(My.Computer.FileSystem.GetFiles(strBackupSchedulePath, FileIO.SearchOption.SearchTopLevelOnly, "MILT30-SBU-*.mbu"), Function(f) f)
             ' The name ends in an 8-digit date followed by ".mbu", so the last 12 characters minus
             ' the last 4 give the date.
             strTime = Strings.Right(strFiles, 12)
@@ -307,7 +308,7 @@ Partial Public Class Main
             shtAmount = shtCounter - intBackupScheduleKeep + 1
             shtKeeping = 0
             'Delete some backups
-            For Each strFile In My.Computer.FileSystem.GetFiles(strBackupSchedulePath, FileIO.SearchOption.SearchTopLevelOnly, "MILT30-SBU-*.mbu")
+            For Each strFile In System.Linq.Enumerable.OrderBy(My.Computer.FileSystem.GetFiles(strBackupSchedulePath, FileIO.SearchOption.SearchTopLevelOnly, "MILT30-SBU-*.mbu"), Function(f) f)
                 shtKeeping = shtKeeping + 1
                 ' Deletes the first files listed.
                 If shtKeeping <= shtAmount Then
@@ -318,9 +319,8 @@ Partial Public Class Main
 
         'Save the file
         strBackupFileName = strBackupSchedulePath & "MILT30-SBU-" & Format(Now(), "yyyyMMdd") & ".mbu"
-        ' AllDialogs shows the shell's progress and error dialogs. A cancel or copy failure raises
-        ' an error that is handled at L0.
-        My.Computer.FileSystem.CopyFile(strPathNet & strDBNet, strBackupFileName, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
+        ' A copy failure raises an error that is handled at L0.
+        My.Computer.FileSystem.CopyFile(strPathNet & strDBNet, strBackupFileName, True)
 
         Exit Sub
 L0:

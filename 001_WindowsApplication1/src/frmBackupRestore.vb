@@ -134,7 +134,7 @@ Public Class frmBackupRestore
             End If
         End If
 
-        My.Computer.FileSystem.CopyFile(Main.strPathNet & Main.strDBNet, strbackupFilename, Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
+        My.Computer.FileSystem.CopyFile(Main.strPathNet & Main.strDBNet, strbackupFilename, True)
         Main.strBackupPath = txt1.Text
 
         ' The whole file is rewritten, one value per line in this fixed order, so adding or moving
@@ -150,6 +150,7 @@ Public Class frmBackupRestore
             sw.WriteLine(Main.strBackupSchedulePath)
             sw.WriteLine(Main.intBackupScheduleDays)
             sw.WriteLine(Main.intBackupScheduleKeep)
+            sw.WriteLine(Main.strLanguage)
             sw.Close()
         End Using
 
@@ -179,8 +180,7 @@ Public Class frmBackupRestore
         ' The current database is copied aside before anything is overwritten, so a failed or
         ' unwanted restore can be undone. The name holds only the date, so restores on the same
         ' day target the same file.
-        My.Computer.FileSystem.CopyFile(Main.strPathNet & Main.strDBNet, strRestoreBackup, _
-                            Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
+        My.Computer.FileSystem.CopyFile(Main.strPathNet & Main.strDBNet, strRestoreBackup, True)
         ' The connection is closed before waiting so this instance does not keep the lock file
         ' present itself.
         Main.conn.Close()
@@ -211,8 +211,7 @@ Public Class frmBackupRestore
 
 
         ' Runs only once the lock file is gone, meaning no other user is still connected.
-        My.Computer.FileSystem.CopyFile(txt1.Text, Main.strPathNet & Main.strDBNet, _
-                                        Microsoft.VisualBasic.FileIO.UIOption.AllDialogs)
+        My.Computer.FileSystem.CopyFile(txt1.Text, Main.strPathNet & Main.strDBNet, True)
 
         MsgBox(Main.TranslateText("Your database has been successfully restored.") & vbCrLf & Main.TranslateText("MILT will now restart and connect to your restored database."), MsgBoxStyle.Exclamation, "MILT 3.0")
 

@@ -32,12 +32,13 @@ Public Class frmFile
 
     Private Sub frmFile_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' This centres the menu vertically on the stored cursor point. Height / 2 is a Double and
-        ' is rounded on assignment; curY 500 with Height 162 gives Top 419.
+        ' is rounded on assignment; curY 500 with Height 197 gives Top 402.
         Me.Top = Main.curY - (Me.Height / 2)
         Me.Left = Main.curX
 
         Button1.Text = Main.TranslateText(Button1.Text)
         Button2.Text = Main.TranslateText(Button2.Text)
+        Button3.Text = Main.TranslateText(Button3.Text)
         Button4.Text = Main.TranslateText(Button4.Text)
         btnTitle.Text = Main.TranslateText(btnTitle.Text)
 
@@ -47,9 +48,11 @@ Public Class frmFile
         btnTitle.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
         Button1.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
         Button2.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
+        Button3.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
         Button4.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
         Button1.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         Button2.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
+        Button3.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         Button4.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
 
         If Main.blnShowMeActive = True Then
@@ -64,7 +67,7 @@ Public Class frmFile
         End If
     End Sub
 
-    Private Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button4.Click
+    Private Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click
         DirectCast(sender, Button).BackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         ' The menu is dimmed and repainted now, before ShowDialog blocks. The colour and opacity
         ' come back only after the dialog closes.
@@ -99,6 +102,7 @@ Public Class frmFile
                 frmBackupRestore.Button3.Visible = False
                 frmBackupRestore.ShowDialog()
             Case "Export"
+                frmExport.ShowDialog()
             Case "Import"
                 frmImport.ShowDialog()
             Case "Repair"
@@ -107,7 +111,7 @@ Public Class frmFile
         DirectCast(sender, Button).BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
     End Sub
 
-    Private Sub Button_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown, Button2.MouseDown, Button4.MouseDown
+    Private Sub Button_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown, Button2.MouseDown, Button3.MouseDown, Button4.MouseDown
         ' MouseDown fires before Click, so Main.curX and curY hold the press point by the time
         ' Button_Click opens a dialog.
         Main.curX = Cursor.Position.X

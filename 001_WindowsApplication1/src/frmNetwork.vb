@@ -152,20 +152,19 @@ Public Class frmNetwork
 
                 lblStep2.Visible = True
                 TableLayoutPanel1.Refresh()
-                ' With AllDialogs, a cancel in the copy dialog raises an exception, which lands in
-                ' the Catch below. The config is written only after all four steps succeed. Files
-                ' already copied stay where they are.
-                My.Computer.FileSystem.CopyDirectory(Main.strPathLocal & "Log", txtNet.Text & "Log", FileIO.UIOption.AllDialogs)
+                ' A failed copy lands in the Catch below. The config is written only after all
+                ' four steps succeed. Files already copied stay where they are.
+                My.Computer.FileSystem.CopyDirectory(Main.strPathLocal & "Log", txtNet.Text & "Log", True)
                 lblDone2.Visible = True
 
                 lblStep3.Visible = True
                 TableLayoutPanel1.Refresh()
-                My.Computer.FileSystem.CopyFile(Main.strPathLocal & "MILT30.mdb", txtNet.Text & "MILT30.mdb", FileIO.UIOption.AllDialogs)
+                My.Computer.FileSystem.CopyFile(Main.strPathLocal & "MILT30.mdb", txtNet.Text & "MILT30.mdb", True)
                 lblDone3.Visible = True
 
                 lblStep4.Visible = True
                 TableLayoutPanel1.Refresh()
-                My.Computer.FileSystem.CopyFile(Main.strPathLocal & "MDNDC.mdb", txtNet.Text & "MDNDC.mdb", FileIO.UIOption.AllDialogs)
+                My.Computer.FileSystem.CopyFile(Main.strPathLocal & "MDNDC.mdb", txtNet.Text & "MDNDC.mdb", True)
                 lblDone4.Visible = True
 
                 TableLayoutPanel1.Refresh()
