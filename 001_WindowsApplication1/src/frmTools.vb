@@ -35,7 +35,7 @@ Public Class frmTools
         Me.Left = Main.curX - 6
 
         btnTitle.Text = Main.TranslateText(btnTitle.Text)
-        For Each ctlButton As Button In New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button8, Button9}
+        For Each ctlButton As Button In New Button() {Button1, Button2, Button3, Button4, Button5, Button6, Button7, Button8, Button9}
             ctlButton.Text = Main.TranslateText(ctlButton.Text)
             ctlButton.BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
             ctlButton.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
@@ -56,7 +56,7 @@ Public Class frmTools
         End If
     End Sub
 
-    Private Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button8.Click, Button9.Click
+    Private Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click, Button3.Click, Button4.Click, Button5.Click, Button6.Click, Button7.Click, Button8.Click, Button9.Click
         DirectCast(sender, Button).BackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         Me.Opacity = 0.75
         Me.Refresh()
@@ -75,6 +75,10 @@ Public Class frmTools
                 frmFile.ShowDialog()
             Case "Network"
                 frmNetwork.ShowDialog()
+            Case "AutoText"
+                ' From here the list is only maintained; nothing is put into a field.
+                frmAutoText.blnEditMode = True
+                frmAutoText.ShowDialog()
             Case "Patterns"
                 ' Not modal: frmPattern closes itself with Dispose, and under Mono a form disposed in
                 ' ShowDialog leaves the form that opened it disabled.
@@ -86,7 +90,7 @@ Public Class frmTools
         DirectCast(sender, Button).BackColor = Color.FromArgb(Main.lightRed, Main.lightGreen, Main.lightBlue)
     End Sub
 
-    Private Sub Button_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown, Button2.MouseDown, Button3.MouseDown, Button4.MouseDown, Button5.MouseDown, Button6.MouseDown, Button8.MouseDown, Button9.MouseDown
+    Private Sub Button_MouseDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Button1.MouseDown, Button2.MouseDown, Button3.MouseDown, Button4.MouseDown, Button5.MouseDown, Button6.MouseDown, Button7.MouseDown, Button8.MouseDown, Button9.MouseDown
         ' MouseDown fires before Click, so the opened form is placed at the press point.
         Main.curX = Cursor.Position.X
         Main.curY = Cursor.Position.Y

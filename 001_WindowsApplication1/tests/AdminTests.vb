@@ -1,5 +1,4 @@
 Imports System.Linq
-Imports System.Reflection
 Imports WindowsApplication1
 
 ''' <summary>Jobs 31-35, 37, 38 and 40: the administration forms a HIGH user opens from Tools.</summary>
@@ -71,7 +70,7 @@ Public Class AdminTests
                                  f.Close()
                              End Sub)
         Ui.Run(Sub() App.Main.Button7.PerformClick())
-        Assert.Equal({"Users", "Workflow", "Labels", "Dates", "File", "Network", "Patterns", "Help"}, tags)
+        Assert.Equal({"Users", "Workflow", "Labels", "Dates", "File", "Network", "AutoText", "Patterns", "Help"}, tags)
         Assert.Equal({"Backup", "Export", "Import", "Restore"}, fileTags.OrderBy(Function(s) s).ToArray())
     End Sub
 
@@ -191,30 +190,32 @@ Public Class AdminTests
                End Sub)
     End Sub
 
-    ' Job 35: F12 in a data field opens the Auto-Text list (nothing in the code opens it in edit
-    ' mode); New, Edit and Delete go through frmAutoTextNED.
+    ' Job 35: Tools opens the Auto-Text list in edit mode; New, Edit and Delete go through
+    ' frmAutoTextNED.
     <Fact>
     Public Sub AutoText_NewEditDelete()
         App.Start()
-        Dim f12 = GetType(Main).GetMethod("txt_KeyDown", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim ned = Sub(text As String) Ui.Answer("frmAutoTextNED", Sub(n)
                                                                       If text IsNot Nothing Then CType(n, frmAutoTextNED).txtAutoText.Text = text
                                                                       CType(n, frmAutoTextNED).btnAction.PerformClick()
                                                                   End Sub)
         Dim pick = Sub(a As frmAutoText, text As String) a.tvwList.SelectedNode = a.tvwList.Nodes.Cast(Of TreeNode)().First(Function(n) n.Text = text)
-        Ui.Answer("frmAutoText", Sub(f) Later(f, Sub()
-                                     Dim a = CType(f, frmAutoText)
-                                     ned("Take with food")
-                                     a.Button6.PerformClick()
-                                     pick(a, "Take with food")
-                                     ned("Take with water")
-                                     a.Button4.PerformClick()
-                                     pick(a, "Take with water")
-                                     ned(Nothing)
-                                     a.Button5.PerformClick()
-                                 End Sub))
         Dim before = CLng(App.Scalar("SELECT COUNT(*) FROM tblAutoText"))
-        Ui.Run(Sub() f12.Invoke(App.Main, {App.Main.txtLine2, New KeyEventArgs(Keys.F12)}))
+        Dim selectable As Boolean = True
+        FromTools("AutoText", "frmAutoText", Sub(f)
+                                                 Dim a = CType(f, frmAutoText)
+                                                 selectable = a.Button1.Enabled
+                                                 ned("Take with food")
+                                                 a.Button6.PerformClick()
+                                                 pick(a, "Take with food")
+                                                 ned("Take with water")
+                                                 a.Button4.PerformClick()
+                                                 pick(a, "Take with water")
+                                                 ned(Nothing)
+                                                 a.Button5.PerformClick()
+                                             End Sub)
+        Assert.False(selectable)
+        Assert.Contains(Ui.Messages, Function(m) m.Contains("only maintain your list"))
         Assert.Equal(before, App.Scalar("SELECT COUNT(*) FROM tblAutoText"))
         Assert.Equal(0, Ui.Pending())
     End Sub

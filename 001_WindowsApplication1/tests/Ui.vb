@@ -12,6 +12,7 @@ Public Module Ui
     Private ReadOnly errors As New List(Of Exception)
     ''' <summary>Dialogs whose answer is queued to run once the current timer tick is over.</summary>
     Private ReadOnly answering As New HashSet(Of Form)
+    Private ReadOnly seen As New HashSet(Of Form)
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     ''' <summary>The text of every message box shown since the last Reset.</summary>
     Public ReadOnly Messages As New List(Of String)
@@ -108,9 +109,12 @@ Public Module Ui
         For Each f As Form In Application.OpenForms
             forms.Add(f)
         Next
+        seen.RemoveWhere(Function(x) x.IsDisposed OrElse Not x.Visible)
         For i = forms.Count - 1 To 0 Step -1
             Dim f = forms(i)
             If Not f.Modal OrElse Not f.Visible OrElse answering.Contains(f) Then Continue For
+            ' A dialog is answered on the tick after the one that first sees it, once its Load is over.
+            If seen.Add(f) Then Exit For
             Dim text = BoxText(f)
             Dim key = If(text, f.Name)
             Dim handler As Action(Of Form) = Nothing
@@ -145,6 +149,7 @@ Public Module Ui
                                                         errors.Add(ex)
                                                     Finally
                                                         answering.Remove(f)
+                                                        seen.Remove(f)
                                                     End Try
                                                 End Sub))
             End If
