@@ -1,6 +1,6 @@
 #!/usr/bin/env bash
 # Starts the label program under Mono on Linux.
-#   ./start.sh [DATA_FOLDER]          build if needed, lay out the data folder on first use, run
+#   ./start.sh [DATA_FOLDER]          build (incremental), lay out the data folder on first use, run
 #   ./start.sh --layout DATA_FOLDER   only lay out the data folder (the tests use this)
 # DATA_FOLDER (default ~/MILT30-data) plays the part of %ALLUSERSPROFILE%: the program reads
 # DATA_FOLDER/Application Data/Zalnotra/MILT30/MILT30.cfg and the databases and folders it names.
@@ -11,7 +11,7 @@ layout_only=0
 if [ "${1:-}" = "--layout" ]; then layout_only=1; shift; fi
 data=$(mkdir -p "${1:-$HOME/MILT30-data}" && cd "${1:-$HOME/MILT30-data}" && pwd)
 
-if [ ! -f "$bin/WindowsApplication1.exe" ]; then
+if [ "$layout_only" = 0 ]; then
   dotnet build "$top/001_WindowsApplication1/src/WindowsApplication1.vbproj" -nologo -v q >&2
 fi
 
