@@ -209,7 +209,7 @@ Public Class Form1
             blnFixedLog = dr("FixedLog")
             strSelectedPrinter = dr("Printer") 'use the same code to pick up printer
             strPaperSource = dr("PaperSource")
-            strSize = dr("Size") 'this is a saved data type number that will work directly and sets the paper source and size on screen
+            strSize = dr("Size") 'this is the saved paper name, as frmPrint shows it on screen
 
             ' ID 6 alone turns on the extra copies into BarCodePix8 to BarCodePix11 and
             ' BarCodePix9 below.
@@ -809,9 +809,13 @@ Public Class Form1
         Next p
 
 
-        ' strSize holds the numeric value of a Crystal PaperSize member. If no row was read it is
-        ' still "", CInt fails, the line is skipped and the report keeps its own paper size.
-        PrintReport.PrintOptions.PaperSize = CInt(strSize)
+        ' strSize holds the paper name frmPrint saved; the printer's paper of that name gives the
+        ' number of the PaperSize member. With no match the report keeps its own paper size.
+        For Each p In printSet.PaperSizes
+            If p.PaperName = strSize Then
+                PrintReport.PrintOptions.PaperSize = p.RawKind
+            End If
+        Next p
 
 
         If blnDoPrint = True Then

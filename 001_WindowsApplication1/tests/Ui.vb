@@ -89,6 +89,7 @@ Public Module Ui
             answers.Clear()
         End SyncLock
         Messages.Clear()
+        seen.Clear()
         DefaultAnswer = DialogResult.None
     End Sub
 
