@@ -44,7 +44,7 @@ Partial Public Class Main
             connNDC_FDA.Close()
             MsgBox("The Network NDC Database is newer than your Local NDC Database." & vbNewLine & vbNewLine _
                  & "Please choose YES on the next screen to update your machine.", MsgBoxStyle.Information, "NDC Update")
-            My.Computer.FileSystem.CopyFile(strPathNet & "MDNDC.mdb", strPathLocal & "MDNDC.mdb", FileIO.UIOption.AllDialogs)
+            My.Computer.FileSystem.CopyFile(strPathNet & "MDNDC.mdb", strPathLocal & "MDNDC.mdb", True)
             ' Either way the method leaves connNDC_FDA open on the local NDC database.
             connNDC_FDA.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strPathLocal & strNDCFile
             connNDC_FDA.Open()
@@ -381,6 +381,9 @@ err:
             ' The picker is unchecked, but its value is still set to now below.
             Case "Off"
                 dtpExpDate.Checked = False
+            ' The date already in the picker stays: the item's saved expiry or the last one.
+            Case "Saved", "Last"
+                False_Date = dtpExpDate.Value
         End Select
         ' A format without a day part snaps the date to the 1st of the month, e.g. 17 Mar becomes
         ' 1 Mar.

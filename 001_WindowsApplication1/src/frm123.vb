@@ -123,7 +123,7 @@ Public Class frm123
                 ' appended directly. Image.FromFile throws when the file is missing or is not an
                 ' image. Pages with an image do not set the box size; the designer's AutoSize mode
                 ' sizes the box to the image.
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro2.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro2.jpg")
                 lblTitle.Text = Main.TranslateText("Main Work Area")
                 lblText.Left = 170
                 lblText.Top = 140
@@ -137,7 +137,7 @@ Public Class frm123
             Case 3
                 pbxPix.Left = 16
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro3.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro3.jpg")
                 lblTitle.Text = Main.TranslateText("Formulary")
                 lblText.Left = 250
                 lblText.Top = 200
@@ -151,7 +151,7 @@ Public Class frm123
             Case 4
                 pbxPix.Left = 16
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro4.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro4.jpg")
                 lblTitle.Text = Main.TranslateText("Data Fields")
                 lblText.Left = 300
                 lblText.Top = 200
@@ -165,7 +165,7 @@ Public Class frm123
             Case 5
                 pbxPix.Left = 16
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro5.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro5.jpg")
                 lblTitle.Text = Main.TranslateText("Label Pattern")
                 lblText.Left = 300
                 lblText.Top = 200
@@ -179,7 +179,7 @@ Public Class frm123
             Case 6
                 pbxPix.Left = 16
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro6.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro6.jpg")
                 lblTitle.Text = Main.TranslateText("Action Buttons - Assistance")
                 lblText.Left = 150
                 lblText.Top = 200
@@ -192,7 +192,7 @@ Public Class frm123
             Case 7
                 pbxPix.Left = 16
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro7.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro7.jpg")
                 lblTitle.Text = Main.TranslateText("Action Buttons - File Operations")
                 lblText.Left = 150
                 lblText.Top = 200
@@ -208,7 +208,7 @@ Public Class frm123
             Case 8
                 pbxPix.Left = 16
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro8.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro8.jpg")
                 lblTitle.Text = Main.TranslateText("Action Buttons - Special")
                 lblText.Left = 150
                 lblText.Top = 200
@@ -223,7 +223,7 @@ Public Class frm123
                 btnNext.Enabled = True
                 pbxPix.Left = 100
                 pbxPix.Top = 175
-                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource\Intro9.jpg")
+                pbxPix.Image = Image.FromFile(Main.strPathLocal & "Resource/Intro9.jpg")
                 lblTitle.Text = Main.TranslateText("Workflow Tabs")
                 lblText.Left = 150
                 lblText.Top = 250

@@ -20,9 +20,11 @@ Public Class frmHelp
     End Sub
 
     ''' <summary>
-    ''' The title button also closes the menu.
+    ''' The title button also closes the menu. Close ends ShowDialog before Dispose, or Mono leaves the
+    ''' other windows disabled.
     ''' </summary>
     Private Sub btnTitle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTitle.Click
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -83,6 +85,7 @@ Public Class frmHelp
 
     Private Sub btnSupport_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSupport.Click
         Process.Start("http://www.zalnotra.com/support")
+        Me.Close()
         Me.Dispose()
     End Sub
 
@@ -91,11 +94,13 @@ Public Class frmHelp
         Main.yShowMe = Main.curY
         Main.blnShowMeActive = True
         frmShowMeTop.Show()
+        Me.Close()
         Me.Dispose()
     End Sub
 
     Private Sub btnDemoMovies_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnDemoMovies.Click
         Process.Start("file:///" + Main.strEXEPath + "Demo/MILT30-Demo-00.htm")
+        Me.Close()
         Me.Dispose()
     End Sub
 

@@ -551,7 +551,7 @@ err_handler:
                                 ' to its last day.
                                 datDateTest = DateAdd(DateInterval.Month, 1, datDateTest)
                                 datDateTest = DateAdd(DateInterval.Day, -1, datDateTest)
-                                strDateValue = Format((datDateTest.ToString), "MM/dd/yyyy")
+                                strDateValue = Format(datDateTest, "MM/dd/yyyy")
                                 newAIData = New AIscan(strDateValue, "Mfg. Exp", False, 14)
                                 lstAIscan.Add(newAIData)
 
@@ -583,11 +583,13 @@ err_handler:
                         Else
 
                             strTemp = Mid(strSearchAI, intIndex, intAILen)
-                            ' Moves the index past the code and then past its MaxChar data
-                            ' characters, so the next code is looked for after this field.
+                            ' Moves the index past the code and then onto the last of its MaxChar
+                            ' data characters; the Next steps past it, so the next code is looked for
+                            ' after this field, against every active code again.
                             intIndex = intIndex + intAILen
                             strDateValue = Mid(strSearchAI, intIndex, dr("MaxChar"))
-                            intIndex += dr("MaxChar")
+                            intIndex += dr("MaxChar") - 1
+                            blnFound = True
 
                             Select Case dr("DataType")
                                 Case "Numeric"

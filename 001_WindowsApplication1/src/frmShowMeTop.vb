@@ -11,6 +11,7 @@ Public Class frmShowMeTop
     Private Const WM_NCHITTEST As Integer = &H84
     Private Const HTCLIENT As Integer = &H1
     Private Const HTCAPTION As Integer = &H2
+    Private Const WM_CLOSE As Integer = &H10
 
     Protected Overrides Sub WndProc(ByRef m As System.Windows.Forms.Message)
         Select Case m.Msg
@@ -21,6 +22,12 @@ Public Class frmShowMeTop
                 If m.Result = HTCLIENT Then
                     m.Result = HTCAPTION
                 End If
+                Exit Select
+            Case WM_CLOSE
+                ' A menu opened with ShowDialog disables this window before its Load closes and
+                ' reopens it; Mono ignores the close of a disabled window, so it is enabled first.
+                Me.Enabled = True
+                MyBase.WndProc(m)
                 Exit Select
             Case Else
                 MyBase.WndProc(m)

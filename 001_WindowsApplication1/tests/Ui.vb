@@ -9,6 +9,8 @@ Imports System.Threading
 Public Module Ui
     Private uiThread As Thread
     Private marshal As Control
+    ''' <summary>Held here: a timer nothing refers to is collected and stops ticking.</summary>
+    Private timer As System.Windows.Forms.Timer
     Private ReadOnly errors As New List(Of Exception)
     ''' <summary>Dialogs whose answer is queued to run once the current timer tick is over.</summary>
     Private ReadOnly answering As New HashSet(Of Form)
@@ -38,7 +40,7 @@ Public Module Ui
                                       AddHandler Application.ThreadException, Sub(s, e) errors.Add(e.Exception)
                                       marshal = New Control
                                       marshal.CreateControl()
-                                      Dim timer As New System.Windows.Forms.Timer With {.Interval = 100}
+                                      timer = New System.Windows.Forms.Timer With {.Interval = 100}
                                       AddHandler timer.Tick, AddressOf AnswerDialogs
                                       timer.Start()
                                       ready.Set()

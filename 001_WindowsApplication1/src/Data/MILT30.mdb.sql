@@ -498,7 +498,8 @@ VALUES ('SUP', 'Super', 'User', ' ', 'password', 'HIGH', 0, 0, '2000-01-01 00:00
 
 -- The stock Main_Load selects. FileName names Resource\MDLLL.bmp (design canvas, 288 x 96),
 -- Layout-MDLLL.bmp, InUse-MDLLL.png, MDLLLvoid.bmp, MDLLLblank.bmp and the report MDLLL.rpt.
--- Regions in canvas pixels: the label 0..192 x 0..96, log labels 192..288 x 0..48 and 48..96.
+-- Regions in canvas pixels: the label 0..192 x 4..96, log labels 192..288 x 4..48 and 52..96
+-- (a region whose Top is 0 counts as absent when the log images are shown, Main.5.vb).
 -- Qty, Log1/Log2, geometry and notes (placeholder); printer: the CUPS queue named PDF.
 INSERT INTO tblLabelDef (ID, Name, FileName, Notes, Active, Qty, Log1, Log2, MultiPrint, FixedLog,
                          Label1Top, Label1Left, Label1Bottom, Label1Right,
@@ -507,9 +508,9 @@ INSERT INTO tblLabelDef (ID, Name, FileName, Notes, Active, Qty, Log1, Log2, Mul
                          Printer, PaperSource, "Size", ThermalType, AlignLabelLeft, AlignLabelTop)
 VALUES (1, 'Medi-Dose Lid Label Laser - MD240/230 Series', 'MDLLL',
         'Laser sheet: one lid label with two log labels.', 1, 10, 1, 0, 0, 0,
-        0, 0, 96, 192,
-        0, 192, 48, 288,
-        48, 192, 96, 288,
+        4, 0, 96, 192,
+        4, 192, 48, 288,
+        52, 192, 96, 288,
         'PDF', '', '', '', 0, 0);
 
 -- The two built-in pattern names (frmSavePattern); 'Pattern 1' is the default.
@@ -570,10 +571,10 @@ INSERT INTO tblShowMeSteps (ShowMeID, Step, Text, Button) VALUES
   (1, 2, 'Press Print to open the print menu.', 'Button1'),
   (1, 3, 'Choose the quantities and press Print.', 'END');
 
--- Pumps edition only (read at start with ID=1). Checks off; the scan's characters 1..10 name the
+-- Pumps edition only (read at start with ID=1). Checks off; the scan's characters 1..6 name the
 -- pump. (placeholder)
 INSERT INTO tblPumpSettings (ID, LengthCheck, LengthLow, LengthHigh, CharCheck, CharNumber,
                              CharCharacter, Prefix, ScanLow, ScanHigh, Suffix, Label, Pattern,
                              VerifyCheck)
-VALUES (1, 0, 0, 0, 0, 0, ' ', 'PUMP', 1, 10, '',
+VALUES (1, 0, 0, 0, 0, 0, ' ', 'PUMP', 1, 6, '',
         'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', 0);
