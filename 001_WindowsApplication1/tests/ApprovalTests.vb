@@ -76,6 +76,8 @@ Public Class ApprovalTests
         Open(1)
         Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE LabelID=1 AND Approved=1 AND Rejected=0 AND ApprovedBy='SUP'"))
+        ' ApprovedOn is written as a #date# literal of Now (Main.7.vb PostApproveProcess).
+        Assert.Equal(Date.Today, CDate(App.Scalar("SELECT ApprovedOn FROM tblLog WHERE LabelID=1")).Date)
 
         Open(2)
         Ui.Answer("frmReject", Sub(f)
