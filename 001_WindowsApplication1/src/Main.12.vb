@@ -167,7 +167,7 @@ Partial Public Class Main
                 ' becomes "000ABC".
                 strTemp = Strings.Left(strTemp, dr.Item("MaxChar"))
 
-                If dr("Pad") = 1 Then
+                If dr("Pad") = True Then
                     ' PadChar must be non-empty, or Len never grows and this loop does not end.
                     Do While Len(strTemp) < dr("MinChar")
                         ' Any FrontBack value other than "FRONT" pads at the back.

@@ -29,6 +29,7 @@ Public Class frmBarCodeEdit
     ''' Closing here disposes without saving.
     ''' </summary>
     Private Sub btnTitle_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTitle.Click
+        Close()
         Dispose()
     End Sub
 
@@ -339,8 +340,10 @@ Public Class frmBarCodeEdit
                 ' Save_Def runs before Load_Barcodes, and both read the check boxes, so this must
                 ' happen before Dispose.
                 Load_Barcodes()
+                Close()
                 Dispose()
             Case "Select"
+                Close()
                 Dispose()
             Case "EditAI"
                 frmAI.ShowDialog()

@@ -53,7 +53,7 @@ Public Class frmText
         Main.MetaDraw1.FontName = Main.cboTBfont.Text 'Changes font to selected font in text box combobox
         ' Must follow the lines above, because it reads the new object's number, position and font
         ' back from MetaDraw.
-        Dim temp As FieldDef = New FieldDef(Main.MetaDraw1.Current, 0, Main.intSelectedPatternID, "Text", Me.txtText.Text, Main.MetaDraw1.FontName, Main.MetaDraw1.FontSize, "Black", "None", Main.MetaDraw1.FontBold, Main.MetaDraw1.FontItalic, Main.MetaDraw1.FontUnderline, "Left", Main.MetaDraw1.Top, Main.MetaDraw1.Left, 0, 0, 0, Main.MetaDraw1.ObjNumber, 0, 0)
+        Dim temp As FieldDef = New FieldDef(Main.MetaDraw1.Current, 0, Main.intSelectedPatternID, "Text", Me.txtText.Text, Main.MetaDraw1.FontName, Main.MetaDraw1.FontSize, "Black", "None", Main.MetaDraw1.FontBold, Main.MetaDraw1.FontItalic, Main.MetaDraw1.FontUnderline, "Left", Main.MetaDraw1.ObjTop, Main.MetaDraw1.ObjLeft, 0, 0, 0, Main.MetaDraw1.ObjNumber, 0, 0)
 
         Main.lstFields.Add(temp)
         Me.Close() 'Closes the form
