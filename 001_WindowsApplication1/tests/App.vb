@@ -66,6 +66,25 @@ Public Module App
         Data = Nothing
     End Sub
 
+    ''' <summary>Runs one statement on a database file of the data folder, values bound to ? in order.</summary>
+    Public Sub ExecuteIn(ByVal file As String, ByVal statement As String, ParamArray values() As Object)
+        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Data & file)
+            db.Open()
+            Using cmd = db.CreateCommand()
+                cmd.CommandText = statement
+                For Each v In values
+                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
+                Next
+                cmd.ExecuteNonQuery()
+            End Using
+        End Using
+    End Sub
+
+    ''' <summary>Runs one statement on MILT30.mdb of the data folder, values bound to ? in order.</summary>
+    Public Sub Execute(ByVal statement As String, ParamArray values() As Object)
+        ExecuteIn("MILT30.mdb", statement, values)
+    End Sub
+
     ''' <summary>One value read straight from a database file of the data folder (SQLite underneath).</summary>
     Public Function Scalar(ByVal sql As String, Optional ByVal file As String = "MILT30.mdb") As Object
         Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & Data & file)

@@ -11,7 +11,7 @@ Public Class ApprovalTests
 
     Public Sub New()
         App.NewData()
-        PrintTests.Sql("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, NarcType, ExpDate, ExpTime, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
+        App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, NarcType, ExpDate, ExpTime, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
                        "(1, 'Aspirin', '81 mg', 'L123', '(None)', '2030-05-17 00:00:00', '1899-12-30 08:30:00', '2031-01-31 00:00:00', '', '')")
     End Sub
 
@@ -30,9 +30,9 @@ Public Class ApprovalTests
     <Fact>
     Public Sub Job25_SubmitForChecking_ThenPreCheckApproveMovesItToPrint()
         ' A technician whose submissions need a pre-check.
-        PrintTests.Sql("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) " &
+        App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) " &
                        "VALUES ('TECH', 'Tech', 'One', ' ', 'password', 'HIGH', 0, 0, '2999-01-01 00:00:00', 5)")
-        PrintTests.Sql("UPDATE tblWorkflowSteps SET High='Required' WHERE Name='Pre-Check'")
+        App.Execute("UPDATE tblWorkflowSteps SET High='Required' WHERE Name='Pre-Check'")
         main = App.Start("TECH", "password")
         Open(1)
         PrintTests.AnswerPrint(4, 1, "Button4")
@@ -45,7 +45,7 @@ Public Class ApprovalTests
         Ui.Run(Sub() Assert.Equal("2. Pre-Check (1)", main.btnTab2.Text))
 
         ' The checker may approve now.
-        PrintTests.Sql("UPDATE tblWorkflowSteps SET High='Allowed' WHERE Name='Pre-Check'")
+        App.Execute("UPDATE tblWorkflowSteps SET High='Allowed' WHERE Name='Pre-Check'")
         Ui.Run(Sub() main.btnTab2.PerformClick())
         Open(submitted)
         Ui.Answer("frmPrint", Sub(f)
@@ -65,7 +65,7 @@ Public Class ApprovalTests
 
     <Fact>
     Public Sub Job27_PostCheckApprovesAndRejects_RejectedShowUnderShowErrors()
-        PrintTests.Sql("INSERT INTO tblLog (LabelID, Medication, Line2, Label, Pattern, PkgdOn, ExpDate, MfgExp, Approved) VALUES " &
+        App.Execute("INSERT INTO tblLog (LabelID, Medication, Line2, Label, Pattern, PkgdOn, ExpDate, MfgExp, Approved) VALUES " &
                        "(1, 'Aspirin', '81 mg', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0), " &
                        "(2, 'Heparin', '5000 units', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0)")
         main = App.Start()

@@ -12,27 +12,13 @@ Public Class FormularyTests
 
     Public Sub New()
         App.NewData()
-        Sql("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, NarcType, ExpDate, ExpTime, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
+        App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, NarcType, ExpDate, ExpTime, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
             "(1, 'Aspirin', '81 mg', 'L123', '(None)', '2030-05-17 00:00:00', '1899-12-30 08:30:00', '2031-01-31 00:00:00', '', ''), " &
             "(2, 'Heparin', '5000 units', 'H9', '(None)', '2030-05-17 00:00:00', '1899-12-30 08:30:00', '2031-01-31 00:00:00', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Blank')")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         App.Stop()
-    End Sub
-
-    ''' <summary>Runs one statement on a database of the test's data folder, values bound in order.</summary>
-    Private Shared Sub Sql(ByVal statement As String, ParamArray values() As Object)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = statement
-                For Each v In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
     Private Function Node(ByVal id As Integer) As TreeNode
@@ -120,9 +106,9 @@ Public Class FormularyTests
 
     <Fact>
     Public Sub Job7_LockedField_LowUserCannotEdit()
-        Sql("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge) VALUES ('LOWU', 'Low', 'User', ' ', 'pw', 'LOW', ?)", Now)
-        Sql("UPDATE tblRights SET Low = 'Edit' WHERE Name = 'Data Fields'")
-        Sql("UPDATE tblLocks SET Locked = 1 WHERE Label = 'Line2'")
+        App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge) VALUES ('LOWU', 'Low', 'User', ' ', 'pw', 'LOW', ?)", Now)
+        App.Execute("UPDATE tblRights SET Low = 'Edit' WHERE Name = 'Data Fields'")
+        App.Execute("UPDATE tblLocks SET Locked = 1 WHERE Label = 'Line2'")
         main = App.Start("LOWU", "pw")
         Ui.Run(Sub()
                    Assert.Equal("LOW", main.strUserAuthority)
@@ -210,7 +196,7 @@ Public Class FormularyTests
     <InlineData("Off", "MM/dd/yyyy")>
     <InlineData("Today Plus", "MM/yyyy")>
     Public Sub Job6_OpenItem_ExpiryFollowsDateCalc(ByVal calc As String, ByVal format As String)
-        Sql("UPDATE tblSettings SET DateCalc = ?, Days = 2, Months = 1, Years = 1, ""Date"" = ?", calc, format)
+        App.Execute("UPDATE tblSettings SET DateCalc = ?, Days = 2, Months = 1, Years = 1, ""Date"" = ?", calc, format)
         main = App.Start()
         Ui.Run(Sub() main.dtpExpDate.Value = #3/9/2029#)
         Open(1)
@@ -235,12 +221,12 @@ Public Class FormularyTests
     <InlineData("Report", "tblLog", "")>
     Public Sub Job10_Delete_OneThenSeveral(ByVal stepName As String, ByVal table As String, ByVal defTable As String)
         If table <> "tblLabel" Then
-            Sql("INSERT INTO " & table & " (LabelID, Medication, Line2) VALUES (1, 'Aspirin', '81 mg'), (2, 'Heparin', '5000 units')")
-            If table = "tblLog" Then Sql("UPDATE tblLog SET Approved = 1, Label = 'Medi-Dose Lid Label Laser - MD240/230 Series', Pattern = 'Pattern 1'")
+            App.Execute("INSERT INTO " & table & " (LabelID, Medication, Line2) VALUES (1, 'Aspirin', '81 mg'), (2, 'Heparin', '5000 units')")
+            If table = "tblLog" Then App.Execute("UPDATE tblLog SET Approved = 1, Label = 'Medi-Dose Lid Label Laser - MD240/230 Series', Pattern = 'Pattern 1'")
         End If
-        Sql("INSERT INTO " & table & " (LabelID, Medication, Line2) VALUES (3, 'Codeine', '30 mg')")
-        If table = "tblLog" Then Sql("UPDATE tblLog SET Approved = 1")
-        If defTable <> "" Then Sql("INSERT INTO " & defTable & " (PatternID, Type, Data) VALUES (1, 'DataField', 'btnLabel1'), (2, 'DataField', 'btnLabel1'), (3, 'DataField', 'btnLabel1')")
+        App.Execute("INSERT INTO " & table & " (LabelID, Medication, Line2) VALUES (3, 'Codeine', '30 mg')")
+        If table = "tblLog" Then App.Execute("UPDATE tblLog SET Approved = 1")
+        If defTable <> "" Then App.Execute("INSERT INTO " & defTable & " (PatternID, Type, Data) VALUES (1, 'DataField', 'btnLabel1'), (2, 'DataField', 'btnLabel1'), (3, 'DataField', 'btnLabel1')")
         main = App.Start()
         Ui.Run(Sub() main.tlpTabs.Controls.OfType(Of Button).First(Function(b) CStr(b.Tag) = stepName).PerformClick())
         Open(1)
@@ -303,7 +289,7 @@ Public Class FormularyTests
 
     <Fact>
     Public Sub Job14_FieldMenu_OnlyHighRenamesAndLocks()
-        Sql("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge) VALUES ('MED', 'Med', 'User', ' ', 'pw', 'MEDIUM', ?)", Now)
+        App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge) VALUES ('MED', 'Med', 'User', ' ', 'pw', 'MEDIUM', ?)", Now)
         main = App.Start("MED", "pw")
         Dim enabled As Boolean() = Nothing
         Ui.Answer("frmMenu", Sub(f)

@@ -29,16 +29,6 @@ Public Class HelpTests
         button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
     End Sub
 
-    Private Shared Sub Sql(ByVal statement As String)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = statement
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>Picks a walkthrough as a user does: the list drops down, then an item is chosen.</summary>
     Private Shared Sub Pick(ByVal index As Integer)
         GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ShowMe.cboShowMeList, {EventArgs.Empty})
@@ -108,8 +98,8 @@ Public Class HelpTests
 
     <Fact>
     Public Sub Job45_ShowMe_OutlinesAControlOnAnotherForm()
-        Sql("INSERT INTO tblShowMe (ID, Title, Process) VALUES (2, 'Use the tools', 1)")
-        Sql("INSERT INTO tblShowMeSteps (ShowMeID, Step, Text, Button) VALUES (2, 1, 'Start', 'START'), (2, 2, 'Press Tools.', 'Button7'), (2, 3, 'Press Users.', 'frmTools.Button1'), (2, 4, 'Done', 'END')")
+        App.Execute("INSERT INTO tblShowMe (ID, Title, Process) VALUES (2, 'Use the tools', 1)")
+        App.Execute("INSERT INTO tblShowMeSteps (ShowMeID, Step, Text, Button) VALUES (2, 1, 'Start', 'START'), (2, 2, 'Press Tools.', 'Button7'), (2, 3, 'Press Users.', 'frmTools.Button1'), (2, 4, 'Done', 'END')")
         Dim main = App.Start()
         Dim outlined As Color
         Ui.Answer("frmTools", Sub(f)
@@ -133,7 +123,7 @@ Public Class HelpTests
 
     <Fact>
     Public Sub Job46_IntroTour_TenPagesAndNeverAgainClearsTheFlag()
-        Sql("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) VALUES ('NEW', 'New', 'User', ' ', 'pw', 'LOW', 1, 0, '2000-01-01 00:00:00', 5)")
+        App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) VALUES ('NEW', 'New', 'User', ' ', 'pw', 'LOW', 1, 0, '2000-01-01 00:00:00', 5)")
         Dim pages As New List(Of String)
         Dim pictures As New List(Of Boolean)
         Ui.Answer("frmLogin", Sub(f)

@@ -12,32 +12,14 @@ Public Class LookupTests
 
     Public Sub New()
         App.NewData()
-        Sql("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, Line5, NarcType, DefaultLabel, DefaultPattern) VALUES " &
+        App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, Line5, NarcType, DefaultLabel, DefaultPattern) VALUES " &
             "(1, 'Aspirin', '81 mg', 'L123', '', '(None)', '', ''), (2, 'Heparin', '5000 units', 'H9', '00312345678906', '(None)', '', '')")
         ' A manufacturer code: "3", the 10-digit NDC, where its zero goes, then MMYY (frmLookup.Multi_parter).
-        Sql("INSERT INTO tblAI (""Index"", Title, MRCode, HRCode, MinChar, MaxChar, DataType, Pad, PadChar, FrontBack, DateFormat, ReadActive, WriteActive, ReadTo, Search, Factory) VALUES (5, 'MPN + MMYY', '3', '3', 16, 16, 'Numeric', 0, '', '(NONE)', 'MMYY', 1, 0, 0, 1, 0)")
+        App.Execute("INSERT INTO tblAI (""Index"", Title, MRCode, HRCode, MinChar, MaxChar, DataType, Pad, PadChar, FrontBack, DateFormat, ReadActive, WriteActive, ReadTo, Search, Factory) VALUES (5, 'MPN + MMYY', '3', '3', 16, 16, 'Numeric', 0, '', '(NONE)', 'MMYY', 1, 0, 0, 1, 0)")
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         App.Stop()
-    End Sub
-
-    ''' <summary>Runs one statement on a database of the test's data folder, values bound in order.</summary>
-    Private Shared Sub Sql(ByVal statement As String, ParamArray values() As Object)
-        SqlIn("MILT30.mdb", statement, values)
-    End Sub
-
-    Private Shared Sub SqlIn(ByVal file As String, ByVal statement As String, ParamArray values() As Object)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & file)
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = statement
-                For Each v In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
     ''' <summary>
@@ -49,8 +31,8 @@ Public Class LookupTests
         Directory.CreateDirectory(net)
         File.Copy(App.Data & "MILT30.mdb", net & "MILT30.mdb")
         File.Copy(App.Data & "MDNDC.mdb", net & "MDNDC.mdb")
-        SqlIn("net/MDNDC.mdb", "UPDATE tblNDCDate SET NDCDate = ?", netDate)
-        SqlIn("net/MDNDC.mdb", "INSERT INTO ndc_denorm (ID, ndc_code, brand_description, product_strength_description) VALUES (9, '55555012301', 'Warfarin', '5 mg')")
+        App.ExecuteIn("net/MDNDC.mdb", "UPDATE tblNDCDate SET NDCDate = ?", netDate)
+        App.ExecuteIn("net/MDNDC.mdb", "INSERT INTO ndc_denorm (ID, ndc_code, brand_description, product_strength_description) VALUES (9, '55555012301', 'Warfarin', '5 mg')")
         Dim cfg = File.ReadAllLines(App.Data & "MILT30.cfg")
         cfg(3) = net
         File.WriteAllLines(App.Data & "MILT30.cfg", cfg)
@@ -123,7 +105,7 @@ Public Class LookupTests
 
     <Fact>
     Public Sub Job11_LookupByScan_Gs1InFormularyAndManufacturerCodeInNdc()
-        Sql("UPDATE tblAI SET Search = 1 WHERE Title = 'GTIN'")
+        App.Execute("UPDATE tblAI SET Search = 1 WHERE Title = 'GTIN'")
         main = App.Start()
         Lookup(0, "0100312345678906" & "17291231" & "10LOT42", Sub(look) look.Button2.PerformClick())
         Ui.Run(Sub()
@@ -261,7 +243,7 @@ Public Class LookupTests
         Dim chosen = App.Data & "new" & Path.DirectorySeparatorChar & "MDNDC.mdb"
         Directory.CreateDirectory(Path.GetDirectoryName(chosen))
         File.Copy(App.Data & "MDNDC.mdb", chosen)
-        SqlIn("new/MDNDC.mdb", "INSERT INTO ndc_denorm (ID, ndc_code, brand_description) VALUES (9, '55555012301', 'Warfarin')")
+        App.ExecuteIn("new/MDNDC.mdb", "INSERT INTO ndc_denorm (ID, ndc_code, brand_description) VALUES (9, '55555012301', 'Warfarin')")
         Dim rows As Integer
         Lookup(1, "warfarin", Sub(look)
                                   ' The file dialog has no name: its answer is queued only once Lookup's is used.

@@ -14,10 +14,10 @@ Public Class PrintTests
 
     Public Sub New()
         App.NewData()
-        Sql("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, NarcType, ExpDate, ExpTime, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
+        App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, NarcType, ExpDate, ExpTime, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
             "(1, 'Aspirin', '81 mg', 'L123', '(None)', '2030-05-17 00:00:00', '1899-12-30 08:30:00', '2031-01-31 00:00:00', '', '')")
         ' A label ID and a print ID on the label, so the counters show on the page.
-        Sql("INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, BackColor, FontBold, FontItalic, FontUnderline, Align, [Top], [Left], Bottom, [Right], Rotate, [Order], RoundX, RoundY) VALUES " &
+        App.Execute("INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, BackColor, FontBold, FontItalic, FontUnderline, Align, [Top], [Left], Bottom, [Right], Rotate, [Order], RoundX, RoundY) VALUES " &
             "(1, 'Function', 'fxPID', 'Arial', 8, 'Black', 'White', 0, 0, 0, 'Left', 84, 100, 0, 0, 0, 7, 0, 0), " &
             "(1, 'Function', 'fxLID', 'Arial', 8, 'Black', 'White', 0, 0, 0, 'Left', 84, 8, 94, 60, 0, 8, 0, 0), " &
             "(1, 'Shape', 'Rectangle', 'Arial', 8, 'Black', 'White', 0, 0, 0, 'Left', 2, 2, 94, 190, 0, 1, 0, 0)")
@@ -25,19 +25,6 @@ Public Class PrintTests
 
     Public Sub Dispose() Implements IDisposable.Dispose
         App.Stop()
-    End Sub
-
-    Friend Shared Sub Sql(ByVal statement As String, ParamArray values() As Object)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = statement
-                For Each v In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
     End Sub
 
     ''' <summary>Selects the item in the tree as a click does.</summary>
@@ -209,7 +196,7 @@ Public Class PrintTests
     <InlineData("2030-01-01", "2030-01-01", False)>
     <InlineData("2029-12-31", "2030-01-01", False)>
     Public Sub Job26_ExpiryLaterThanTheMakersBlocksThePrint(ByVal expiry As String, ByVal maker As String, ByVal blocked As Boolean)
-        Sql("UPDATE tblSettings SET MFGDate='Y'")
+        App.Execute("UPDATE tblSettings SET MFGDate='Y'")
         main = App.Start()
         Open(1)
         Dim checkShown = False
@@ -234,7 +221,7 @@ Public Class PrintTests
 
     <Fact>
     Public Sub Job26_ExpiryCheck_CorrectedDatesLetThePrintGo()
-        Sql("UPDATE tblSettings SET MFGDate='Y'")
+        App.Execute("UPDATE tblSettings SET MFGDate='Y'")
         main = App.Start()
         Open(1)
         Ui.Answer("frmExpCheck", Sub(f)
@@ -280,7 +267,7 @@ Public Class PrintTests
     <InlineData("LiquiDose Flag & Receipt Thermal - LDF100-T", False, 3, "1,3")>
     <InlineData("Mini-LiquiDose Thermal Vertical - LD5000 Series", True, 7, "1,6")>
     Public Sub CreateLabelQty_PairsFlagLabelsAndGroupsLD5000(ByVal stock As String, ByVal fixedLog As Boolean, ByVal labels As Integer, ByVal ids As String)
-        Sql("INSERT INTO tblLabelDef (ID, Name, FileName, Active, Qty, FixedLog) VALUES (20, ?, 'MDLLL', 1, 10, ?)", stock, fixedLog)
+        App.Execute("INSERT INTO tblLabelDef (ID, Name, FileName, Active, Qty, FixedLog) VALUES (20, ?, 'MDLLL', 1, 10, ?)", stock, fixedLog)
         main = App.Start()
         Ui.Run(Sub()
                    main.intSelectedLabel = 20

@@ -18,16 +18,6 @@ Public Class PumpTests
         App.Stop()
     End Sub
 
-    Private Shared Sub Sql(ByVal statement As String)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = statement
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>Clicks after the answer returns, so the dialog it opens gets its own answer.</summary>
     Private Shared Sub Press(ByVal button As Button)
         button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
@@ -35,7 +25,7 @@ Public Class PumpTests
 
     ''' <summary>A pump of two channels as frmPumpNew writes it with channel IDs of characters 3-8.</summary>
     Private Shared Sub TwoChannelPump()
-        Sql("INSERT INTO tblLabel (Medication, Line2, Line3, Line4, Line5, Line6, DefaultLabel, DefaultPattern) VALUES " &
+        App.Execute("INSERT INTO tblLabel (Medication, Line2, Line3, Line4, Line5, Line6, DefaultLabel, DefaultPattern) VALUES " &
             "('PUMP', 'AB123400', '', 'A', 'XXAB1234', 'DO NOT USE THIS FIELD', '', ''), " &
             "('PUMP', 'AB123401', '', 'B', 'XXAB1234', 'DO NOT USE THIS FIELD', '', '')")
     End Sub
@@ -66,7 +56,7 @@ Public Class PumpTests
     <InlineData("ABX12345", "Validation character not found in the Pump Scan field.")>
     <InlineData("AB-12345", "New Pump created successfully.")>
     Public Sub NewPump_ScanChecks(ByVal scan As String, ByVal message As String)
-        Sql("UPDATE tblPumpSettings SET LengthCheck=1, LengthLow=8, LengthHigh=10, CharCheck=1, CharNumber=3, CharCharacter='-'")
+        App.Execute("UPDATE tblPumpSettings SET LengthCheck=1, LengthLow=8, LengthHigh=10, CharCheck=1, CharNumber=3, CharCharacter='-'")
         App.Start()
         Ui.Answer("frmPumpNew", Sub(f)
                                     CType(f, frmPumpNew).txtPump.Text = scan

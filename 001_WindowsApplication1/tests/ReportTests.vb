@@ -26,22 +26,9 @@ Public Class ReportTests
         App.Stop()
     End Sub
 
-    Private Shared Sub Exec(ByVal sql As String, ByVal ParamArray values As Object())
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = sql
-                For Each v In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = v})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     Private Shared Sub LogRow(ByVal id As Integer, ByVal med As String, ByVal line2 As String, ByVal exp As String, ByVal mfg As String,
                               ByVal pkgdBy As String, ByVal pkgdOn As String, ByVal narc As String, ByVal rejected As Boolean)
-        Exec("INSERT INTO tblLog (LabelID, Medication, Line2, Line3, Line4, Line5, Line6, Note1, Note2, Note3, Note4, Note5, " &
+        App.Execute("INSERT INTO tblLog (LabelID, Medication, Line2, Line3, Line4, Line5, Line6, Note1, Note2, Note3, Note4, Note5, " &
              "ExpDate, ExpTime, MfgExp, NarcType, Label, Pattern, DefaultLabel, DefaultPattern, PkgdBy, PkgdOn, ApprovedBy, " &
              "ApprovedOn, Approved, Rejected, RejectedReason, RejectedComment, QtyLabel, QtyLog1, QtyLog2) VALUES " &
              "(?, ?, ?, '', '', '', '', '', '', '', '', '', ?, '1899-12-30 00:00:00', ?, ?, " &
@@ -96,7 +83,7 @@ Public Class ReportTests
     Public Sub Job28_SelectingALogRowShowsItsFieldsAndSavedLabelImages()
         ' LoadLogImages draws a region only when its Top is not 0 (Main.5.vb:219-290); the seed stock's
         ' label and log label 1 start at 0, so here the stock's regions sit lower on the sheet.
-        Exec("UPDATE tblLabelDef SET Label1Top = 8, Log1Top = 8, Log2Top = 56")
+        App.Execute("UPDATE tblLabelDef SET Label1Top = 8, Log1Top = 8, Log2Top = 56")
         Dim main = OpenReport()
         Assert.Equal("2,4,1", Leaves(main))            ' approved rows only, by medication
         Ui.Run(Sub()
@@ -210,7 +197,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub Job30_PreviewShowsFilteredSortedRowsUnderTheUsersNamesAndPrintGoesToThePdfQueue()
-        Exec("UPDATE tblFields SET Line1 = 'Drug' WHERE Type = 'Names'")
+        App.Execute("UPDATE tblFields SET Line1 = 'Drug' WHERE Type = 'Names'")
         Dim main = OpenReport()
         Filter(main, Sub(f)
                          f.CheckBox12.Checked = True

@@ -13,20 +13,6 @@ Public Class StartupTests
         App.Stop()
     End Sub
 
-    ''' <summary>Runs SQL with ? parameters on MILT30.mdb of the data folder.</summary>
-    Private Shared Sub Execute(ByVal sql As String, ParamArray ByVal values() As Object)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = sql
-                For Each value In values
-                    cmd.Parameters.Add(New Mono.Data.Sqlite.SqliteParameter With {.Value = value})
-                Next
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>
     ''' Queues one answer to the login that fills its boxes and presses Login once per step. The
     ''' steps run after the answer has returned, so the message boxes each press opens are answered.
@@ -130,8 +116,8 @@ Public Class StartupTests
     <Fact>
     Public Sub Login_ExpiredPasswordCountsDownTheWarnings()
         App.NewData()
-        Execute("UPDATE tblSettings SET Expire = 1, ExpireDays = 30")
-        Execute("UPDATE tblUsers SET PasswordAge = ?, Warnings = 3 WHERE UserID = 'SUP'", Date.Now.AddDays(-30).ToString("yyyy-MM-dd HH:mm:ss"))
+        App.Execute("UPDATE tblSettings SET Expire = 1, ExpireDays = 30")
+        App.Execute("UPDATE tblUsers SET PasswordAge = ?, Warnings = 3 WHERE UserID = 'SUP'", Date.Now.AddDays(-30).ToString("yyyy-MM-dd HH:mm:ss"))
         Ui.AnswerBox("Your password has expired.", DialogResult.No)
         Login(Typed("SUP", "password"))
         Dim main = App.Start(Nothing)
@@ -149,9 +135,9 @@ Public Class StartupTests
     <InlineData("UPDATE tblUsers SET Warnings = 0, PasswordAge = '2000-01-01 00:00:00'")>
     Public Sub Login_NewPasswordIsEnforced(ByVal setup As String)
         App.NewData()
-        Execute("UPDATE tblSettings SET Expire = 1, ExpireDays = 90")
-        Execute("UPDATE tblUsers SET PasswordAge = ? WHERE UserID = 'SUP'", Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))
-        Execute(setup)
+        App.Execute("UPDATE tblSettings SET Expire = 1, ExpireDays = 90")
+        App.Execute("UPDATE tblUsers SET PasswordAge = ? WHERE UserID = 'SUP'", Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))
+        App.Execute(setup)
         Login(Typed("SUP", "password"), NewPassword("ab"), NewPassword("newpass"))
         Dim main = App.Start(Nothing)
         Assert.Contains(Ui.Messages, Function(m) m.StartsWith("Please choose a new password."))
@@ -166,7 +152,7 @@ Public Class StartupTests
     <Fact>
     Public Sub TimeOut_LogsOutToTheLogin()
         App.NewData()
-        Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge, Warnings) VALUES ('TECH', 'Tech', 'Nician', ' ', 'tech1', 'LOW', ?, 5)", Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))
+        App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge, Warnings) VALUES ('TECH', 'Tech', 'Nician', ' ', 'tech1', 'LOW', ?, 5)", Date.Now.ToString("yyyy-MM-dd HH:mm:ss"))
         Dim main = App.Start()
         Dim hidden As Boolean = False
         Ui.Answer("frmTimeOut", Sub(f)

@@ -13,25 +13,14 @@ Public Class WorkflowTests
         App.Stop()
     End Sub
 
-    ''' <summary>Runs SQL on MILT30.mdb of the data folder.</summary>
-    Private Shared Sub Execute(ByVal sql As String)
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & App.Data & "MILT30.mdb")
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = sql
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
-    End Sub
-
     ''' <summary>One item in each step's table, named after the step's tree.</summary>
     Private Shared Function StartWithItems() As Main
         App.NewData()
-        Execute("INSERT INTO tblLabel (Medication, Line2, Line3) VALUES ('Alpha', '1 mg', 'Gamma')")
-        Execute("INSERT INTO tblLabelApprove (Medication, Line2, Line3) VALUES ('Bravo', '1 mg', 'Gamma')")
-        Execute("INSERT INTO tblLabelPrint (Medication, Line2, Line3) VALUES ('Charlie', '1 mg', 'Gamma')")
-        Execute("INSERT INTO tblLog (Medication, Line2, Line3, Approved, Rejected) VALUES ('Delta', '1 mg', 'Gamma', 1, 0)")
-        Execute("INSERT INTO tblLog (Medication, Line2, Line3, Approved, Rejected) VALUES ('Echo', '1 mg', 'Gamma', 0, 0)")
+        App.Execute("INSERT INTO tblLabel (Medication, Line2, Line3) VALUES ('Alpha', '1 mg', 'Gamma')")
+        App.Execute("INSERT INTO tblLabelApprove (Medication, Line2, Line3) VALUES ('Bravo', '1 mg', 'Gamma')")
+        App.Execute("INSERT INTO tblLabelPrint (Medication, Line2, Line3) VALUES ('Charlie', '1 mg', 'Gamma')")
+        App.Execute("INSERT INTO tblLog (Medication, Line2, Line3, Approved, Rejected) VALUES ('Delta', '1 mg', 'Gamma', 1, 0)")
+        App.Execute("INSERT INTO tblLog (Medication, Line2, Line3, Approved, Rejected) VALUES ('Echo', '1 mg', 'Gamma', 0, 0)")
         Return App.Start()
     End Function
 
