@@ -132,4 +132,24 @@ Public Class PumpTests
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblPumpSettings WHERE ID=1 AND LengthCheck AND LengthLow=8 AND LengthHigh=10 AND CharCheck AND CharNumber=3 AND CharCharacter='-' AND Prefix='INFUSION' AND ScanLow=3 AND ScanHigh=8 AND VerifyCheck"))
         Assert.True(Ui.Get(Function() main.blnVerify))
     End Sub
+
+    ' Job 42 during printing: with verify-on-print set, WriteLog asks for the channel check; a
+    ' cancelled check is logged as not verified.
+    <Fact>
+    Public Sub VerifyOnPrint_AsksForTheCheckAndLogsACancel()
+        App.Execute("UPDATE tblPumpSettings SET VerifyCheck = 1 WHERE ID = 1")
+        App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, NarcType, ExpDate, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
+                    "(1, 'Heparin', '5000 units', '(None)', '2030-05-17 00:00:00', '2031-01-31 00:00:00', '', '')")
+        Dim main = App.Start()
+        Ui.Run(Sub() main.TreeView1.SelectedNode = main.TreeView1.Nodes.Find("1", True)(0))
+        PrintTests.AnswerPrint(1, 0, "btnPrint")
+        Dim asked = False
+        Ui.Answer("frmPumpVerify", Sub(f)
+                                       asked = True
+                                       CType(f, frmPumpVerify).btnTitle.PerformClick()
+                                   End Sub)
+        PrintTests.PrintAndWait(Sub() main.Button1.PerformClick())
+        Assert.True(asked)
+        Assert.Equal("Not Verified", App.Scalar("SELECT ApprovedBy FROM tblLog WHERE Medication = 'Heparin'"))
+    End Sub
 End Class
