@@ -28,8 +28,8 @@ fi
 [ "$layout_only" = 1 ] && exit 0
 
 if [ -z "${DISPLAY:-}" ]; then
-  export DISPLAY=:99
-  [ -e /tmp/.X11-unix/X99 ] || { Xvfb :99 -screen 0 1280x1024x24 >/dev/null 2>&1 & sleep 1; }
+  DISPLAY=$("$top/.ci/xvfb") || exit 1
+  export DISPLAY
 fi
 "$top/.ci/printer" || echo "No printer queue: printing will fail." >&2
 cd "$bin"
