@@ -17,11 +17,6 @@ namespace CrystalDecisions.Windows.Forms
             AutoScroll = true;
             DoubleBuffered = true;
             BackColor = SystemColors.ControlDark;
-            ShowExportButton = true;
-            ShowGroupTreeButton = true;
-            ShowPrintButton = true;
-            ShowRefreshButton = true;
-            ShowTextSearchButton = true;
         }
 
         public int ActiveViewIndex { get; set; }

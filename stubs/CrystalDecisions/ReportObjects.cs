@@ -36,28 +36,20 @@ namespace CrystalDecisions.CrystalReports.Engine
         internal Sections()
         {
             for (int i = 1; i <= 5; i++)
-                items.Add(new Section("Section" + i));
+                items.Add(new Section());
         }
 
         public Section this[int index]
         {
             get { return items[index]; }
         }
-
-        public int Count
-        {
-            get { return items.Count; }
-        }
     }
 
     public class Section
     {
-        internal Section(string name)
+        internal Section()
         {
-            Name = name;
         }
-
-        public string Name { get; private set; }
     }
 
     /// <summary>
@@ -100,17 +92,7 @@ namespace CrystalDecisions.CrystalReports.Engine
             }
         }
 
-        public int Count
-        {
-            get { return items.Count; }
-        }
-
-        internal bool Contains(string name)
-        {
-            return byName.ContainsKey(name);
-        }
-
-        /// <summary>The objects in the order they were made, which is the drawing order.</summary>
+        /// <summary>The objects in the order they were made.</summary>
         internal List<ReportObject> Items
         {
             get { return items; }
