@@ -69,12 +69,10 @@ public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 	public static bool qs(CMDrawWrapper* p, int msg, ushort lo) { return false; }
 	public static bool qq(CMDrawWrapper* p, int msg, ushort lo, ushort hi) { return false; }
 	public static bool qr(CMDrawWrapper* p, int msg, uint wParam) { return false; }
-	public static void re(CMDrawWrapper* p, int hwnd) { C(p).Hwnd = hwnd; }
+	public static void re(CMDrawWrapper* p, int hwnd) { }
 	public static void rm(IntPtr* link, Control owner)
 	{
-		Canvas c = C((byte*)link - (long)Marshal.OffsetOf(typeof(CMDrawWrapper), "field_576"));
-		c.Owner = new WeakReference(owner);
-		c.Linked = true;
+		C((byte*)link - (long)Marshal.OffsetOf(typeof(CMDrawWrapper), "field_576")).Linked = true;
 	}
 	public static void rf(CMDrawWrapper* p, object owner) { C(p).Linked = owner != null; }
 	public static void ack(TMetaDraw* p) { }
@@ -265,7 +263,7 @@ public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 	public static void zo(TMetaDraw* p, int act) { C(p).Action(act); }
 	public static void xv(TMetaDraw* p) { C(p).Invalidate(); }
 	public static void xu(TMetaDraw* p) { Canvas c = C(p); c.Snapshot(); c.Objs.Clear(); c.Current = 0; c.Invalidate(); }
-	public static void xt(TMetaDraw* p, int type, int arg) { Canvas.Of(p, !Canvas.IsPicture(type)).Add(type, 0, 0, 0, 0, true); }
+	public static void xt(TMetaDraw* p, int type, int arg) { AddObject(p, type, 0, 0, 0, 0, true); }
 	public static void xs(TMetaDraw* p, THandle h) { C(p).Remove(I(h)); }
 	public static void xm(TMetaDraw* p, int move) { C(p).Move(move); }
 	public static void xl(TMetaDraw* p, THandle src, THandle dst, int type) { C(p); }
@@ -310,7 +308,7 @@ unsafe sealed class Canvas
 	public WeakReference Owner;
 	public Action<Control, int> Change;
 	public bool Linked;
-	public int Hwnd, Current, NextId = 10, UndoLevels, UndoGrouping, Gradient, BackAlign;
+	public int Current, NextId = 10, UndoLevels, UndoGrouping, Gradient, BackAlign;
 	public float Zoom = 1f, MarkerSize = 6f;
 	public List<Obj> Objs = new List<Obj>();
 	public Obj Def = new Obj();
@@ -607,7 +605,12 @@ unsafe sealed class Canvas
 	/// <summary>Keeps the drawing as it is now for Undo (UndoLevels steps, at least one).</summary>
 	public void Snapshot()
 	{
-		Push(Undos, Capture());
+		Snapshot(Capture());
+	}
+
+	void Snapshot(Snap s)
+	{
+		Push(Undos, s);
 		Redos.Clear();
 	}
 
@@ -619,7 +622,7 @@ unsafe sealed class Canvas
 			Push(to, Capture());
 			Snap s = from[from.Count - 1];
 			from.RemoveAt(from.Count - 1);
-			Objs = s.Objs.ConvertAll(o => o.Clone()); Current = s.Current; Main = s.Main; Pic = (int[])s.Pic.Clone();
+			Objs = s.Objs; Current = s.Current; Main = s.Main; Pic = s.Pic;
 			W->field_8 = Main != null ? 1 : 0;
 		}
 		Invalidate();
@@ -663,7 +666,7 @@ unsafe sealed class Canvas
 
 	static Bitmap ReadImage(string path)
 	{
-		string file = FindPath(path);
+		string file = WindowsPath.Find(path);
 		if (!File.Exists(file)) return null;
 		try
 		{
@@ -673,26 +676,6 @@ unsafe sealed class Canvas
 		}
 		catch (ArgumentException) { return null; }
 		catch (OutOfMemoryException) { return null; }       // what GDI+ throws for an unknown format
-	}
-
-	/// <summary>A path with '\' separators and any letter case, as the file system holds it;
-	/// parts that do not exist are kept as given.</summary>
-	public static string FindPath(string path)
-	{
-		string p = path.Replace('\\', '/');
-		if (File.Exists(p) || Directory.Exists(p)) return p;
-		string cur = p.StartsWith("/") ? "/" : "";
-		foreach (string part in p.Split('/'))
-		{
-			if (part.Length == 0) continue;
-			string next = cur.Length == 0 ? part : Path.Combine(cur, part);
-			string dir = cur.Length == 0 ? "." : cur;
-			if (!File.Exists(next) && !Directory.Exists(next) && Directory.Exists(dir))
-				foreach (string e in Directory.GetFileSystemEntries(dir))
-					if (string.Equals(Path.GetFileName(e), part, StringComparison.OrdinalIgnoreCase)) { next = cur.Length == 0 ? part : e; break; }
-			cur = next;
-		}
-		return cur;
 	}
 
 	/// <summary>Writes the clip rectangle (ClipLeft/Top/Width/Height), or the whole picture when no
@@ -718,7 +701,7 @@ unsafe sealed class Canvas
 				Render(g);
 			}
 			if (file != null)
-				using (FileStream fs = new FileStream(FindPath(file), FileMode.Create, FileAccess.Write))
+				using (FileStream fs = new FileStream(WindowsPath.Find(file), FileMode.Create, FileAccess.Write))
 					bmp.Save(fs, fmt);
 			else if (data is Stream)
 				bmp.Save((Stream)data, fmt);
@@ -730,18 +713,9 @@ unsafe sealed class Canvas
 	{
 		if (Main == null || type < 0 || type > 2) return;
 		Snapshot();
-		int w = Main.Width, h = Main.Height, nw = type == 2 ? w : h, nh = type == 2 ? h : w;
-		int[] src = new int[w * h], dst = new int[w * h];
-		BitmapData d = Main.LockBits(new Rectangle(0, 0, w, h), ImageLockMode.ReadOnly, PixelFormat.Format32bppArgb);
-		Marshal.Copy(d.Scan0, src, 0, src.Length);
-		Main.UnlockBits(d);
-		for (int y = 0; y < h; y++)
-			for (int x = 0; x < w; x++)
-				dst[type == 1 ? x * nw + (h - 1 - y) : type == 0 ? (w - 1 - x) * nw + y : (h - 1 - y) * nw + (w - 1 - x)] = src[y * w + x];
-		Bitmap b = new Bitmap(nw, nh, PixelFormat.Format32bppArgb);
-		d = b.LockBits(new Rectangle(0, 0, nw, nh), ImageLockMode.WriteOnly, PixelFormat.Format32bppArgb);
-		Marshal.Copy(dst, 0, d.Scan0, dst.Length);
-		b.UnlockBits(d);
+		// A copy, so the undo step keeps the picture as it was.
+		Bitmap b = (Bitmap)Main.Clone();
+		b.RotateFlip(type == 1 ? RotateFlipType.Rotate90FlipNone : type == 0 ? RotateFlipType.Rotate270FlipNone : RotateFlipType.Rotate180FlipNone);
 		Main = b;
 		if (type != 2)
 		{
@@ -752,6 +726,9 @@ unsafe sealed class Canvas
 	}
 
 	// ---- drawing
+
+	static readonly HatchStyle[] Hatches = { HatchStyle.Horizontal, HatchStyle.Vertical, HatchStyle.ForwardDiagonal,
+		HatchStyle.BackwardDiagonal, HatchStyle.Cross, HatchStyle.DiagonalCross };
 
 	/// <summary>Draws the picture area and the visible objects in logical units.</summary>
 	void Render(Graphics g)
@@ -776,8 +753,7 @@ unsafe sealed class Canvas
 		RectangleF box = new RectangleF(-w / 2, -h / 2, w, h);
 		int ls = (int)a[(int)At.LineStyle] & 15, fs = (int)a[(int)At.FillStyle];
 		using (Pen pen = new Pen(Ole(a[(int)At.LineColor]), (float)Math.Max(1.0, a[(int)At.LineWidth])))
-		using (Brush fill = fs >= 2 && fs <= 7 ? new HatchBrush(new[] { HatchStyle.Horizontal, HatchStyle.Vertical, HatchStyle.ForwardDiagonal,
-			HatchStyle.BackwardDiagonal, HatchStyle.Cross, HatchStyle.DiagonalCross }[fs - 2], Ole(a[(int)At.FillColor]), Color.Transparent)
+		using (Brush fill = fs >= 2 && fs <= 7 ? new HatchBrush(Hatches[fs - 2], Ole(a[(int)At.FillColor]), Color.Transparent)
 			: (Brush)new SolidBrush(Ole(a[(int)At.FillColor])))
 		{
 			if (ls >= 1 && ls <= 4) pen.DashStyle = (DashStyle)ls;
@@ -955,7 +931,7 @@ unsafe sealed class Canvas
 		Snap s = drag;
 		drag = null;
 		if (s == null || !dragged) return;
-		Push(Undos, s); Redos.Clear();
+		Snapshot(s);
 		Control c = Owner.Target as Control;
 		if (Change != null && c != null && (W->field_76 & 0x40) != 0)
 			Change(c, 3);

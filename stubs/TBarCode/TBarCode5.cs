@@ -103,32 +103,12 @@ namespace TBarCode
                     bytes[16] = (byte)(yRes >> 8); bytes[17] = (byte)yRes;
                 }
 
-                string path = ResolvePath(fileName);
+                string path = WindowsPath.Find(Path.GetFullPath(fileName.Replace('\\', '/')));
                 Directory.CreateDirectory(Path.GetDirectoryName(path));
                 using (var stream = new FileStream(path, FileMode.Create))
                     stream.Write(bytes, 0, bytes.Length);
             }
             CountModules = modules;
-        }
-
-        /// <summary>
-        /// Turns backslashes into '/' and matches each existing directory or file name without
-        /// regard to letter case, as the program's paths mix cases; names not found stay as given.
-        /// </summary>
-        static string ResolvePath(string fileName)
-        {
-            string full = Path.GetFullPath(fileName.Replace('\\', '/'));
-            string path = Path.GetPathRoot(full);
-            foreach (string part in full.Substring(path.Length).Split('/'))
-            {
-                if (part.Length == 0) continue;
-                string next = Path.Combine(path, part);
-                if (!File.Exists(next) && !Directory.Exists(next) && Directory.Exists(path))
-                    foreach (string entry in Directory.GetFileSystemEntries(path))
-                        if (string.Equals(Path.GetFileName(entry), part, StringComparison.OrdinalIgnoreCase)) { next = entry; break; }
-                path = next;
-            }
-            return path;
         }
     }
 }
