@@ -221,10 +221,10 @@ Public Class frmLogin
         blnLoggedIn = True
         Me.Close()
 
-        ' The workflow tabs, rights, sorts and locks follow the new user.
+        ' The workflow tabs, rights, sorts and locks follow the new user; the first tab's set-up
+        ' starts the idle timer.
         Main.Load_WorkflowSteps()
         Main.tlpMain.Visible = True
-        Main.ResetTimeOut()
         If drUser("Introduction") = True Then
             frm123.ShowDialog()
         End If

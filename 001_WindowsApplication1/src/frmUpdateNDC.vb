@@ -136,8 +136,8 @@ Public Class frmUpdateNDC
             Exit Sub
         End If
 
-        ' The local file is not held open during the overwrite; either way the connection is left
-        ' open on the local NDC database.
+        ' The local file is not held open during the overwrite; either way the connection (on the
+        ' local NDC database since CheckNDC) is opened again.
         Main.connNDC_FDA.Close()
         Try
             My.Computer.FileSystem.CopyFile(strSource, strLocal, True)
@@ -145,7 +145,6 @@ Public Class frmUpdateNDC
         Catch ex As Exception
             MsgBox(Main.TranslateText("The NDC database could not be copied.") & vbCrLf & vbCrLf & ex.Message, MsgBoxStyle.Critical, "NDC Update")
         End Try
-        Main.connNDC_FDA.ConnectionString = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & strLocal
         Main.connNDC_FDA.Open()
         If Not blnCopied Then Exit Sub
 
