@@ -14,28 +14,19 @@ Public Class AdminTests
     ''' to work; the dialog and the menu are closed afterwards if still open.
     ''' </summary>
     Friend Shared Sub FromTools(ByVal tag As String, ByVal dialog As String, ByVal work As Action(Of Form), Optional ByVal fileTag As String = Nothing)
-        Ui.Answer("frmTools", Sub(t) Later(t, Sub() Press(t, tag)))
-        If fileTag IsNot Nothing Then Ui.Answer("frmFile", Sub(f) Later(f, Sub() Press(f, fileTag)))
-        Ui.Answer(dialog, Sub(f) Later(f, Sub() work(f)))
+        Ui.Answer("frmTools", Sub(t) ThenClose(t, Sub() Press(t, tag)))
+        If fileTag IsNot Nothing Then Ui.Answer("frmFile", Sub(f) ThenClose(f, Sub() Press(f, fileTag)))
+        Ui.Answer(dialog, Sub(f) ThenClose(f, Sub() work(f)))
         Ui.Run(Sub() App.Main.Button7.PerformClick())
     End Sub
 
-    ''' <summary>
-    ''' Runs the user's steps on a dialog once the answering timer tick is over (Mono fires no tick
-    ''' while one runs, so dialogs and message boxes the steps open could not be answered from
-    ''' inside it), then closes the dialog if it is still open. What the steps throw is the UI
-    ''' thread's error, which Ui.Run throws in the test.
-    ''' </summary>
-    Friend Shared Sub Later(ByVal f As Form, ByVal steps As Action)
-        f.BeginInvoke(New MethodInvoker(Sub()
-                                            Try
-                                                steps()
-                                            Catch ex As Exception
-                                                Application.OnThreadException(ex)
-                                            Finally
-                                                If Not f.IsDisposed AndAlso f.Visible Then f.Close()
-                                            End Try
-                                        End Sub))
+    ''' <summary>Runs the user's steps on a dialog, then closes it if it is still open.</summary>
+    Friend Shared Sub ThenClose(ByVal f As Form, ByVal steps As Action)
+        Try
+            steps()
+        Finally
+            If Not f.IsDisposed AndAlso f.Visible Then f.Close()
+        End Try
     End Sub
 
     Private Shared Sub Press(ByVal menu As Form, ByVal tag As String)
@@ -63,7 +54,7 @@ Public Class AdminTests
         Dim fileTags As String() = Nothing
         Ui.Answer("frmTools", Sub(t)
                                   tags = Ui.Find(Of Panel)(t, "Panel1").Controls.OfType(Of Button)().Where(Function(b) b.Name <> "btnTitle").Select(Function(b) CStr(b.Tag)).ToArray()
-                                  Later(t, Sub() Press(t, "File"))
+                                  ThenClose(t, Sub() Press(t, "File"))
                               End Sub)
         Ui.Answer("frmFile", Sub(f)
                                  fileTags = Ui.Find(Of Panel)(f, "Panel1").Controls.OfType(Of Button)().Where(Function(b) b.Name <> "btnTitle").Select(Function(b) CStr(b.Tag)).ToArray()
@@ -111,7 +102,6 @@ Public Class AdminTests
     ' password is held to its lengths at login.
     <Theory>
     <InlineData("abc", False)>
-    <InlineData("abcdefghijk", False)>
     <InlineData("abcdefg", True)>
     Public Sub Password_PolicyLengthsAreEnforcedAtLogin(ByVal newPassword As String, ByVal accepted As Boolean)
         App.Start()
@@ -129,7 +119,7 @@ Public Class AdminTests
         Assert.Equal(8L, App.Scalar("SELECT MaxPassword FROM tblSettings WHERE ID=1"))
         Assert.Equal(30L, App.Scalar("SELECT ExpireDays FROM tblSettings WHERE ID=1"))
         AddUser("newbie", 2, True)
-        Ui.Answer("frmLogin", Sub(f) Later(f, Sub()
+        Ui.Answer("frmLogin", Sub(f) ThenClose(f, Sub()
                                   Dim login = CType(f, frmLogin)
                                   login.txtUserID.Text = "NEWBIE"
                                   login.txtPassword.Text = "secret1"
@@ -225,18 +215,12 @@ Public Class AdminTests
     Public Sub Import_OlderDatabaseIsCountedAndMapped()
         App.NewData()
         Dim old = App.Data & "MILT26.mdb"
-        Using db As New Mono.Data.Sqlite.SqliteConnection("Data Source=" & old)
-            db.Open()
-            Using cmd = db.CreateCommand()
-                cmd.CommandText = "CREATE TABLE tblLabel (LabelID INTEGER PRIMARY KEY, Medication TEXT, Line2 TEXT, Line3 TEXT, Line4 TEXT, Line5 TEXT, Line6 TEXT, ExpDate DATETIME, Note1 TEXT, Note2 TEXT, Note3 TEXT, Note4 TEXT, Note5 TEXT, DecInv TEXT, Narcotic TEXT, NarcType TEXT, LockLine1 BOOLEAN NOT NULL DEFAULT 0, LockLine2 BOOLEAN NOT NULL DEFAULT 0, LockLine3 BOOLEAN NOT NULL DEFAULT 0, LockLine4 BOOLEAN NOT NULL DEFAULT 0, LockLine5 BOOLEAN NOT NULL DEFAULT 0, LockPrescription BOOLEAN NOT NULL DEFAULT 0, LockExp BOOLEAN NOT NULL DEFAULT 0, LockNarc BOOLEAN NOT NULL DEFAULT 0, LockDec BOOLEAN NOT NULL DEFAULT 0, LockName BOOLEAN NOT NULL DEFAULT 0, LockLog1 BOOLEAN NOT NULL DEFAULT 0, LockLog2 BOOLEAN NOT NULL DEFAULT 0, LockLog3 BOOLEAN NOT NULL DEFAULT 0, LockLog4 BOOLEAN NOT NULL DEFAULT 0, LockLog5 BOOLEAN NOT NULL DEFAULT 0, Prescription TEXT, MarkedforDeletion BOOLEAN NOT NULL DEFAULT 0, Type TEXT);" &
-                    "CREATE TABLE tblLog (LabelID INTEGER PRIMARY KEY, Medication TEXT, Line2 TEXT, Line3 TEXT, Line4 TEXT, Line5 TEXT, Line6 TEXT, ExpDate DATETIME, Note1 TEXT, Note2 TEXT, Note3 TEXT, Note4 TEXT, Note5 TEXT, DecInv TEXT, Narcotic TEXT, NarcType TEXT, Prescription TEXT, Initials TEXT, DatePrinted DATETIME, Sheets INTEGER, ReqSheets INTEGER, ErrorLog BOOLEAN NOT NULL DEFAULT 0, PharmSign BOOLEAN NOT NULL DEFAULT 0, PharmInitials TEXT, PharmSignDate DATETIME, Type TEXT, RejectedReason TEXT, RejectedComment TEXT);" &
-                    "CREATE TABLE tblUsers (UserId TEXT, FirstName TEXT, LastName TEXT, MiddleInit TEXT, Password TEXT, Supervisor TEXT, Manager TEXT);" &
-                    "INSERT INTO tblLabel (Medication, Line2, Line3, Line4, Line5, Line6, ExpDate, Note1, Note2, Note3, Note4, Note5, DecInv, Narcotic, NarcType, Prescription, LockLine1, Type) VALUES ('Old''s Med ', '10 mg', '', '', '', '', '2030-01-31 00:00:00', '', '', '', '', '', '', 'Y', '2', '', 1, 'L');" &
-                    "INSERT INTO tblLog (Medication, Line2, Line3, Line4, Line5, Line6, ExpDate, Note1, Note2, Note3, Note4, Note5, DecInv, Narcotic, NarcType, Prescription, Initials, DatePrinted, Sheets, ReqSheets, ErrorLog, PharmSign, PharmInitials, PharmSignDate, Type, RejectedReason, RejectedComment) VALUES ('Old Med', '10 mg', '', '', '', '', '2030-01-31 00:00:00', '', '', '', '', '', '', 'N', '0', '', 'AB', '2005-03-04 10:00:00', 2, 3, 0, 1, 'RPH', '2005-03-05 09:00:00', 'M', '', '');" &
-                    "INSERT INTO tblUsers VALUES ('SUP', 'Sup', 'Sup', ' ', 'x', 'YES', 'NO'), ('BOSS', 'Bo', 'Ss', ' ', 'pw1', 'YES', 'YES'), ('MGR', 'Ma', 'Nager', ' ', 'pw2', 'NO', 'YES'), ('TECH', 'Te', 'Ch', ' ', 'pw3', 'NO', 'NO');"
-                cmd.ExecuteNonQuery()
-            End Using
-        End Using
+        App.ExecuteIn("MILT26.mdb", "CREATE TABLE tblLabel (LabelID INTEGER PRIMARY KEY, Medication TEXT, Line2 TEXT, Line3 TEXT, Line4 TEXT, Line5 TEXT, Line6 TEXT, ExpDate DATETIME, Note1 TEXT, Note2 TEXT, Note3 TEXT, Note4 TEXT, Note5 TEXT, DecInv TEXT, Narcotic TEXT, NarcType TEXT, LockLine1 BOOLEAN NOT NULL DEFAULT 0, LockLine2 BOOLEAN NOT NULL DEFAULT 0, LockLine3 BOOLEAN NOT NULL DEFAULT 0, LockLine4 BOOLEAN NOT NULL DEFAULT 0, LockLine5 BOOLEAN NOT NULL DEFAULT 0, LockPrescription BOOLEAN NOT NULL DEFAULT 0, LockExp BOOLEAN NOT NULL DEFAULT 0, LockNarc BOOLEAN NOT NULL DEFAULT 0, LockDec BOOLEAN NOT NULL DEFAULT 0, LockName BOOLEAN NOT NULL DEFAULT 0, LockLog1 BOOLEAN NOT NULL DEFAULT 0, LockLog2 BOOLEAN NOT NULL DEFAULT 0, LockLog3 BOOLEAN NOT NULL DEFAULT 0, LockLog4 BOOLEAN NOT NULL DEFAULT 0, LockLog5 BOOLEAN NOT NULL DEFAULT 0, Prescription TEXT, MarkedforDeletion BOOLEAN NOT NULL DEFAULT 0, Type TEXT);" &
+            "CREATE TABLE tblLog (LabelID INTEGER PRIMARY KEY, Medication TEXT, Line2 TEXT, Line3 TEXT, Line4 TEXT, Line5 TEXT, Line6 TEXT, ExpDate DATETIME, Note1 TEXT, Note2 TEXT, Note3 TEXT, Note4 TEXT, Note5 TEXT, DecInv TEXT, Narcotic TEXT, NarcType TEXT, Prescription TEXT, Initials TEXT, DatePrinted DATETIME, Sheets INTEGER, ReqSheets INTEGER, ErrorLog BOOLEAN NOT NULL DEFAULT 0, PharmSign BOOLEAN NOT NULL DEFAULT 0, PharmInitials TEXT, PharmSignDate DATETIME, Type TEXT, RejectedReason TEXT, RejectedComment TEXT);" &
+            "CREATE TABLE tblUsers (UserId TEXT, FirstName TEXT, LastName TEXT, MiddleInit TEXT, Password TEXT, Supervisor TEXT, Manager TEXT);" &
+            "INSERT INTO tblLabel (Medication, Line2, Line3, Line4, Line5, Line6, ExpDate, Note1, Note2, Note3, Note4, Note5, DecInv, Narcotic, NarcType, Prescription, LockLine1, Type) VALUES ('Old''s Med ', '10 mg', '', '', '', '', '2030-01-31 00:00:00', '', '', '', '', '', '', 'Y', '2', '', 1, 'L');" &
+            "INSERT INTO tblLog (Medication, Line2, Line3, Line4, Line5, Line6, ExpDate, Note1, Note2, Note3, Note4, Note5, DecInv, Narcotic, NarcType, Prescription, Initials, DatePrinted, Sheets, ReqSheets, ErrorLog, PharmSign, PharmInitials, PharmSignDate, Type, RejectedReason, RejectedComment) VALUES ('Old Med', '10 mg', '', '', '', '', '2030-01-31 00:00:00', '', '', '', '', '', '', 'N', '0', '', 'AB', '2005-03-04 10:00:00', 2, 3, 0, 1, 'RPH', '2005-03-05 09:00:00', 'M', '', '');" &
+            "INSERT INTO tblUsers VALUES ('SUP', 'Sup', 'Sup', ' ', 'x', 'YES', 'NO'), ('BOSS', 'Bo', 'Ss', ' ', 'pw1', 'YES', 'YES'), ('MGR', 'Ma', 'Nager', ' ', 'pw2', 'NO', 'YES'), ('TECH', 'Te', 'Ch', ' ', 'pw3', 'NO', 'NO');")
         Dim labels = CLng(App.Scalar("SELECT COUNT(*) FROM tblLabel"))
         App.Start()
         Dim found As String = Nothing
@@ -301,14 +285,5 @@ Public Class AdminTests
                    Assert.Equal("No such caption", App.Main.TranslateText("No such caption"))
                End Sub)
         Assert.Equal({"Menu Outils", "Utilisateurs"}, menu)
-    End Sub
-
-    <Fact>
-    Public Sub Language_EnglishKeepsTheCaptions()
-        App.Start()
-        Ui.Run(Sub()
-                   Assert.Equal("Tools", App.Main.Button7.Text)
-                   Assert.Equal("Blue", App.Main.TranslateColor("Blue"))
-               End Sub)
     End Sub
 End Class

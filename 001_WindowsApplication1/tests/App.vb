@@ -57,6 +57,11 @@ Public Module App
                       End Function)
     End Function
 
+    ''' <summary>Opens the item of the current step's tree whose LabelID is id, as a click on it does.</summary>
+    Public Sub Open(ByVal id As Object)
+        Ui.Run(Sub() Main.TreeView1.SelectedNode = Main.TreeView1.Nodes.Find(CStr(id), True)(0))
+    End Sub
+
     ''' <summary>Closes the program and forgets the data folder, so the next Start begins afresh.</summary>
     Public Sub [Stop]()
         Ui.Run(Sub()

@@ -19,10 +19,6 @@ Public Class ApprovalTests
         App.Stop()
     End Sub
 
-    Private Sub Open(ByVal id As Object)
-        Ui.Run(Sub() main.TreeView1.SelectedNode = main.TreeView1.Nodes.Find(CStr(id), True)(0))
-    End Sub
-
     Private Function Listed(ByVal id As Integer) As Boolean
         Return Ui.Get(Function() main.TreeView1.Nodes.Find(CStr(id), True).Length > 0)
     End Function
@@ -34,7 +30,7 @@ Public Class ApprovalTests
                        "VALUES ('TECH', 'Tech', 'One', ' ', 'password', 'HIGH', 0, 0, '2999-01-01 00:00:00', 5)")
         App.Execute("UPDATE tblWorkflowSteps SET High='Required' WHERE Name='Pre-Check'")
         main = App.Start("TECH", "password")
-        Open(1)
+        App.Open(1)
         PrintTests.AnswerPrint(4, 1, "Button4")
         Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Contains(Ui.Messages, Function(m) m.Contains("submitted"))
@@ -47,7 +43,7 @@ Public Class ApprovalTests
         ' The checker may approve now.
         App.Execute("UPDATE tblWorkflowSteps SET High='Allowed' WHERE Name='Pre-Check'")
         Ui.Run(Sub() main.btnTab2.PerformClick())
-        Open(submitted)
+        App.Open(submitted)
         Ui.Answer("frmPrint", Sub(f)
                                   Assert.Equal("Approve", CType(f, frmPrint).Button4.Text)
                                   CType(f, frmPrint).Button4.PerformClick()
@@ -73,13 +69,13 @@ Public Class ApprovalTests
                    Assert.Equal("4. Post-Check (2)", main.btnTab4.Text)
                    main.btnTab4.PerformClick()
                End Sub)
-        Open(1)
+        App.Open(1)
         Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE LabelID=1 AND Approved=1 AND Rejected=0 AND ApprovedBy='SUP'"))
         ' ApprovedOn is written as a #date# literal of Now (Main.7.vb PostApproveProcess).
         Assert.Equal(Date.Today, CDate(App.Scalar("SELECT ApprovedOn FROM tblLog WHERE LabelID=1")).Date)
 
-        Open(2)
+        App.Open(2)
         Ui.Answer("frmReject", Sub(f)
                                    Dim r = CType(f, frmReject)
                                    Assert.Equal("1", r.lblQty.Text)

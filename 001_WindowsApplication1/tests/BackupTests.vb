@@ -57,7 +57,7 @@ Public Class BackupTests
         App.Start()
         Dim folder = App.Data
         Backup(folder, "before")
-        App.Scalar("INSERT INTO tblUsers (UserId, FirstName, LastName, MiddleInit, Password, Authority) VALUES ('LATE', 'L', 'L', ' ', 'x', 'LOW')")
+        App.Execute("INSERT INTO tblUsers (UserId, FirstName, LastName, MiddleInit, Password, Authority) VALUES ('LATE', 'L', 'L', ' ', 'x', 'LOW')")
         Dim stopped = UntilRestart(Sub() AdminTests.FromTools("File", "frmBackupRestore", Sub(f)
                                                                                               Dim b = CType(f, frmBackupRestore)
                                                                                               b.txt1.Text = folder & "before.mbu"
@@ -80,7 +80,7 @@ Public Class BackupTests
             File.WriteAllText(folder & "MILT30-SBU-202001" & day & ".mbu", day)
         Next
         AdminTests.FromTools("File", "frmBackupRestore", Sub(f)
-                                                             Ui.Answer("frmBackUpSchedule", Sub(s) AdminTests.Later(s, Sub()
+                                                             Ui.Answer("frmBackUpSchedule", Sub(s) AdminTests.ThenClose(s, Sub()
                                                                                                 Dim sc = CType(s, frmBackUpSchedule)
                                                                                                 sc.txt1.Text = folder
                                                                                                 sc.nudDays.Value = 1
@@ -103,7 +103,7 @@ Public Class BackupTests
         Dim old = App.Data
         Dim target = Path.Combine(Path.GetTempPath(), "milt30-tests", Guid.NewGuid().ToString("N")) & Path.DirectorySeparatorChar
         Directory.CreateDirectory(target)
-        App.Scalar("INSERT INTO tblLog (Medication, Image1, Image2, Image3, Image4) VALUES ('Moved', '" & old & "Log/1.jpg', '" & old & "Log/2.jpg', '', '')")
+        App.Execute("INSERT INTO tblLog (Medication, Image1, Image2, Image3, Image4) VALUES ('Moved', ?, ?, '', '')", old & "Log/1.jpg", old & "Log/2.jpg")
         ' SaveDirectory catches the exception and shows its own error after the restart notice.
         Assert.Null(UntilRestart(Sub() AdminTests.FromTools("Network", "frmNetwork", Sub(f)
                                                                                            CType(f, frmNetwork).txtNet.Text = target

@@ -26,11 +26,6 @@ Public Class FormularyTests
         Return If(found.Length = 0, Nothing, found(0))
     End Function
 
-    ''' <summary>Selects the item in the tree as a click does.</summary>
-    Private Sub Open(ByVal id As Integer)
-        Ui.Run(Sub() main.TreeView1.SelectedNode = Node(id))
-    End Sub
-
     ''' <summary>The canvas texts of the pattern's objects showing the data field (btnLabelN).</summary>
     Private Function CanvasTexts(ByVal field As String) As List(Of String)
         Dim texts As New List(Of String)
@@ -57,14 +52,10 @@ Public Class FormularyTests
         Next
     End Sub
 
-    Private Shared Sub Key(ByVal box As Control, ByVal k As Keys)
-        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(box, {New KeyEventArgs(k)})
-    End Sub
-
     <Fact>
     Public Sub Job6_OpenItem_FillsFieldsLabelAndCanvas()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Ui.Run(Sub()
                    Assert.Equal("Aspirin", main.txtLine1.Text)
                    Assert.Equal("81 mg", main.txtLine2.Text)
@@ -77,7 +68,7 @@ Public Class FormularyTests
                    Assert.Equal(Today, main.dtpExpDate.Value.Date)        ' DateCalc 'Today'
                End Sub)
         ' An item with a default label and pattern brings them along.
-        Open(2)
+        App.Open(2)
         Ui.Run(Sub()
                    Assert.Equal("Heparin", main.txtLine1.Text)
                    Assert.Equal("Blank", main.cboTBpattern.Text)
@@ -88,7 +79,7 @@ Public Class FormularyTests
     <Fact>
     Public Sub Job7_EditField_CanvasFollowsAndF12AddsAutoText()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Ui.Answer("frmAutoText", Sub(f)
                                      Dim menu = CType(f, frmAutoText)
                                      menu.tvwList.SelectedNode = menu.tvwList.Nodes.Cast(Of TreeNode).First(Function(n) n.Text = "Shake well")
@@ -98,7 +89,7 @@ Public Class FormularyTests
                    main.txtLine2.Text = "325 mg"
                    Assert.Equal({"325 mg"}, CanvasTexts("btnLabel2"))
                    main.txtLine2.Text = "Take "
-                   Key(main.txtLine2, Keys.F12)
+                   Ui.Key(main.txtLine2, Keys.F12)
                    Assert.Equal("Take Shake well", main.txtLine2.Text)
                    Assert.Equal({"Take Shake well"}, CanvasTexts("btnLabel2"))
                End Sub)
@@ -121,7 +112,7 @@ Public Class FormularyTests
     <Fact>
     Public Sub Job8_Clear_EmptiesFields()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Ui.Run(Sub()
                    main.Button2.PerformClick()
                    Assert.Equal("", main.txtLine1.Text)
@@ -152,7 +143,7 @@ Public Class FormularyTests
                    Assert.Equal("Codeine", main.txtLine1.Text)
                End Sub)
 
-        Open(1)
+        App.Open(1)
         Ui.Answer("frmSave", Sub(f) CType(f, frmSave).Button2.PerformClick())
         Ui.Run(Sub()
                    main.txtLine2.Text = "325 mg"
@@ -199,7 +190,7 @@ Public Class FormularyTests
         App.Execute("UPDATE tblSettings SET DateCalc = ?, Days = 2, Months = 1, Years = 1, ""Date"" = ?", calc, format)
         main = App.Start()
         Ui.Run(Sub() main.dtpExpDate.Value = #3/9/2029#)
-        Open(1)
+        App.Open(1)
         Dim expected As Date = Today
         Select Case calc
             Case "Today Plus" : expected = Today.AddDays(2).AddMonths(1).AddYears(1)
@@ -229,7 +220,7 @@ Public Class FormularyTests
         If defTable <> "" Then App.Execute("INSERT INTO " & defTable & " (PatternID, Type, Data) VALUES (1, 'DataField', 'btnLabel1'), (2, 'DataField', 'btnLabel1'), (3, 'DataField', 'btnLabel1')")
         main = App.Start()
         Ui.Run(Sub() main.tlpTabs.Controls.OfType(Of Button).First(Function(b) CStr(b.Tag) = stepName).PerformClick())
-        Open(1)
+        App.Open(1)
         Ui.Answer("frmDelete", Sub(f) CType(f, frmDelete).Button1.PerformClick())
         Ui.Run(Sub()
                    Assert.Equal(stepName, main.strMode)
@@ -253,7 +244,7 @@ Public Class FormularyTests
     <Fact>
     Public Sub Job14_FieldMenu_RenameLockAndAddToLabel()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Ui.Answer("frmMenu", Sub(f)
                                  Dim menu = CType(f, frmMenu)
                                  menu.btnChangeName.PerformClick()

@@ -24,11 +24,6 @@ Public Class HelpTests
         End Get
     End Property
 
-    ''' <summary>Clicks after the answer returns, so the dialog it opens gets its own answer.</summary>
-    Private Shared Sub Press(ByVal button As Button)
-        button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
-    End Sub
-
     ''' <summary>Picks a walkthrough as a user does: the list drops down, then an item is chosen.</summary>
     Private Shared Sub Pick(ByVal index As Integer)
         GetType(ComboBox).GetMethod("OnDropDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(ShowMe.cboShowMeList, {EventArgs.Empty})
@@ -39,7 +34,7 @@ Public Class HelpTests
     Public Sub Job44_HelpMenu_AboutDocumentationSupportShowMe()
         Dim main = App.Start()
         Dim failures As New List(Of Exception)
-        Ui.Answer("frmHelp", Sub(f) Press(CType(f, frmHelp).btnAbout))
+        Ui.Answer("frmHelp", Sub(f) CType(f, frmHelp).btnAbout.PerformClick())
         Ui.Answer("frmHelp", Sub(f)
                                  Dim h = CType(f, frmHelp)
                                  h.btnDocumentation.PerformClick()
@@ -50,7 +45,7 @@ Public Class HelpTests
                                          failures.Add(ex)
                                      End Try
                                  Next
-                                 Press(h.btnShowMe)
+                                 h.btnShowMe.PerformClick()
                              End Sub)
         Ui.Run(Sub() main.Button10.PerformClick())
         Dim about = Ui.Messages.Find(Function(m) m.StartsWith("Release: 3.0.05e"))
@@ -130,7 +125,7 @@ Public Class HelpTests
                                   Dim login = CType(f, frmLogin)
                                   login.txtUserID.Text = "NEW"
                                   login.txtPassword.Text = "pw"
-                                  Press(login.Button1)
+                                  login.Button1.PerformClick()
                               End Sub)
         Ui.Answer("frm123", Sub(f)
                                 Dim tour = CType(f, frm123)

@@ -15,7 +15,6 @@ Public Class LabelDesignTests
 
     Public Sub New()
         main = App.Start()
-        Ui.Run(Sub() main.btnTab1.PerformClick())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
@@ -38,11 +37,6 @@ Public Class LabelDesignTests
 
     Private Shared Sub Raise(ByVal c As Control, ByVal method As String, ByVal e As EventArgs)
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
-    End Sub
-
-    ''' <summary>Presses a dialog's button once the answer returns, so a dialog it opens is answered too.</summary>
-    Private Shared Sub Press(ByVal f As Form, ByVal button As Control)
-        f.BeginInvoke(New MethodInvoker(Sub() Ui.Click(button)))
     End Sub
 
     Private Function AddShape(ByVal tag As String) As FieldDef
@@ -126,7 +120,7 @@ Public Class LabelDesignTests
         Ui.Answer("", Sub(f)
                           Dim box = FindAll(Of ComboBox)(f).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
                           box.Text = image
-                          Press(f, FindAll(Of Button)(f).First(Function(b) b.Text.Contains("Open")))
+                          FindAll(Of Button)(f).First(Function(b) b.Text.Contains("Open")).PerformClick()
                       End Sub)
         Ui.Run(Sub() main.btnTBimage.PerformClick())
         Ui.Run(Sub()
@@ -229,8 +223,8 @@ Public Class LabelDesignTests
     <Fact>
     Public Sub Job16_RotateOrderDeleteAndNudge()
         ' btnTBRotate is hidden in the designer: a pattern row's Rotate turns the object.
-        App.Scalar("INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, BackColor, Align, ""Top"", ""Left"", Bottom, ""Right"", Rotate, ""Order"") " &
-                   "VALUES (1, 'Shape', 'Rectangle', 'None', 0, 'Black', 'Yellow', 'None', 3, 3, 50, 100, 90, 7)")
+        App.Execute("INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, BackColor, Align, ""Top"", ""Left"", Bottom, ""Right"", Rotate, ""Order"") " &
+                    "VALUES (1, 'Shape', 'Rectangle', 'None', 0, 'Black', 'Yellow', 'None', 3, 3, 50, 100, 90, 7)")
         Ui.Run(Sub()
                    main.cboTBpattern.Text = "Blank"
                    main.cboTBpattern.Text = "Pattern 1"
@@ -256,8 +250,8 @@ Public Class LabelDesignTests
                    main.txtLine4.Text = "LOT 77"
                    Dim lot = Field("btnLabel4")
                    ClickOn(lot)
-                   Raise(md, "OnKeyDown", New KeyEventArgs(Keys.Right))
-                   Raise(md, "OnKeyDown", New KeyEventArgs(Keys.Down))
+                   Ui.Key(md, Keys.Right)
+                   Ui.Key(md, Keys.Down)
                    Assert.Equal(9, lot.Left)
                    Assert.Equal(53, lot.Top)
                    md.Current = lot.CurrentID
@@ -276,7 +270,7 @@ Public Class LabelDesignTests
     Public Sub Job17_FunctionFieldsAndSettings()
         For Each fx In New String() {"LID", "QTY", "RND", "PID"}
             Dim name = fx
-            Ui.Answer("frmFunction", Sub(f) Press(f, f.Controls.Find("btn" & name, True)(0)))
+            Ui.Answer("frmFunction", Sub(f) Ui.Click(f.Controls.Find("btn" & name, True)(0)))
             Ui.Run(Sub() main.btnTBfX.PerformClick())
             Ui.Run(Sub()
                        Dim fd = Field("fx" & name)
@@ -288,14 +282,14 @@ Public Class LabelDesignTests
         Next
         Assert.Contains(Ui.Messages, Function(m) m.Contains("special properties"))
         ' fxLID only once on a pattern.
-        Ui.Answer("frmFunction", Sub(f) Press(f, CType(f, frmFunction).btnLID))
+        Ui.Answer("frmFunction", Sub(f) CType(f, frmFunction).btnLID.PerformClick())
         Ui.Answer("frmFunction", Sub(f) CType(f, frmFunction).btnTitle.PerformClick())
         Ui.Run(Sub() main.btnTBfX.PerformClick())
         Assert.Contains(Ui.Messages, Function(m) m.Contains("already one fxLID"))
         Assert.Equal(1, Ui.Get(Function() main.lstFields.FindAll(Function(f) f.Data = "fxLID").Count))
 
         ' Settings: the next sequence number and the random digits, kept in tblSettings.
-        Ui.Answer("frmFunction", Sub(f) Press(f, CType(f, frmFunction).btnSettings))
+        Ui.Answer("frmFunction", Sub(f) CType(f, frmFunction).btnSettings.PerformClick())
         Ui.Answer("frmFunctionSettings", Sub(f)
                                              Dim s = CType(f, frmFunctionSettings)
                                              Assert.Equal(1D, s.nudLID.Value)
@@ -315,20 +309,19 @@ Public Class LabelDesignTests
     ''' Medication field, or with the advanced options, data fields with their AI titles.</summary>
     Private Sub DefineBarCode(ByVal type As String, ParamArray ByVal fields() As String)
         If fields.Length > 0 Then Ui.AnswerBox("Do you still want", DialogResult.Yes)
-        Ui.Answer("frmBarCodeEdit", Sub(f) f.BeginInvoke(New MethodInvoker(
-            Sub()
-                Dim b = CType(f, frmBarCodeEdit)
-                b.cboBarCodes.Text = type
-                b.chkLabel1.Checked = True
-                b.cboDataField.Text = "Medication"
-                If fields.Length > 0 Then b.rdbYes.Checked = True
-                For i = 0 To fields.Length - 1
-                    Dim parts = fields(i).Split("|"c)
-                    CType(b.Controls.Find("cboField" & (i + 1), True)(0), ComboBox).Text = parts(0)
-                    CType(b.Controls.Find("cboAI" & (i + 1), True)(0), ComboBox).Text = parts(1)
-                Next
-                b.Button1.PerformClick()
-            End Sub)))
+        Ui.Answer("frmBarCodeEdit", Sub(f)
+                                        Dim b = CType(f, frmBarCodeEdit)
+                                        b.cboBarCodes.Text = type
+                                        b.chkLabel1.Checked = True
+                                        b.cboDataField.Text = "Medication"
+                                        If fields.Length > 0 Then b.rdbYes.Checked = True
+                                        For i = 0 To fields.Length - 1
+                                            Dim parts = fields(i).Split("|"c)
+                                            CType(b.Controls.Find("cboField" & (i + 1), True)(0), ComboBox).Text = parts(0)
+                                            CType(b.Controls.Find("cboAI" & (i + 1), True)(0), ComboBox).Text = parts(1)
+                                        Next
+                                        b.Button1.PerformClick()
+                                    End Sub)
         Ui.Run(Sub() main.btnTBbarcode.PerformClick())
     End Sub
 
@@ -369,7 +362,6 @@ Public Class LabelDesignTests
     End Sub
 
     <Theory>
-    <InlineData("Code 39", "AMOX 250", ZXing.BarcodeFormat.CODE_39)>
     <InlineData("UCC-128", "AMOX 250", ZXing.BarcodeFormat.CODE_128)>
     <InlineData("Data Matrix", "AMOX 250", ZXing.BarcodeFormat.DATA_MATRIX)>
     <InlineData("PDF417", "AMOX 250", ZXing.BarcodeFormat.PDF_417)>

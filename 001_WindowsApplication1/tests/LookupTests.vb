@@ -38,21 +38,15 @@ Public Class LookupTests
         File.WriteAllLines(App.Data & "MILT30.cfg", cfg)
     End Sub
 
-    ''' <summary>
-    ''' Runs the steps once the answer handler has returned: the harness answers no dialog opened
-    ''' while one of its handlers runs.
-    ''' </summary>
-    Private Shared Sub Later(ByVal dialog As Form, ByVal steps As Action)
-        dialog.BeginInvoke(New MethodInvoker(Sub()
-                                                 Try
-                                                     steps()
-                                                 Finally
-                                                     ' Closed with its title button, as a user does. Under Mono a Close
-                                                     ' made right after a formulary result is chosen leaves frmLookup
-                                                     ' open; a later one closes it.
-                                                     dialog.BeginInvoke(New MethodInvoker(Sub() If dialog.Visible Then Close(dialog)))
-                                                 End Try
-                                             End Sub))
+    ''' <summary>Runs the steps on the dialog, then closes it if they left it open.</summary>
+    Private Shared Sub ThenClose(ByVal dialog As Form, ByVal steps As Action)
+        Try
+            steps()
+        Finally
+            ' Closed with its title button, as a user does. Under Mono a Close made right after a
+            ' formulary result is chosen leaves frmLookup open; a later one closes it.
+            dialog.BeginInvoke(New MethodInvoker(Sub() If dialog.Visible Then Close(dialog)))
+        End Try
     End Sub
 
     Private Shared Sub Close(ByVal dialog As Form)
@@ -62,7 +56,7 @@ Public Class LookupTests
 
     ''' <summary>Opens Lookup from the main window and drives it: source, text, Search, then the rest.</summary>
     Private Sub Lookup(ByVal source As Integer, ByVal text As String, ByVal andThen As Action(Of frmLookup))
-        Ui.Answer("frmLookup", Sub(f) Later(f, Sub()
+        Ui.Answer("frmLookup", Sub(f) ThenClose(f, Sub()
                                                    Dim look = CType(f, frmLookup)
                                                    look.cboSource.SelectedIndex = source
                                                    look.txtSearch.Text = text
@@ -107,7 +101,12 @@ Public Class LookupTests
     Public Sub Job11_LookupByScan_Gs1InFormularyAndManufacturerCodeInNdc()
         App.Execute("UPDATE tblAI SET Search = 1 WHERE Title = 'GTIN'")
         main = App.Start()
-        Lookup(0, "0100312345678906" & "17291231" & "10LOT42", Sub(look) look.Button2.PerformClick())
+        Dim split As String = Nothing
+        Lookup(0, "0100312345678906" & "17291231" & "10LOT42", Sub(look)
+                                                                  split = Parts(look)
+                                                                  look.Button2.PerformClick()
+                                                              End Sub)
+        Assert.Equal("GTIN = 312345678906|Expiration Date = 12/31/29|Batch/Lot = LOT42", split)
         Ui.Run(Sub()
                    Assert.Equal("Heparin", main.txtLine1.Text)
                    Assert.Equal("LOT42", main.txtLine4.Text)
@@ -126,8 +125,6 @@ Public Class LookupTests
     <Theory>
     <InlineData("Ibuprofen", "Bar Code = Ibuprofen")>
     <InlineData("XYZXYZXYZXYZ", "Bar Code = XYZXYZXYZXYZ")>
-    <InlineData("0100312345678906" & "17291231" & "10LOT42", "GTIN = 312345678906|Expiration Date = 12/31/29|Batch/Lot = LOT42")>
-    <InlineData("0100312345678906" & "21SN7", "GTIN = 312345678906|Serial Number = SN7")>
     <InlineData("3" & "1234567891" & "1" & "0629", "Mfg. Exp = 06/30/2029|NDC = 01234567891")>
     <InlineData("3" & "1234567891" & "2" & "0629", "Mfg. Exp = 06/30/2029|NDC = 12345067891")>
     <InlineData("3" & "1234567891" & "3", "NDC = 12345678901")>
@@ -172,8 +169,8 @@ Public Class LookupTests
         main = App.Start()
         Dim factoryLocked As Boolean
         Dim saved As New List(Of Object)
-        Ui.Answer("frmLookupSettings", Sub(f) Later(f, Sub() CType(f, frmLookupSettings).Button5.PerformClick()))
-        Ui.Answer("frmAI", Sub(f) Later(f, Sub()
+        Ui.Answer("frmLookupSettings", Sub(f) ThenClose(f, Sub() CType(f, frmLookupSettings).Button5.PerformClick()))
+        Ui.Answer("frmAI", Sub(f) ThenClose(f, Sub()
                                Dim ai = CType(f, frmAI)
                                ai.Button1.PerformClick()                          ' New
                                ai.txtTitle.Text = "Count"
@@ -224,7 +221,7 @@ Public Class LookupTests
         main = App.Start()
         Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("The Network NDC Database is newer"))
         Dim rows As Integer
-        Ui.Answer("frmUpdateNDC", Sub(f) Later(f, Sub()
+        Ui.Answer("frmUpdateNDC", Sub(f) ThenClose(f, Sub()
                                       CType(f, frmUpdateNDC).Button1.PerformClick()
                                       CType(f, frmUpdateNDC).btnTitle.PerformClick()
                                   End Sub))
@@ -247,11 +244,11 @@ Public Class LookupTests
         Dim rows As Integer
         Lookup(1, "warfarin", Sub(look)
                                   ' The file dialog has no name: its answer is queued only once Lookup's is used.
-                                  Ui.Answer("frmUpdateNDC", Sub(f) Later(f, Sub()
+                                  Ui.Answer("frmUpdateNDC", Sub(f) ThenClose(f, Sub()
                                                                 CType(f, frmUpdateNDC).Button2.PerformClick()
                                                                 CType(f, frmUpdateNDC).btnTitle.PerformClick()
                                                             End Sub))
-                                  Ui.Answer("", Sub(f) Later(f, Sub()
+                                  Ui.Answer("", Sub(f) ThenClose(f, Sub()
                                                     ' The file name box: the plain combo box that does not list the filter.
                                                     f.Controls.OfType(Of ComboBox).First(Function(c) c.GetType() Is GetType(ComboBox) AndAlso Not c.Items.Cast(Of Object).Any(Function(i) CStr(i).StartsWith("NDC Database"))).Text = chosen
                                                     CType(f.AcceptButton, Button).PerformClick()

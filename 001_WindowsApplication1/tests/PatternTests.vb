@@ -12,16 +12,10 @@ Public Class PatternTests
 
     Public Sub New()
         main = App.Start()
-        Ui.Run(Sub() main.btnTab1.PerformClick())
     End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         App.Stop()
-    End Sub
-
-    ''' <summary>Runs the dialog's steps once the answer returns, so dialogs they open are answered too.</summary>
-    Private Shared Sub Later(ByVal f As Form, ByVal steps As Action)
-        f.BeginInvoke(New MethodInvoker(Sub() steps()))
     End Sub
 
     ''' <summary>What a reopened pattern has to show again: every field's kind, data, place and format.</summary>
@@ -53,13 +47,13 @@ Public Class PatternTests
                End Sub)
         Dim before = Layout()
 
-        Ui.Answer("frmSavePattern", Sub(f) Later(f, Sub()
-                                                         Dim s = CType(f, frmSavePattern)
-                                                         Assert.False(s.btnSave.Enabled)     ' Pattern 1 is not overwritten
-                                                         s.btnSaveAs.PerformClick()
-                                                         s.txtSaveAs.Text = "Fridge"
-                                                         s.btnSaveAs.PerformClick()
-                                                     End Sub))
+        Ui.Answer("frmSavePattern", Sub(f)
+                                        Dim s = CType(f, frmSavePattern)
+                                        Assert.False(s.btnSave.Enabled)     ' Pattern 1 is not overwritten
+                                        s.btnSaveAs.PerformClick()
+                                        s.txtSaveAs.Text = "Fridge"
+                                        s.btnSaveAs.PerformClick()
+                                    End Sub)
         ChooseDefault("Fridge")
         Ui.Run(Sub() main.btnTBsave.PerformClick())
         Dim id = PatternID("Fridge")
@@ -82,9 +76,9 @@ Public Class PatternTests
         ' Overwrite: the lot moved one to the right.
         Ui.Run(Sub()
                    main.MetaDraw1.Current = main.lstFields.Find(Function(f) f.Data = "btnLabel4").CurrentID
-                   GetType(Control).GetMethod("OnKeyDown", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(main.MetaDraw1, New Object() {New KeyEventArgs(Keys.Right)})
+                   Ui.Key(main.MetaDraw1, Keys.Right)
                End Sub)
-        Ui.Answer("frmSavePattern", Sub(f) Later(f, Sub() CType(f, frmSavePattern).btnSave.PerformClick()))
+        Ui.Answer("frmSavePattern", Sub(f) CType(f, frmSavePattern).btnSave.PerformClick())
         ChooseDefault("Fridge")
         Ui.Run(Sub() main.btnTBsave.PerformClick())
         Assert.Equal(9L, CLng(App.Scalar("SELECT ""Left"" FROM tblFieldDef WHERE Data='btnLabel4' AND PatternID=" & id)))
@@ -92,7 +86,7 @@ Public Class PatternTests
 
         ' Delete, and Pattern 1 is the default again.
         Ui.AnswerBox("Are you sure", DialogResult.Yes)
-        Ui.Answer("frmSavePattern", Sub(f) Later(f, Sub() CType(f, frmSavePattern).btnDelete.PerformClick()))
+        Ui.Answer("frmSavePattern", Sub(f) CType(f, frmSavePattern).btnDelete.PerformClick())
         ChooseDefault("Pattern 1")
         Ui.Run(Sub() main.btnTBsave.PerformClick())
         Assert.Contains(Ui.Messages, Function(m) m.Contains("has been deleted"))
@@ -111,15 +105,15 @@ Public Class PatternTests
     Public Sub BuiltInPatterns_AreNeitherOverwrittenDeletedNorReused(ByVal name As String)
         Ui.Run(Sub() main.cboTBpattern.Text = name)
         Dim patterns = App.Scalar("SELECT COUNT(*) FROM tblPatternDef")
-        Ui.Answer("frmSavePattern", Sub(f) Later(f, Sub()
-                                                         Dim s = CType(f, frmSavePattern)
-                                                         Assert.False(s.btnSave.Enabled)
-                                                         s.btnDelete.PerformClick()
-                                                         s.btnSaveAs.PerformClick()
-                                                         s.txtSaveAs.Text = If(name = "Blank", "Pattern 1", "Blank")
-                                                         s.btnSaveAs.PerformClick()
-                                                         s.btnTitle.PerformClick()
-                                                     End Sub))
+        Ui.Answer("frmSavePattern", Sub(f)
+                                        Dim s = CType(f, frmSavePattern)
+                                        Assert.False(s.btnSave.Enabled)
+                                        s.btnDelete.PerformClick()
+                                        s.btnSaveAs.PerformClick()
+                                        s.txtSaveAs.Text = If(name = "Blank", "Pattern 1", "Blank")
+                                        s.btnSaveAs.PerformClick()
+                                        s.btnTitle.PerformClick()
+                                    End Sub)
         Ui.Run(Sub() main.btnTBsave.PerformClick())
         Assert.Contains(Ui.Messages, Function(m) m.Contains("may not be deleted"))
         Assert.Contains(Ui.Messages, Function(m) m.Contains("may not be used"))
@@ -129,10 +123,10 @@ Public Class PatternTests
 
     ''' <summary>Opens Tools and runs the steps on it; the dialogs they open are answered as queued.</summary>
     Private Sub InTools(ByVal steps As Action(Of frmTools))
-        Ui.Answer("frmTools", Sub(f) Later(f, Sub()
-                                                  steps(CType(f, frmTools))
-                                                  CType(f, frmTools).btnTitle.PerformClick()
-                                              End Sub))
+        Ui.Answer("frmTools", Sub(f)
+                                  steps(CType(f, frmTools))
+                                  CType(f, frmTools).btnTitle.PerformClick()
+                              End Sub)
         Ui.Run(Sub() main.Button7.PerformClick())
     End Sub
 
@@ -152,15 +146,15 @@ Public Class PatternTests
                End Sub)
 
         ' A built-in name is refused, then the library's own name is taken.
-        Ui.Answer("frmPatternInstall", Sub(f) Later(f, Sub()
-                                                            Dim p = CType(f, frmPatternInstall)
-                                                            Assert.Equal("Medi-Dose Lid Label Laser - MD240/230 Series", p.txtLabelName.Text)
-                                                            Assert.Equal("Oral Liquid", p.txtPatternName.Text)
-                                                            p.txtNewPatternName.Text = "Blank"
-                                                            p.Button1.PerformClick()
-                                                            p.txtNewPatternName.Text = "Oral Liquid"
-                                                            p.Button1.PerformClick()
-                                                        End Sub))
+        Ui.Answer("frmPatternInstall", Sub(f)
+                                           Dim p = CType(f, frmPatternInstall)
+                                           Assert.Equal("Medi-Dose Lid Label Laser - MD240/230 Series", p.txtLabelName.Text)
+                                           Assert.Equal("Oral Liquid", p.txtPatternName.Text)
+                                           p.txtNewPatternName.Text = "Blank"
+                                           p.Button1.PerformClick()
+                                           p.txtNewPatternName.Text = "Oral Liquid"
+                                           p.Button1.PerformClick()
+                                       End Sub)
         Ui.Run(Sub() browser.Button3.PerformClick())
         Assert.Contains(Ui.Messages, Function(m) m.Contains("may not be used"))
         Assert.Contains(Ui.Messages, Function(m) m.Contains("has been installed"))
@@ -169,10 +163,10 @@ Public Class PatternTests
         Assert.Equal("btnLabel1,btnLabel6,btnLabel7", App.Scalar("SELECT group_concat(Data) FROM (SELECT Data FROM tblFieldDef WHERE PatternID=" & id & " ORDER BY ""Order"")"))
 
         ' Installing it again under the same name is refused.
-        Ui.Answer("frmPatternInstall", Sub(f) Later(f, Sub()
-                                                            CType(f, frmPatternInstall).Button1.PerformClick()
-                                                            CType(f, frmPatternInstall).btnTitle.PerformClick()
-                                                        End Sub))
+        Ui.Answer("frmPatternInstall", Sub(f)
+                                           CType(f, frmPatternInstall).Button1.PerformClick()
+                                           CType(f, frmPatternInstall).btnTitle.PerformClick()
+                                       End Sub)
         Ui.Run(Sub() browser.Button3.PerformClick())
         Assert.Contains(Ui.Messages, Function(m) m.Contains("already a pattern with this name"))
         Assert.Equal(1L, CLng(App.Scalar("SELECT COUNT(*) FROM tblPatternDef WHERE Name='Oral Liquid'")))
@@ -189,7 +183,7 @@ Public Class PatternTests
 
     <Fact>
     Public Sub Job21_LabelsActivateAndDeactivateStocks()
-        App.Scalar("INSERT INTO tblLabelDef (ID, Name, FileName, Notes, Active, Qty) VALUES (2, 'Test Stock', 'MDLLL', 'A second stock.', 0, 1)")
+        App.Execute("INSERT INTO tblLabelDef (ID, Name, FileName, Notes, Active, Qty) VALUES (2, 'Test Stock', 'MDLLL', 'A second stock.', 0, 1)")
         Ui.Run(Sub() Assert.Equal(1, main.cboTBLabel.Items.Count))
         Dim toggle = Sub(active As Boolean)
                          Ui.Answer("frmLabels", Sub(f)

@@ -27,11 +27,6 @@ Public Class PrintTests
         App.Stop()
     End Sub
 
-    ''' <summary>Selects the item in the tree as a click does.</summary>
-    Private Sub Open(ByVal id As Integer)
-        Ui.Run(Sub() main.TreeView1.SelectedNode = main.TreeView1.Nodes.Find(CStr(id), True)(0))
-    End Sub
-
     ''' <summary>Queues frmPrint's answer: the PDF queue, its tray and Letter paper, the quantities, then the button.</summary>
     Friend Shared Sub AnswerPrint(ByVal labels As Integer, ByVal log1 As Integer, ByVal button As String, Optional ByVal align As Action(Of Form) = Nothing)
         Ui.Answer("frmPrint", Sub(f)
@@ -42,13 +37,7 @@ Public Class PrintTests
                                   p.nudLabel.Value = labels
                                   p.nudLog1.Value = log1
                                   If align IsNot Nothing Then
-                                      ' frmAlign opens while this answer runs, so a timer of its own answers it.
-                                      Dim timer As New Timer With {.Interval = 200}
-                                      AddHandler timer.Tick, Sub()
-                                                                 timer.Stop()
-                                                                 align(Application.OpenForms("frmAlign"))
-                                                             End Sub
-                                      timer.Start()
+                                      Ui.Answer("frmAlign", align)
                                       p.btnAlign.PerformClick()
                                   End If
                                   Ui.Find(Of Button)(p, button).PerformClick()
@@ -68,47 +57,43 @@ Public Class PrintTests
         Throw New Exception("no PDF was printed")
     End Function
 
-    ''' <summary>The share of dark pixels on the PDF's first page, rendered by pdftoppm at 50 dpi.</summary>
-    Friend Shared Function Ink(ByVal pdf As String) As Double
-        Dim png = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-        Process.Start("pdftoppm", "-png -r 50 -f 1 -l 1 -singlefile """ & pdf & """ " & png).WaitForExit()
-        Using bmp As New Bitmap(png & ".png")
-            Dim dark = 0
-            For y = 0 To bmp.Height - 1
-                For x = 0 To bmp.Width - 1
-                    If bmp.GetPixel(x, y).GetBrightness() < 0.6 Then dark += 1
-                Next
-            Next
-            Return dark / (bmp.Width * bmp.Height)
-        End Using
-    End Function
+    ''' <summary>The ink of a PDF's first page: the share of its dark pixels and the box around them.</summary>
+    Private Structure Ink
+        Public Share As Double
+        Public Box As Rectangle
+    End Structure
 
-    ''' <summary>The box around the ink of the PDF's first page at 50 dpi.</summary>
-    Private Shared Function InkBox(ByVal pdf As String) As Rectangle
+    ''' <summary>Renders the PDF's first page with pdftoppm at 50 dpi and finds its ink.</summary>
+    Private Shared Function InkOf(ByVal pdf As String) As Ink
         Dim png = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
         Process.Start("pdftoppm", "-png -r 50 -f 1 -l 1 -singlefile """ & pdf & """ " & png).WaitForExit()
-        Using bmp As New Bitmap(png & ".png")
-            Dim left = bmp.Width, top = bmp.Height, right = 0, bottom = 0
-            For y = 0 To bmp.Height - 1
-                For x = 0 To bmp.Width - 1
-                    If bmp.GetPixel(x, y).GetBrightness() < 0.6 Then
-                        left = Math.Min(left, x) : top = Math.Min(top, y) : right = Math.Max(right, x) : bottom = Math.Max(bottom, y)
-                    End If
+        Try
+            Using bmp As New Bitmap(png & ".png")
+                Dim dark = 0, left = bmp.Width, top = bmp.Height, right = 0, bottom = 0
+                For y = 0 To bmp.Height - 1
+                    For x = 0 To bmp.Width - 1
+                        If bmp.GetPixel(x, y).GetBrightness() < 0.6 Then
+                            dark += 1
+                            left = Math.Min(left, x) : top = Math.Min(top, y) : right = Math.Max(right, x) : bottom = Math.Max(bottom, y)
+                        End If
+                    Next
                 Next
-            Next
-            Return Rectangle.FromLTRB(left, top, right, bottom)
-        End Using
+                Return New Ink With {.Share = dark / (bmp.Width * bmp.Height), .Box = Rectangle.FromLTRB(left, top, right, bottom)}
+            End Using
+        Finally
+            File.Delete(png & ".png")
+        End Try
     End Function
 
     <Fact>
     Public Sub Job22_PrintFromCreate_GivesAPdfPageLogRowAndImages()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         AnswerPrint(3, 1, "btnPrint")
-        Dim pdf = PrintAndWait(Sub() main.Button1.PerformClick())
-        Assert.True(Ink(pdf) > 0.001)
+        Dim page = InkOf(PrintAndWait(Sub() main.Button1.PerformClick()))
+        Assert.True(page.Share > 0.001)
         ' The label (2 x 1 inch) alone: the log labels print as rows of their own.
-        Assert.InRange(InkBox(pdf).Bottom, 40, 60)
+        Assert.InRange(page.Box.Bottom, 40, 60)
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE Medication='Aspirin' AND QtyLabel=3 AND QtyLog1=1"))
         Dim id = App.Scalar("SELECT MAX(LabelID) FROM tblLog")
         Assert.True(File.Exists(App.Data & "Log/" & id & "L1.milt"))
@@ -119,7 +104,7 @@ Public Class PrintTests
     <Fact>
     Public Sub Job22_PrintFromThePrintQueue_PrintsAndEmptiesTheQueue()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         AnswerPrint(1, 0, "Button4")
         Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLabelPrint WHERE Medication='Aspirin'"))
@@ -127,10 +112,9 @@ Public Class PrintTests
                    Assert.Equal("3. Print (1)", main.btnTab3.Text)
                    main.btnTab3.PerformClick()
                End Sub)
-        Open(CInt(App.Scalar("SELECT LabelID FROM tblLabelPrint")))
+        App.Open(App.Scalar("SELECT LabelID FROM tblLabelPrint"))
         AnswerPrint(2, 0, "btnPrint")
-        Dim pdf = PrintAndWait(Sub() main.Button1.PerformClick())
-        Assert.True(Ink(pdf) > 0.001)
+        Assert.True(InkOf(PrintAndWait(Sub() main.Button1.PerformClick())).Share > 0.001)
         Assert.Equal(0L, App.Scalar("SELECT COUNT(*) FROM tblLabelPrint"))
         Assert.Equal(0L, App.Scalar("SELECT COUNT(*) FROM tblFieldDefPrint"))
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE Medication='Aspirin' AND QtyLabel=2"))
@@ -140,7 +124,7 @@ Public Class PrintTests
     <Fact>
     Public Sub Job23_Preview_ShowsThePageThenReturnsToThePrintMenu()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Dim shown As Bitmap = Nothing
         AnswerPrint(1, 0, "Button2")
         Ui.Answer("Form1", Sub(f)
@@ -171,16 +155,16 @@ Public Class PrintTests
     <Fact>
     Public Sub Job24_Align_SavesTheOffsetAndShiftsTheNextPrint()
         main = App.Start()
-        Open(1)
+        App.Open(1)
         AnswerPrint(1, 0, "btnPrint")
-        Dim plain = InkBox(PrintAndWait(Sub() main.Button1.PerformClick()))
+        Dim plain = InkOf(PrintAndWait(Sub() main.Button1.PerformClick())).Box
         AnswerPrint(1, 0, "btnPrint", Sub(f)
                                           Dim a = CType(f, frmAlign)
                                           a.nudTop.Value = 16
                                           a.nudLeft.Value = 32
                                           a.Button1.PerformClick()
                                       End Sub)
-        Dim shifted = InkBox(PrintAndWait(Sub() main.Button1.PerformClick()))
+        Dim shifted = InkOf(PrintAndWait(Sub() main.Button1.PerformClick())).Box
         Assert.Equal(16L, App.Scalar("SELECT AlignLabelTop FROM tblLabelDef WHERE ID=1"))
         Assert.Equal(32L, App.Scalar("SELECT AlignLabelLeft FROM tblLabelDef WHERE ID=1"))
         Assert.Equal(2L, App.Scalar("SELECT SEQ FROM tblSettings WHERE ID=1"))
@@ -198,7 +182,7 @@ Public Class PrintTests
     Public Sub Job26_ExpiryLaterThanTheMakersBlocksThePrint(ByVal expiry As String, ByVal maker As String, ByVal blocked As Boolean)
         App.Execute("UPDATE tblSettings SET MFGDate='Y'")
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Dim checkShown = False
         Ui.Answer("frmExpCheck", Sub(f)
                                      checkShown = True
@@ -216,14 +200,13 @@ Public Class PrintTests
                End Sub)
         Assert.Equal(blocked, checkShown)
         Assert.Equal(Not blocked, printShown)
-        Ui.Reset()
     End Sub
 
     <Fact>
     Public Sub Job26_ExpiryCheck_CorrectedDatesLetThePrintGo()
         App.Execute("UPDATE tblSettings SET MFGDate='Y'")
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Ui.Answer("frmExpCheck", Sub(f)
                                      Dim c = CType(f, frmExpCheck)
                                      c.dtpExpDate.Value = #1/15/2031#
@@ -243,7 +226,7 @@ Public Class PrintTests
     <InlineData(10, 0, 0, 10)>
     Public Sub CreateLabelQty_FillsWholePages(ByVal labels As Integer, ByVal log1 As Integer, ByVal log2 As Integer, ByVal rows As Integer)
         main = App.Start()
-        Open(1)
+        App.Open(1)
         Ui.Run(Sub()
                    Global.WindowsApplication1.My.MyProject.Forms.frmPrint.nudLabel.Value = labels
                    Global.WindowsApplication1.My.MyProject.Forms.frmPrint.nudLog1.Value = log1

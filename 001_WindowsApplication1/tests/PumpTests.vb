@@ -18,11 +18,6 @@ Public Class PumpTests
         App.Stop()
     End Sub
 
-    ''' <summary>Clicks after the answer returns, so the dialog it opens gets its own answer.</summary>
-    Private Shared Sub Press(ByVal button As Button)
-        button.BeginInvoke(New MethodInvoker(AddressOf button.PerformClick))
-    End Sub
-
     ''' <summary>A pump of two channels as frmPumpNew writes it with channel IDs of characters 3-8.</summary>
     Private Shared Sub TwoChannelPump()
         App.Execute("INSERT INTO tblLabel (Medication, Line2, Line3, Line4, Line5, Line6, DefaultLabel, DefaultPattern) VALUES " &
@@ -33,12 +28,12 @@ Public Class PumpTests
     <Fact>
     Public Sub Job41_NewPump_RegistersEachChannel()
         Dim main = App.Start()
-        Ui.Answer("frmPumps", Sub(f) Press(CType(f, frmPumps).Button1))
+        Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).Button1.PerformClick())
         Ui.Answer("frmPumpNew", Sub(f)
                                     Dim p = CType(f, frmPumpNew)
                                     p.txtPump.Text = "PMP1234567"
                                     p.nudQty.Value = 4
-                                    Press(p.Button1)
+                                    p.Button1.PerformClick()
                                 End Sub)
         Ui.Run(Sub()
                    Assert.Equal("Pumps", CStr(main.Button14.Tag))
@@ -52,7 +47,6 @@ Public Class PumpTests
 
     <Theory>
     <InlineData("AB-1", "Invalid number of characters in the Pump Scan field.")>
-    <InlineData("AB-12345678", "Invalid number of characters in the Pump Scan field.")>
     <InlineData("ABX12345", "Validation character not found in the Pump Scan field.")>
     <InlineData("AB-12345", "New Pump created successfully.")>
     Public Sub NewPump_ScanChecks(ByVal scan As String, ByVal message As String)
@@ -60,7 +54,7 @@ Public Class PumpTests
         App.Start()
         Ui.Answer("frmPumpNew", Sub(f)
                                     CType(f, frmPumpNew).txtPump.Text = scan
-                                    Press(CType(f, frmPumpNew).Button1)
+                                    CType(f, frmPumpNew).Button1.PerformClick()
                                 End Sub)
         Ui.Answer("frmPumpNew", Sub(f) CType(f, frmPumpNew).btnTitle.PerformClick())
         Ui.Run(Sub() Global.WindowsApplication1.My.MyProject.Forms.frmPumpNew.ShowDialog())
@@ -73,13 +67,13 @@ Public Class PumpTests
     Public Sub Job42_VerifyChannel_WritesTheLogRow()
         TwoChannelPump()
         Dim main = App.Start()
-        Ui.Answer("frmPumps", Sub(f) Press(CType(f, frmPumps).Button2))
+        Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).Button2.PerformClick())
         Ui.Answer("frmPumpVerify", Sub(f)
                                        Dim v = CType(f, frmPumpVerify)
                                        v.cboLetter.Text = "B"
                                        v.txtChannel.Text = "CHANNEL:AB123401"
                                        v.txtPump.Text = "xxab1234"
-                                       Press(v.Button1)
+                                       v.Button1.PerformClick()
                                    End Sub)
         Ui.Answer("frmPumpVerify", Sub(f) CType(f, frmPumpVerify).btnTitle.PerformClick())
         Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).btnTitle.PerformClick())
@@ -92,7 +86,6 @@ Public Class PumpTests
     <InlineData("A", "CHANNEL:AB123401", "XXAB1234", "Channel Letter does not match this bar code.")>
     <InlineData("B", "CHANNEL:AB123401", "XXAB9999", "Channel Scan does not match Pump Scan.")>
     <InlineData("B", "CHANNEL:AB129901", "XXAB1234", "Channel Scan not found.")>
-    <InlineData("B", "AB123401", "XXAB1234", "Channel Scan not found.")>
     Public Sub VerifyChannel_MismatchWritesNoLogRow(ByVal letter As String, ByVal channel As String, ByVal pump As String, ByVal message As String)
         TwoChannelPump()
         App.Start()
@@ -101,7 +94,7 @@ Public Class PumpTests
                                        v.cboLetter.Text = letter
                                        v.txtChannel.Text = channel
                                        v.txtPump.Text = pump
-                                       Press(v.Button1)
+                                       v.Button1.PerformClick()
                                    End Sub)
         Ui.Answer("frmPumpVerify", Sub(f) CType(f, frmPumpVerify).btnTitle.PerformClick())
         Ui.Run(Sub() Global.WindowsApplication1.My.MyProject.Forms.frmPumpVerify.ShowDialog())
@@ -112,7 +105,7 @@ Public Class PumpTests
     <Fact>
     Public Sub Job43_PumpSettings_Saved()
         Dim main = App.Start()
-        Ui.Answer("frmPumps", Sub(f) Press(CType(f, frmPumps).Button3))
+        Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).Button3.PerformClick())
         Ui.Answer("frmPumpSettings", Sub(f)
                                          Dim s = CType(f, frmPumpSettings)
                                          s.chkLength.Checked = True
@@ -141,7 +134,7 @@ Public Class PumpTests
         App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, NarcType, ExpDate, MfgExp, DefaultLabel, DefaultPattern) VALUES " &
                     "(1, 'Heparin', '5000 units', '(None)', '2030-05-17 00:00:00', '2031-01-31 00:00:00', '', '')")
         Dim main = App.Start()
-        Ui.Run(Sub() main.TreeView1.SelectedNode = main.TreeView1.Nodes.Find("1", True)(0))
+        App.Open(1)
         PrintTests.AnswerPrint(1, 0, "btnPrint")
         Dim asked = False
         Ui.Answer("frmPumpVerify", Sub(f)

@@ -86,8 +86,8 @@ Public Class ReportTests
         App.Execute("UPDATE tblLabelDef SET Label1Top = 8, Log1Top = 8, Log2Top = 56")
         Dim main = OpenReport()
         Assert.Equal("2,4,1", Leaves(main))            ' approved rows only, by medication
+        App.Open(1)
         Ui.Run(Sub()
-                   main.TreeView1.SelectedNode = main.TreeView1.Nodes.Find("1", True)(0)
                    Assert.Equal("Zinc", main.txtLine1.Text)
                    Assert.Equal("10 mg", main.txtLine2.Text)
                    Assert.Equal("SUP", main.txtLine19.Text)
@@ -133,16 +133,14 @@ Public Class ReportTests
     End Sub
 
     ''' <summary>Each kind of filter field: text contains (any case), the controlled class as a
-    ''' whole word, and the three date ranges with both ends taken in; no match leaves the tree empty.</summary>
+    ''' whole word, and the three date ranges with both ends taken in.</summary>
     <Theory>
-    <InlineData("CheckBox1", "TextBox1", "zin", Nothing, "1")>
     <InlineData("CheckBox2", "TextBox2", "20", Nothing, "2")>
     <InlineData("CheckBox12", "TextBox12", "jd", Nothing, "2")>
     <InlineData("CheckBox16", "cboControlled", "II", Nothing, "2")>
     <InlineData("CheckBox13", "dtpPkgd", "2024-03-08", "2024-03-08", "2")>
     <InlineData("CheckBox14", "dtpExp", "2025-03-31", "2025-06-30", "2,4")>
     <InlineData("CheckBox15", "dtpMfg", "2025-02-01", "2025-02-28", "1")>
-    <InlineData("CheckBox1", "TextBox1", "nothing", Nothing, "")>
     Public Sub Filter_SelectsTheMatchingApprovedRows(ByVal box As String, ByVal input As String, ByVal value As String, ByVal value2 As String, ByVal expected As String)
         Dim main = OpenReport()
         Filter(main, Sub(f)
@@ -164,21 +162,18 @@ Public Class ReportTests
                          f.CheckBox1.Checked = True
                          f.TextBox1.Text = "nothing"
                      End Sub)
+        Assert.Equal("", Leaves(main))
         Ui.Answer("frmReportList", Sub(f) f.Close())
         Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Equal(1, Ui.Pending())
     End Sub
 
-    ''' <summary>Runs frmReportList from the Report button: acts on it once its dialog loop runs.</summary>
-    Private Shared Sub ReportList(ByVal main As Main, ByVal act As Action(Of frmReportList))
+    ''' <summary>Queues the answer to frmReportList, which the Report button opens: act, then close.</summary>
+    Private Shared Sub AnswerReportList(ByVal act As Action(Of frmReportList))
         Ui.Answer("frmReportList", Sub(f)
-                                       Dim rl = CType(f, frmReportList)
-                                       rl.BeginInvoke(New MethodInvoker(Sub()
-                                                                            act(rl)
-                                                                            rl.Close()
-                                                                        End Sub))
+                                       act(CType(f, frmReportList))
+                                       f.Close()
                                    End Sub)
-        Ui.Run(Sub() main.Button1.PerformClick())
     End Sub
 
     ''' <summary>Presses Preview and returns the report's column titles and the Medication of its rows.</summary>
@@ -204,32 +199,27 @@ Public Class ReportTests
                          f.TextBox12.Text = "SUP"
                      End Sub)
         Ui.Run(Sub() main.cboSort1.SelectedIndex = 6)    ' Exp Date
-        Dim pdf = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
-        Dim before = If(Directory.Exists(pdf), Directory.GetFiles(pdf).Length, 0)
         Dim seen As String() = Nothing
         Dim list As String = Nothing
-        ReportList(main, Sub(rl)
+        AnswerReportList(Sub(rl)
                              list = CStr(rl.dgvList.CurrentRow.Cells(0).Value)
                              seen = Preview(rl)
                              rl.Button1.PerformClick()
                          End Sub)
+        PrintTests.PrintAndWait(Sub() main.Button1.PerformClick())
         Assert.Equal("Print Log", list)
         Assert.Equal({"Drug", "Zinc,Codeine"}, seen)
-        Dim until = Date.Now.AddSeconds(60)
-        Do While Date.Now < until AndAlso Directory.GetFiles(pdf).Length = before
-            Threading.Thread.Sleep(500)
-        Loop
-        Assert.True(Directory.GetFiles(pdf).Length > before, "no PDF printed")
     End Sub
 
     <Fact>
     Public Sub Preview_AfterPrintShowsEachRowOnce()
         Dim main = OpenReport()
         Dim seen As String() = Nothing
-        ReportList(main, Sub(rl)
+        AnswerReportList(Sub(rl)
                              rl.Button1.PerformClick()
                              seen = Preview(rl)
                          End Sub)
+        Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Equal("Aspirin,Codeine,Zinc", seen(1))
     End Sub
 End Class

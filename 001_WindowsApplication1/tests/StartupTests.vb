@@ -8,23 +8,20 @@ Public Class StartupTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Lets the answering timer see the login closed before the next start shows it again.
-        Threading.Thread.Sleep(300)
         App.Stop()
     End Sub
 
     ''' <summary>
-    ''' Queues one answer to the login that fills its boxes and presses Login once per step. The
-    ''' steps run after the answer has returned, so the message boxes each press opens are answered.
+    ''' Queues one answer to the login that fills its boxes and presses Login once per step.
     ''' </summary>
     Private Shared Sub Login(ByVal ParamArray steps() As Action(Of frmLogin))
-        Ui.Answer("frmLogin", Sub(f) f.BeginInvoke(New MethodInvoker(Sub()
-                                                                         Dim form = CType(f, frmLogin)
-                                                                         For Each fill In steps
-                                                                             fill(form)
-                                                                             form.Button1.PerformClick()
-                                                                         Next
-                                                                     End Sub)))
+        Ui.Answer("frmLogin", Sub(f)
+                                  Dim form = CType(f, frmLogin)
+                                  For Each fill In steps
+                                      fill(form)
+                                      form.Button1.PerformClick()
+                                  Next
+                              End Sub)
     End Sub
 
     Private Shared Function Typed(ByVal user As String, ByVal password As String) As Action(Of frmLogin)
@@ -68,6 +65,9 @@ Public Class StartupTests
                    Assert.Equal("1. Create", main.btnTab1.Text)
                    Assert.Equal("5. Report", main.btnTab5.Text)
                    Assert.Equal("Create", main.strMode)
+                   ' The English cfg keeps the captions.
+                   Assert.Equal("Tools", main.Button7.Text)
+                   Assert.Equal("Blue", main.TranslateColor("Blue"))
                End Sub)
     End Sub
 
@@ -181,8 +181,6 @@ Public Class StartupTests
     <Fact>
     Public Sub Logout_ThenCancelClosesMilt()
         Dim main = App.Start()
-        ' Lets the answering timer see the first login closed before the Logout button shows it again.
-        Threading.Thread.Sleep(300)
         Ui.Answer("frmLogin", Sub(f) CType(f, frmLogin).btnTitle.PerformClick())
         Ui.Run(Sub() main.Button11.PerformClick())
         WaitFor(Function() main.IsDisposed)

@@ -18,8 +18,6 @@ Public Module Ui
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
     ''' <summary>The text of every message box shown since the last Reset.</summary>
     Public ReadOnly Messages As New List(Of String)
-    ''' <summary>How a message box nobody asked for is answered (the first button when Nothing).</summary>
-    Public DefaultAnswer As DialogResult = DialogResult.None
 
     ''' <summary>The repository's top folder, wherever the tests were built to.</summary>
     Public ReadOnly Property Top As String
@@ -92,7 +90,6 @@ Public Module Ui
         End SyncLock
         Messages.Clear()
         seen.Clear()
-        DefaultAnswer = DialogResult.None
     End Sub
 
     Public Function Pending() As Integer
@@ -132,13 +129,10 @@ Public Module Ui
             End SyncLock
             If text IsNot Nothing Then
                 Messages.Add(text)
+                ' A message box nobody asked for is answered with its first button.
                 If handler Is Nothing Then
-                    If DefaultAnswer <> DialogResult.None Then
-                        f.DialogResult = DefaultAnswer
-                    Else
-                        Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
-                        buttons(0).PerformClick()
-                    End If
+                    Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
+                    buttons(0).PerformClick()
                 End If
             End If
             ' Run after this Tick returns: the timer does not tick again while its handler runs, so
@@ -165,17 +159,13 @@ Public Module Ui
         CType(button, Object).PerformClick()
     End Sub
 
+    ''' <summary>Presses a key on a control as a user would (its OnKeyDown; call on the UI thread).</summary>
+    Public Sub Key(ByVal target As Control, ByVal k As Keys)
+        GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(target, New Object() {New KeyEventArgs(k)})
+    End Sub
+
     ''' <summary>Finds a control by name anywhere on a form.</summary>
     Public Function Find(Of T As Control)(ByVal parent As Control, ByVal name As String) As T
         Return CType(parent.Controls.Find(name, True)(0), T)
     End Function
-
-    ''' <summary>Lets the UI thread handle pending messages and timers for a while.</summary>
-    Public Sub Pump(Optional ByVal milliseconds As Integer = 200)
-        Dim until = Date.Now.AddMilliseconds(milliseconds)
-        Do While Date.Now < until
-            Application.DoEvents()
-            Thread.Sleep(10)
-        Loop
-    End Sub
 End Module

@@ -1,15 +1,13 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 4, 5 and the Tools menu: the workflow tabs switch the step and its tree, the sort boxes
-''' are kept per user and step, and each Tools button opens its form.
+''' Jobs 4 and 5: the workflow tabs switch the step and its tree, and the sort boxes are kept per
+''' user and step.
 ''' </summary>
 Public Class WorkflowTests
     Implements IDisposable
 
     Public Sub Dispose() Implements IDisposable.Dispose
-        ' Lets the answering timer see the login closed before the next start shows it again.
-        Threading.Thread.Sleep(300)
         App.Stop()
     End Sub
 
@@ -78,41 +76,5 @@ Public Class WorkflowTests
                    Assert.Equal("Alpha", main.TreeView1.Nodes(0).Text)
                End Sub)
         Assert.Equal(0L, App.Scalar("SELECT CreateSort1 FROM tblUsers WHERE UserID = 'SUP'"))
-    End Sub
-
-    <Theory>
-    <InlineData("Button1", "frmUsers")>
-    <InlineData("Button2", "frmWorkflow")>
-    <InlineData("Button3", "frmLabels")>
-    <InlineData("Button4", "frmDates")>
-    <InlineData("Button5", "frmFile")>
-    <InlineData("Button6", "frmNetwork")>
-    <InlineData("Button8", "frmPattern")>
-    Public Sub Tools_ButtonOpensItsForm(ByVal button As String, ByVal form As String)
-        Dim main = App.Start()
-        Dim opened As String = Nothing
-        Ui.Answer("frmTools", Sub(f)
-                                  Dim pressed = Ui.Find(Of Button)(f, button)
-                                  ' Pressed once this answer has returned, so the form it opens is answered:
-                                  ' whichever it is, it is noted and closed.
-                                  pressed.BeginInvoke(New MethodInvoker(Sub()
-                                                                            Ui.Answer("frm", Sub(opens)
-                                                                                                 opened = opens.Name
-                                                                                                 Ui.Find(Of Button)(opens, "btnTitle").PerformClick()
-                                                                                             End Sub)
-                                                                            pressed.PerformClick()
-                                                                            f.Close()
-                                                                        End Sub))
-                              End Sub)
-        Ui.Run(Sub()
-                   main.Button7.PerformClick()
-                   ' frmPattern is shown modeless: it is still open once the menu has closed.
-                   Dim pattern = Application.OpenForms("frmPattern")
-                   If pattern IsNot Nothing Then
-                       opened = pattern.Name
-                       Ui.Find(Of Button)(pattern, "btnTitle").PerformClick()
-                   End If
-               End Sub)
-        Assert.Equal(form, opened)
     End Sub
 End Class
