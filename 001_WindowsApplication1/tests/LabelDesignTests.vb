@@ -39,6 +39,23 @@ Public Class LabelDesignTests
         GetType(Control).GetMethod(method, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, New Object() {e})
     End Sub
 
+    ''' <summary>Whether the current object's text is drawn underlined: a row of the saved canvas
+    ''' at its foot that is coloured across its width.</summary>
+    Private Function Underlined() As Boolean
+        Dim md = main.MetaDraw1, file = App.Data & "Temp/canvas.bmp"
+        md.SavePicture(file)
+        Using ms As New MemoryStream(IO.File.ReadAllBytes(file)), bmp As New Bitmap(ms)
+            For y = md.ObjTop To md.ObjBottom + 2
+                Dim coloured = 0
+                For x = md.ObjLeft To md.ObjRight - 1
+                    If bmp.GetPixel(x, y).GetBrightness() < 0.9 Then coloured += 1
+                Next
+                If coloured >= (md.ObjRight - md.ObjLeft) * 9 \ 10 Then Return True
+            Next
+        End Using
+        Return False
+    End Function
+
     Private Function AddShape(ByVal tag As String) As FieldDef
         Ui.Answer("frmShape", Sub(f) Ui.Click(f.Controls.Find("btn" & tag.Replace(" ", ""), True)(0)))
         Ui.Run(Sub() main.btnTBbox.PerformClick())
@@ -59,9 +76,10 @@ Public Class LabelDesignTests
                    Assert.Equal(96, md.PicHeight)
                    Assert.Equal("Pattern 1", main.cboTBpattern.Text)
                    Assert.Equal(New String() {"Blank", "Pattern 1"}, main.cboTBpattern.Items.Cast(Of String).ToArray())
-                   ' The rows of tblFieldDef, in their order, where they put them.
+                   ' The rows of tblFieldDef, in their order, where they put them, above the label picture.
                    Assert.Equal(5, main.lstFields.Count)
-                   Assert.Equal(5, md.get_ObjCount(ObjHandle.Container))
+                   Assert.Equal(6, md.get_ObjCount(ObjHandle.Container))
+                   Assert.Equal(2, main.lstFields(0).Order)
                    Dim lot = Field("btnLabel4")
                    Assert.Equal(52, lot.Top)
                    Assert.Equal(8, lot.Left)
@@ -72,7 +90,7 @@ Public Class LabelDesignTests
 
                    main.cboTBpattern.Text = "Blank"
                    Assert.Empty(main.lstFields)
-                   Assert.Equal(0, md.get_ObjCount(ObjHandle.Container))
+                   Assert.Equal(1, md.get_ObjCount(ObjHandle.Container))
                    Assert.Equal(288, md.PicWidth)
                    main.cboTBpattern.Text = "Pattern 1"
                    Assert.Equal(5, main.lstFields.Count)
@@ -101,6 +119,11 @@ Public Class LabelDesignTests
                    Assert.Equal("Keep cold", main.MetaDraw1.Text)
                    Assert.Equal(main.MetaDraw1.ObjTop, CInt(text.Top))
                    Assert.Equal(main.MetaDraw1.ObjLeft, CInt(text.Left))
+                   ' Underlined and centred, it is drawn with its underline.
+                   main.btnTBunderline.PerformClick()
+                   main.btnTBcenter.PerformClick()
+                   main.MetaDraw1.Current = text.CurrentID
+                   Assert.True(Underlined(), "the centred text is drawn without its underline")
                End Sub)
 
         Dim kinds As New Dictionary(Of String, ObjectTypes) From {
@@ -199,6 +222,7 @@ Public Class LabelDesignTests
                    Assert.Equal("Right", name.Align)
                    Assert.Equal(189, md.ObjRight)
                    Assert.Equal(Color.Red.ToArgb(), md.TextColor.ToArgb())
+                   Assert.True(md.FontItalic AndAlso md.FontUnderline)
                End Sub)
 
         Dim shape = AddShape("Rectangle")
@@ -236,15 +260,23 @@ Public Class LabelDesignTests
                    md.Current = shape.CurrentID
                    Assert.Equal(90.0F, md.ObjRotation)
 
-                   ' Top of 6 objects; one step back, then forward again.
+                   ' Top of 7 objects, the label picture being 1; one step back, then forward
+                   ' again; sent back as far as it goes, it stops above the picture.
                    ClickOn(shape)
-                   Assert.Equal(6, shape.Order)
+                   Assert.Equal(7, shape.Order)
                    main.btnTBsendback.PerformClick()
-                   Assert.Equal(5, shape.Order)
-                   Assert.Equal(6, Field("btnLabel1").Order)
+                   Assert.Equal(6, shape.Order)
+                   Assert.Equal(7, Field("btnLabel1").Order)
                    md.Current = shape.CurrentID
                    main.btnTBbringforward.PerformClick()
-                   Assert.Equal(6, shape.Order)
+                   Assert.Equal(7, shape.Order)
+                   For i = 1 To 7
+                       md.Current = shape.CurrentID
+                       main.btnTBsendback.PerformClick()
+                   Next
+                   Assert.Equal(2, shape.Order)
+                   md.ObjNumber = 1
+                   Assert.Equal(ObjectTypes.Bitmap, md.ObjType)
 
                    ' Arrow keys move a text or data field by one unit.
                    main.txtLine4.Text = "LOT 77"
@@ -262,7 +294,20 @@ Public Class LabelDesignTests
                    ClickOn(shape)
                    main.btnTBdelete.PerformClick()
                    Assert.DoesNotContain(shape, main.lstFields)
+                   Assert.Equal(6, md.get_ObjCount(ObjHandle.Container))
+
+                   ' The pattern's first field goes; the label picture stays, and cannot be deleted.
+                   main.txtLine1.Text = "Aspirin"
+                   Dim medication = main.lstFields.Find(Function(f) f.Data = "btnLabel1")
+                   ClickOn(medication)
+                   main.btnTBdelete.PerformClick()
+                   Assert.DoesNotContain(medication, main.lstFields)
+                   md.ObjNumber = 1
+                   main.btnTBdelete.PerformClick()
                    Assert.Equal(5, md.get_ObjCount(ObjHandle.Container))
+                   md.ObjNumber = 1
+                   Assert.Equal(ObjectTypes.Bitmap, md.ObjType)
+                   Assert.Equal(4, main.lstFields.Count)
                End Sub)
     End Sub
 

@@ -78,7 +78,7 @@ Public Class MetaDrawTests
         Assert.NotEqual(textId, CInt(MetaDraw2.Current))
         Assert.Equal(ObjectTypes.Rectangle, MetaDraw2.ObjType)
         Assert.Equal("20,150,120,250", Bounds())
-        Assert.Equal(2, MetaDraw2.ObjNumber)
+        Assert.Equal(3, MetaDraw2.ObjNumber)              ' above the label picture and the banner
         MetaDraw2.Current = textId
         Assert.Equal(Space(10) & "Amoxicillin" & Space(10), MetaDraw2.Text)
 
@@ -123,21 +123,21 @@ Public Class MetaDrawTests
         MetaDraw2.AddObject(ObjectTypes.otEllipse, 60, 10, 100, 50)
         Dim ellipseId As Integer = MetaDraw2.Current
         Assert.Equal(5, MetaDraw2.UndoLevels)
-        Assert.Equal(2, MetaDraw2.get_ObjCount(ObjHandle.Container))
+        Assert.Equal(3, MetaDraw2.get_ObjCount(ObjHandle.Container))      ' the label picture and the two
 
         MetaDraw2.Current = rectId
         Assert.Equal(10, MetaDraw2.ObjLeft)
         MetaDraw2.RemoveObject(ObjHandle.ohCurrent)
-        Assert.Equal(1, MetaDraw2.get_ObjCount(ObjHandle.Container))
+        Assert.Equal(2, MetaDraw2.get_ObjCount(ObjHandle.Container))
         Assert.Equal(0, MetaDraw2.ObjRight)
 
         Assert.Equal(1, MetaDraw2.Undo(1))
         MetaDraw2.Current = rectId
         Assert.Equal("10,10,50,50", Bounds())
-        Assert.Equal(1, MetaDraw2.ObjNumber)
+        Assert.Equal(2, MetaDraw2.ObjNumber)
 
         MetaDraw2.RemoveObject(ellipseId)
-        Assert.Equal(1, MetaDraw2.get_ObjCount(ObjHandle.Container))
+        Assert.Equal(2, MetaDraw2.get_ObjCount(ObjHandle.Container))
         MetaDraw2.Current = ellipseId
         Assert.Equal(0, MetaDraw2.ObjNumber)
     End Sub

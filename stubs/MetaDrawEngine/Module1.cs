@@ -145,7 +145,7 @@ public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 	public static int aba(TMetaDraw* p) { return C(p).Orig[1]; }
 	public static void abu(TMetaDraw* p, int v, uint which) { C(p).Orig[which & 1] = v; }
 	public static void* ys(TMetaDraw* p) { return C(p).Main != null ? p : null; }
-	public static int ym(TMContainer* p, int a, int b) { if (p == null) return 0; Canvas c = C(p); return c.Objs.Count + (c.Main != null ? 1 : 0); }
+	public static int ym(TMContainer* p, int a, int b) { return p == null ? 0 : C(p).Objs.Count; }
 	public static int ym(uint image, int a, int b) { return image != 0 ? 1 : 0; }
 
 	// Attributes of the current object (or of new objects when no object is current)
@@ -286,7 +286,8 @@ sealed class Obj
 	public int Id, Type, Quarter;
 	public Rectangle R;
 	public Point Anchor, Round;
-	public bool Banner, Selected, Visible = true, Opened;
+	/// <summary>Back: the main picture as an object (object 1 when loaded), drawn as the picture area.</summary>
+	public bool Banner, Selected, Visible = true, Opened, Back;
 	public string Text = "", FontName = "Arial";
 	public double[] A = new double[(int)At.Count];
 	public Bitmap Pic;
@@ -642,6 +643,14 @@ unsafe sealed class Canvas
 			Orig[0] = b.Width; Orig[1] = b.Height;
 		}
 		W->field_8 = b != null ? 1 : 0;
+		if (b != null)
+		{
+			// The picture is object 1, current, with the objects added after it above it.
+			Obj o = Def.Clone();
+			o.Id = NextId++; o.Type = 11; o.Text = ""; o.Back = true; o.R = new Rectangle(0, 0, b.Width, b.Height);
+			Objs.Add(o);
+			Current = o.Id;
+		}
 		Invalidate();
 	}
 
@@ -721,6 +730,8 @@ unsafe sealed class Canvas
 		{
 			int t = Pic[2]; Pic[2] = Pic[3]; Pic[3] = t;
 			t = Orig[0]; Orig[0] = Orig[1]; Orig[1] = t;
+			foreach (Obj o in Objs)
+				if (o.Back) o.R = new Rectangle(o.R.X, o.R.Y, o.R.Height, o.R.Width);
 		}
 		Invalidate();
 	}
@@ -730,16 +741,16 @@ unsafe sealed class Canvas
 	static readonly HatchStyle[] Hatches = { HatchStyle.Horizontal, HatchStyle.Vertical, HatchStyle.ForwardDiagonal,
 		HatchStyle.BackwardDiagonal, HatchStyle.Cross, HatchStyle.DiagonalCross };
 
-	/// <summary>Draws the picture area and the visible objects in logical units.</summary>
+	/// <summary>Draws the picture area and the visible objects, the main picture in its place in
+	/// their order, in logical units.</summary>
 	void Render(Graphics g)
 	{
 		Rectangle pr = new Rectangle(Pic[0], Pic[1], Pic[2], Pic[3]);
 		using (SolidBrush b = new SolidBrush(Ole(W->field_24)))
 			g.FillRectangle(b, pr);
-		if (Main != null)
-			g.DrawImage(Main, pr);
 		foreach (Obj o in Objs)
-			if (o.Visible) Draw(g, o);
+			if (o.Visible && o.Back) g.DrawImage(Main, pr);
+			else if (o.Visible) Draw(g, o);
 	}
 
 	static void Draw(Graphics g, Obj o)
@@ -773,6 +784,9 @@ unsafe sealed class Canvas
 							sf.Alignment = (StringAlignment)Math.Min((int)a[(int)At.HAlign], 2);
 							sf.LineAlignment = (StringAlignment)Math.Min((int)a[(int)At.VAlign], 2);
 						}
+						// Without smoothing, libgdiplus drops an underline thinner than a pixel at
+						// some sizes and positions.
+						g.SmoothingMode = SmoothingMode.AntiAlias;
 						g.DrawString(o.Text, f, tb, box, sf);
 					}
 					break;
@@ -891,7 +905,7 @@ unsafe sealed class Canvas
 	}
 
 	// ---- editing with the mouse (EditMode Select): a click selects the top object under the
-	// pointer and makes it current; dragging moves it and raises Change(Moved).
+	// pointer, not the main picture, and makes it current; dragging moves it and raises Change(Moved).
 
 	public void MouseDown(int x, int y, MouseButtons button)
 	{
@@ -903,7 +917,7 @@ unsafe sealed class Canvas
 		{
 			Rectangle r = Objs[i].R;
 			r.Inflate(tol, tol);
-			if (Objs[i].Visible && r.Contains(pt)) hit = Objs[i];
+			if (Objs[i].Visible && !Objs[i].Back && r.Contains(pt)) hit = Objs[i];
 		}
 		foreach (Obj o in Objs) o.Selected = o == hit;
 		Current = hit != null ? hit.Id : 0;
