@@ -75,7 +75,7 @@ Public Class frmBackupRestore
             Dim openFileDialog1 As New OpenFileDialog()
 
             openFileDialog1.InitialDirectory = txt1.Text
-            openFileDialog1.Filter = "Medi-Dose Backup Files(*.MBU)|*.MBU;"
+            openFileDialog1.Filter = "Medi-Dose Backup Files(*.MBU)|*.MBU;*.mbu;"
 
             If openFileDialog1.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 txt1.Text = openFileDialog1.FileName

@@ -236,7 +236,6 @@ Partial Class frmDates
         Me.nudYears.Name = "nudYears"
         Me.nudYears.Size = New System.Drawing.Size(73, 22)
         Me.nudYears.TabIndex = 32
-        Me.nudYears.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'chkExpTime
         '
@@ -259,7 +258,6 @@ Partial Class frmDates
         Me.nudMonths.Name = "nudMonths"
         Me.nudMonths.Size = New System.Drawing.Size(73, 22)
         Me.nudMonths.TabIndex = 33
-        Me.nudMonths.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'nudDays
         '
@@ -270,7 +268,6 @@ Partial Class frmDates
         Me.nudDays.Name = "nudDays"
         Me.nudDays.Size = New System.Drawing.Size(73, 22)
         Me.nudDays.TabIndex = 34
-        Me.nudDays.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'rbnToday
         '

@@ -120,7 +120,6 @@ Partial Class frmFunctionSettings
         Me.nudRND.Name = "nudRND"
         Me.nudRND.Size = New System.Drawing.Size(81, 23)
         Me.nudRND.TabIndex = 4
-        Me.nudRND.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.nudRND.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '
         'Label3
@@ -145,7 +144,6 @@ Partial Class frmFunctionSettings
         Me.nudLID.Name = "nudLID"
         Me.nudLID.Size = New System.Drawing.Size(81, 23)
         Me.nudLID.TabIndex = 5
-        Me.nudLID.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         Me.nudLID.ThousandsSeparator = True
         Me.nudLID.Value = New Decimal(New Integer() {1, 0, 0, 0})
         '

@@ -169,7 +169,7 @@ Public Class frmImport
 
         ' Opens the dialog on the current path so browsing starts from the default.
         ofd.FileName = txtFile.Text
-        ofd.Filter = "ZalnoTra Database Files(*.MDB;*.DBC)|*.MDB;*.DBC;"
+        ofd.Filter = "ZalnoTra Database Files(*.MDB;*.DBC)|*.MDB;*.DBC;*.mdb;*.dbc;"
 
         mystuff = ofd.ShowDialog()
 

@@ -66,13 +66,18 @@ Public Class frmMenu
         Else
             btnAddToLabel.Enabled = False
         End If
-        ' This runs after the authority check, so Line18 and Line19 never get Lock enabled, even
-        ' for HIGH users.
+        ' This runs after the authority check, so Line18 and Line19 never get Lock enabled, and
+        ' Line15, Line18 and Line19 never get Rename (as btnLabel_Click sets it), even for HIGH users.
+        If CType(btnSender, Button).Tag = "Line15" Then
+            btnChangeName.Enabled = False
+        End If
         If CType(btnSender, Button).Tag = "Line18" Then
             btnLock.Enabled = False
+            btnChangeName.Enabled = False
         End If
         If CType(btnSender, Button).Tag = "Line19" Then
             btnLock.Enabled = False
+            btnChangeName.Enabled = False
         End If
         ' This must come after the translations above, because it overwrites btnLock.Text. With no
         ' matching row the button keeps its translated designer text; with several rows the last

@@ -112,7 +112,6 @@ Partial Class frmPrint
         Me.nudPages.Name = "nudPages"
         Me.nudPages.Size = New System.Drawing.Size(114, 26)
         Me.nudPages.TabIndex = 36
-        Me.nudPages.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label7
         '
@@ -199,7 +198,6 @@ Partial Class frmPrint
         Me.nudLog2.Name = "nudLog2"
         Me.nudLog2.Size = New System.Drawing.Size(114, 26)
         Me.nudLog2.TabIndex = 34
-        Me.nudLog2.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'nudLog1
         '
@@ -212,7 +210,6 @@ Partial Class frmPrint
         Me.nudLog1.Name = "nudLog1"
         Me.nudLog1.Size = New System.Drawing.Size(114, 26)
         Me.nudLog1.TabIndex = 33
-        Me.nudLog1.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'nudLabel
         '
@@ -224,7 +221,6 @@ Partial Class frmPrint
         Me.nudLabel.Name = "nudLabel"
         Me.nudLabel.Size = New System.Drawing.Size(114, 26)
         Me.nudLabel.TabIndex = 32
-        Me.nudLabel.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'mdwPrintMenu
         '
@@ -255,7 +251,6 @@ Partial Class frmPrint
         Me.nudTotal.Name = "nudTotal"
         Me.nudTotal.Size = New System.Drawing.Size(114, 26)
         Me.nudTotal.TabIndex = 35
-        Me.nudTotal.TextAlign = System.Windows.Forms.HorizontalAlignment.Right
         '
         'Label6
         '

@@ -256,6 +256,14 @@ Public Class FormularyTests
                    Assert.Equal("Strength", main.btnLabel2.Text)
                End Sub)
         Assert.Equal("Strength", App.Scalar("SELECT Line2 FROM tblFields WHERE Type = 'Names'"))
+        ' Controlled keeps its name, even for a HIGH user.
+        Dim renames = True
+        Ui.Answer("frmMenu", Sub(f)
+                                 renames = CType(f, frmMenu).btnChangeName.Enabled
+                                 CType(f, frmMenu).btnTitle.PerformClick()
+                             End Sub)
+        Ui.Run(Sub() main.btnLabel15.PerformClick())
+        Assert.False(renames)
 
         Ui.Answer("frmMenu", Sub(f) CType(f, frmMenu).btnLock.PerformClick())
         Ui.Run(Sub()

@@ -13,7 +13,7 @@ Public Class LookupTests
     Public Sub New()
         App.NewData()
         App.Execute("INSERT INTO tblLabel (LabelID, Medication, Line2, Line4, Line5, NarcType, DefaultLabel, DefaultPattern) VALUES " &
-            "(1, 'Aspirin', '81 mg', 'L123', '', '(None)', '', ''), (2, 'Heparin', '5000 units', 'H9', '00312345678906', '(None)', '', '')")
+            "(1, 'Aspirin', '81 mg', 'L123', '', '(None)', '', ''), (2, 'Heparin', '5000 units', 'LOT-M2', '00312345678906', '(None)', '', '')")
         ' A manufacturer code: "3", the 10-digit NDC, where its zero goes, then MMYY (frmLookup.Multi_parter).
         App.Execute("INSERT INTO tblAI (""Index"", Title, MRCode, HRCode, MinChar, MaxChar, DataType, Pad, PadChar, FrontBack, DateFormat, ReadActive, WriteActive, ReadTo, Search, Factory) VALUES (5, 'MPN + MMYY', '3', '3', 16, 16, 'Numeric', 0, '', '(NONE)', 'MMYY', 1, 0, 0, 1, 0)")
     End Sub
@@ -99,17 +99,17 @@ Public Class LookupTests
 
     <Fact>
     Public Sub Job11_LookupByScan_Gs1InFormularyAndManufacturerCodeInNdc()
-        App.Execute("UPDATE tblAI SET Search = 1 WHERE Title = 'GTIN'")
+        ' As shipped, the scan's Batch/Lot is what is searched for.
         main = App.Start()
         Dim split As String = Nothing
-        Lookup(0, "0100312345678906" & "17291231" & "10LOT42", Sub(look)
-                                                                  split = Parts(look)
-                                                                  look.Button2.PerformClick()
-                                                              End Sub)
-        Assert.Equal("GTIN = 312345678906|Expiration Date = 12/31/29|Batch/Lot = LOT42", split)
+        Lookup(0, "0100312345678906" & "17291231" & "10LOT-M2", Sub(look)
+                                                                   split = Parts(look)
+                                                                   look.Button2.PerformClick()
+                                                               End Sub)
+        Assert.Equal("GTIN = 312345678906|Expiration Date = 12/31/29|Batch/Lot = LOT-M2", split)
         Ui.Run(Sub()
                    Assert.Equal("Heparin", main.txtLine1.Text)
-                   Assert.Equal("LOT42", main.txtLine4.Text)
+                   Assert.Equal("LOT-M2", main.txtLine4.Text)
                    Assert.Equal(#12/31/2029#, main.dtpExpDate.Value.Date)
                End Sub)
 

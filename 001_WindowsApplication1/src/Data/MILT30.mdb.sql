@@ -545,7 +545,7 @@ INSERT INTO tblBarCodes (Title, Provider) VALUES
 INSERT INTO tblAI ("Index", Title, MRCode, HRCode, MinChar, MaxChar, DataType, Pad, PadChar,
                    FrontBack, DateFormat, ReadActive, WriteActive, ReadTo, Search, Factory) VALUES
   (1, 'GTIN',            '01', '(01)', 14, 14, 'Numeric',       1, '0', 'FRONT',  '(NONE)', 1, 1, 0, 0, 1),
-  (2, 'Batch/Lot',       '10', '(10)',  1, 20, 'Alpha-Numeric', 0, '',  '(NONE)', '(NONE)', 1, 1, 4, 0, 1),
+  (2, 'Batch/Lot',       '10', '(10)',  1, 20, 'Alpha-Numeric', 0, '',  '(NONE)', '(NONE)', 1, 1, 4, 1, 1),
   (3, 'Expiration Date', '17', '(17)',  6,  6, 'Date',          0, '',  '(NONE)', 'YYMMDD', 1, 1, 7, 0, 1),
   (4, 'Serial Number',   '21', '(21)',  1, 20, 'Alpha-Numeric', 0, '',  '(NONE)', '(NONE)', 1, 1, 0, 0, 1);
 
