@@ -12,8 +12,7 @@ Public Module App
     Public Function NewData() As String
         Dim folder = Path.Combine(Path.GetTempPath(), "milt30-tests", Guid.NewGuid().ToString("N"))
         Dim p = Process.Start(New ProcessStartInfo("bash", """" & Path.Combine(Ui.Top, "start.sh") & """ --layout """ & folder & """") With {.UseShellExecute = False})
-        p.WaitForExit()
-        If p.ExitCode <> 0 Then Throw New Exception("start.sh --layout failed")
+        If Not p.WaitForExit(60000) OrElse p.ExitCode <> 0 Then Throw New Exception("start.sh --layout failed")
         Environment.SetEnvironmentVariable("ALLUSERSPROFILE", folder)
         Data = Path.Combine(folder, "Application Data", "Zalnotra", "MILT30") & Path.DirectorySeparatorChar
         Return Data

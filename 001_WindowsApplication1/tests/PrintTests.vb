@@ -44,17 +44,41 @@ Public Class PrintTests
                               End Sub)
     End Sub
 
-    ''' <summary>Presses the action button and waits until the PDF queue has written a new file.</summary>
-    Friend Shared Function PrintAndWait(ByVal press As Action) As String
-        Dim before = New HashSet(Of String)(Directory.GetFiles(PdfFolder, "*.pdf"))
-        Ui.Run(press)
-        Dim until = Date.Now.AddSeconds(30)
-        Do While Date.Now < until
-            Dim added = Directory.GetFiles(PdfFolder, "*.pdf").Where(Function(x) Not before.Contains(x)).ToList()
-            If added.Count > 0 AndAlso File.ReadAllText(added(0)).TrimEnd().EndsWith("%%EOF") Then Return added(0)
+    ''' <summary>Whether the PDF queue holds jobs not yet done (lpstat lists them until their file is written).</summary>
+    Private Shared Function QueueBusy() As Boolean
+        Using p = Process.Start(New ProcessStartInfo("lpstat", "-o PDF") With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            If Not p.WaitForExit(10000) Then Return True
+            Return p.StandardOutput.ReadToEnd().Trim() <> ""
+        End Using
+    End Function
+
+    Private Shared Function Pdfs() As String()
+        Return If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder, "*.pdf"), New String() {})
+    End Function
+
+    Private Shared Sub WaitUntil(ByVal done As Func(Of Boolean), ByVal failure As String)
+        Dim until = Date.Now.AddSeconds(60)
+        Do Until done()
+            If Date.Now > until Then Throw New TimeoutException(failure)
             Threading.Thread.Sleep(200)
         Loop
-        Throw New Exception("no PDF was printed")
+    End Sub
+
+    ''' <summary>
+    ''' Presses the action button and returns the PDF of the print it makes. The queue finishes the
+    ''' jobs of earlier prints first, so the files written after the press are this print's; the
+    ''' first of them is taken.
+    ''' </summary>
+    Friend Shared Function PrintAndWait(ByVal press As Action) As String
+        WaitUntil(Function() Not QueueBusy(), "the PDF queue did not finish the earlier jobs")
+        Dim before = New HashSet(Of String)(Pdfs())
+        Ui.Run(press)
+        Dim added As List(Of String) = Nothing
+        WaitUntil(Function()
+                      added = Pdfs().Where(Function(x) Not before.Contains(x)).ToList()
+                      Return added.Count > 0 AndAlso Not QueueBusy()
+                  End Function, "no PDF was printed")
+        Return added.OrderBy(Function(x) File.GetLastWriteTimeUtc(x)).First()
     End Function
 
     ''' <summary>The ink of a PDF's first page: the share of its dark pixels and the box around them.</summary>
@@ -66,7 +90,7 @@ Public Class PrintTests
     ''' <summary>Renders the PDF's first page with pdftoppm at 50 dpi and finds its ink.</summary>
     Private Shared Function InkOf(ByVal pdf As String) As Ink
         Dim png = Path.Combine(Path.GetTempPath(), Guid.NewGuid().ToString("N"))
-        Process.Start("pdftoppm", "-png -r 50 -f 1 -l 1 -singlefile """ & pdf & """ " & png).WaitForExit()
+        Process.Start("pdftoppm", "-png -r 50 -f 1 -l 1 -singlefile """ & pdf & """ " & png).WaitForExit(60000)
         Try
             Using bmp As New Bitmap(png & ".png")
                 Dim dark = 0, left = bmp.Width, top = bmp.Height, right = 0, bottom = 0

@@ -16,8 +16,22 @@ Public Module Ui
     Private ReadOnly answering As New HashSet(Of Form)
     Private ReadOnly seen As New HashSet(Of Form)
     Private ReadOnly answers As New List(Of KeyValuePair(Of String, Action(Of Form)))
+    ''' <summary>Dialogs open with no answer queued for them, and since when.</summary>
+    Private ReadOnly unanswered As New Dictionary(Of Form, Date)
+    ''' <summary>A test's action that did not finish in time; while it runs, the next actions fail at once.</summary>
+    Private stuck As IAsyncResult
+    ''' <summary>Kept by the UI thread only; Messages gives other threads a copy.</summary>
+    Private ReadOnly shown As New List(Of String)
+
     ''' <summary>The text of every message box shown since the last Reset.</summary>
-    Public ReadOnly Messages As New List(Of String)
+    Public ReadOnly Property Messages As List(Of String)
+        Get
+            If uiThread Is Nothing OrElse Not marshal.InvokeRequired Then Return shown
+            Dim copy As List(Of String) = Nothing
+            Invoke(Sub() copy = New List(Of String)(shown))
+            Return copy
+        End Get
+    End Property
 
     ''' <summary>The repository's top folder, wherever the tests were built to.</summary>
     Public ReadOnly Property Top As String
@@ -30,16 +44,29 @@ Public Module Ui
         Return Path.GetFullPath(Path.Combine(Path.GetDirectoryName(source), "..", ".."))
     End Function
 
-    ''' <summary>Runs the action on the UI thread and waits; its exception is thrown here.</summary>
-    Public Sub Run(ByVal action As Action)
+    ''' <summary>An error of the UI thread, thrown by the test's next Run.</summary>
+    Private Sub Fail(ByVal ex As Exception)
+        SyncLock errors
+            errors.Add(ex)
+        End SyncLock
+    End Sub
+
+    ''' <summary>Runs the body on the UI thread (started on first use) and waits, a minute at most.</summary>
+    Private Sub Invoke(ByVal body As MethodInvoker)
         If uiThread Is Nothing Then
             Dim ready As New ManualResetEventSlim
             uiThread = New Thread(Sub()
-                                      AddHandler Application.ThreadException, Sub(s, e) errors.Add(e.Exception)
+                                      AddHandler Application.ThreadException, Sub(s, e) Fail(e.Exception)
                                       marshal = New Control
                                       marshal.CreateControl()
                                       timer = New System.Windows.Forms.Timer With {.Interval = 100}
-                                      AddHandler timer.Tick, AddressOf AnswerDialogs
+                                      AddHandler timer.Tick, Sub(s, e)
+                                                                 Try
+                                                                     AnswerDialogs()
+                                                                 Catch ex As Exception
+                                                                     Fail(ex)
+                                                                 End Try
+                                                             End Sub
                                       timer.Start()
                                       ready.Set()
                                       Application.Run()
@@ -49,16 +76,33 @@ Public Module Ui
             uiThread.Start()
             ready.Wait()
         End If
+        If Not marshal.InvokeRequired Then
+            body()
+            Return
+        End If
+        If stuck IsNot Nothing AndAlso Not stuck.AsyncWaitHandle.WaitOne(5000) Then Throw New TimeoutException("the UI thread is still busy with an earlier action")
+        stuck = marshal.BeginInvoke(body)
+        If Not stuck.AsyncWaitHandle.WaitOne(60000) Then Throw New TimeoutException("the action did not finish within a minute")
+        stuck = Nothing
+    End Sub
+
+    ''' <summary>
+    ''' Runs the action on the UI thread and waits, a minute at most; its exception, or an error the
+    ''' UI thread met meanwhile, is thrown here.
+    ''' </summary>
+    Public Sub Run(ByVal action As Action)
         Dim failure As Exception = Nothing
-        marshal.Invoke(New MethodInvoker(Sub()
-                                             Try
-                                                 action()
-                                             Catch ex As Exception
-                                                 failure = ex
-                                             End Try
-                                         End Sub))
-        If failure Is Nothing AndAlso errors.Count > 0 Then failure = errors(0)
-        errors.Clear()
+        Invoke(Sub()
+                   Try
+                       action()
+                   Catch ex As Exception
+                       failure = ex
+                   End Try
+               End Sub)
+        SyncLock errors
+            If failure Is Nothing AndAlso errors.Count > 0 Then failure = errors(0)
+            errors.Clear()
+        End SyncLock
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
@@ -88,8 +132,11 @@ Public Module Ui
         SyncLock answers
             answers.Clear()
         End SyncLock
-        Messages.Clear()
-        seen.Clear()
+        Invoke(Sub()
+                   shown.Clear()
+                   seen.Clear()
+                   unanswered.Clear()
+               End Sub)
     End Sub
 
     Public Function Pending() As Integer
@@ -104,12 +151,15 @@ Public Module Ui
         Return CStr(fi.GetValue(f))
     End Function
 
-    Private Sub AnswerDialogs(ByVal sender As Object, ByVal e As EventArgs)
+    Private Sub AnswerDialogs()
         Dim forms As New List(Of Form)
         For Each f As Form In Application.OpenForms
             forms.Add(f)
         Next
         seen.RemoveWhere(Function(x) x.IsDisposed OrElse Not x.Visible)
+        For Each f In unanswered.Keys.Where(Function(x) Not seen.Contains(x)).ToList()
+            unanswered.Remove(f)
+        Next
         For i = forms.Count - 1 To 0 Step -1
             Dim f = forms(i)
             If Not f.Modal OrElse Not f.Visible OrElse answering.Contains(f) Then Continue For
@@ -128,11 +178,20 @@ Public Module Ui
                 Next
             End SyncLock
             If text IsNot Nothing Then
-                Messages.Add(text)
+                shown.Add(text)
                 ' A message box nobody asked for is answered with its first button.
                 If handler Is Nothing Then
                     Dim buttons = CType(f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f), Button())
                     buttons(0).PerformClick()
+                End If
+            ElseIf handler Is Nothing Then
+                ' A dialog that no answer closes (or that its answer left open) fails the test
+                ' after ten seconds and is closed, so the test does not wait for ever.
+                If Not unanswered.ContainsKey(f) Then unanswered(f) = Date.Now
+                If Date.Now - unanswered(f) > TimeSpan.FromSeconds(10) Then
+                    unanswered.Remove(f)
+                    Fail(New TimeoutException(If(f.Name <> "", f.Name, f.Text) & " was left open: no answer closed it"))
+                    f.Close()
                 End If
             End If
             ' Run after this Tick returns: the timer does not tick again while its handler runs, so
@@ -143,7 +202,7 @@ Public Module Ui
                                                     Try
                                                         handler(f)
                                                     Catch ex As Exception
-                                                        errors.Add(ex)
+                                                        Fail(ex)
                                                     Finally
                                                         answering.Remove(f)
                                                         seen.Remove(f)
