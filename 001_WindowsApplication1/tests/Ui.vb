@@ -74,7 +74,7 @@ Public Module Ui
             uiThread.IsBackground = True
             uiThread.SetApartmentState(ApartmentState.STA)
             uiThread.Start()
-            ready.Wait()
+            If Not ready.Wait(60000) Then Throw New TimeoutException("the UI thread did not start")
         End If
         If Not marshal.InvokeRequired Then
             body()
