@@ -56,28 +56,20 @@ Public Class PrintTests
         Return If(Directory.Exists(PdfFolder), Directory.GetFiles(PdfFolder, "*.pdf"), New String() {})
     End Function
 
-    Private Shared Sub WaitUntil(ByVal done As Func(Of Boolean), ByVal failure As String)
-        Dim until = Date.Now.AddSeconds(60)
-        Do Until done()
-            If Date.Now > until Then Throw New TimeoutException(failure)
-            Threading.Thread.Sleep(200)
-        Loop
-    End Sub
-
     ''' <summary>
     ''' Presses the action button and returns the PDF of the print it makes. The queue finishes the
     ''' jobs of earlier prints first, so the files written after the press are this print's; the
     ''' first of them is taken.
     ''' </summary>
     Friend Shared Function PrintAndWait(ByVal press As Action) As String
-        WaitUntil(Function() Not QueueBusy(), "the PDF queue did not finish the earlier jobs")
+        Ui.WaitUntil(Function() Not QueueBusy(), "the PDF queue did not finish the earlier jobs", 60)
         Dim before = New HashSet(Of String)(Pdfs())
         Ui.Run(press)
         Dim added As List(Of String) = Nothing
-        WaitUntil(Function()
-                      added = Pdfs().Where(Function(x) Not before.Contains(x)).ToList()
-                      Return added.Count > 0 AndAlso Not QueueBusy()
-                  End Function, "no PDF was printed")
+        Ui.WaitUntil(Function()
+                         added = Pdfs().Where(Function(x) Not before.Contains(x)).ToList()
+                         Return added.Count > 0 AndAlso Not QueueBusy()
+                     End Function, "no PDF was printed", 60)
         Return added.OrderBy(Function(x) File.GetLastWriteTimeUtc(x)).First()
     End Function
 

@@ -39,11 +39,7 @@ Public Class StartupTests
     End Function
 
     Private Shared Sub WaitFor(ByVal check As Func(Of Boolean))
-        Dim ends = Date.Now.AddSeconds(20)
-        Do Until Ui.Get(check)
-            If Date.Now > ends Then Throw New TimeoutException()
-            Threading.Thread.Sleep(100)
-        Loop
+        Ui.WaitUntil(Function() Ui.Get(check), "the program did not get there", 20)
     End Sub
 
     <Fact>

@@ -106,6 +106,15 @@ Public Module Ui
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
+    ''' <summary>Checks every tenth of a second until done; after the given seconds it fails.</summary>
+    Public Sub WaitUntil(ByVal done As Func(Of Boolean), ByVal failure As String, ByVal seconds As Integer)
+        Dim ends = Date.Now.AddSeconds(seconds)
+        Do Until done()
+            If Date.Now > ends Then Throw New TimeoutException(failure)
+            Thread.Sleep(100)
+        Loop
+    End Sub
+
     ''' <summary>Runs the function on the UI thread and returns its value.</summary>
     Public Function [Get](Of T)(ByVal fn As Func(Of T)) As T
         Dim value As T
