@@ -2981,13 +2981,13 @@ namespace WELRONEX.MetaDraw
 		}
 
 		/// <summary>
-		/// Without a destination the paste goes to MouseCursor, while the matching CopyToClipboard
-		/// overload uses Picture.
+		/// Without a destination the paste goes to Picture, as in the matching CopyToClipboard
+		/// overload.
 		/// </summary>
 		public unsafe ClipboardFormat PasteFromClipboard(ClipboardFormat clbrdMask)
 		{
 			CMDrawWrapper *pOldDraw = m_pMDraw;
-			return ((pOldDraw != null) ? (ClipboardFormat)Module1.wy((TMetaDraw *)pOldDraw, (int)clbrdMask, (int)PictureSource.MouseCursor) : ClipboardFormat.None);
+			return ((pOldDraw != null) ? (ClipboardFormat)Module1.wy((TMetaDraw *)pOldDraw, (int)clbrdMask, (int)PictureSource.Picture) : ClipboardFormat.None);
 		}
 
         public int LoadPicture(object objData, PictureSource picDst)
