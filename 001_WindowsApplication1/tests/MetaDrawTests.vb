@@ -1,7 +1,7 @@
 Imports WELRONEX.MetaDraw
 
 ''' <summary>
-''' The label canvas as SaveLabelImage (Main.9.vb:13-688) drives MetaDraw2: reset it with the blank
+''' The label canvas as SaveLabelImage (Main.SaveLabelImage.vb:13-688) drives MetaDraw2: reset it with the blank
 ''' label, add a banner and a shape, read back what was set, save a clip rectangle as a bitmap, edit
 ''' with Current/RemoveObject/Undo, and turn a saved region with RotatePicture.
 ''' </summary>
@@ -20,7 +20,7 @@ Public Class MetaDrawTests
             g.FillRectangle(Brushes.Black, 0, 0, 40, 20)
             bmp.Save(PathOf("Resource/labelblank.bmp"), Imaging.ImageFormat.Bmp)
         End Using
-        MetaDraw2.ScaleUnits = ScaleUnits.Inches            ' as Main.2.vb:260 sets it
+        MetaDraw2.ScaleUnits = ScaleUnits.Inches            ' as Main.Startup.vb:260 sets it
     End Sub
 
     Private Function PathOf(ByVal strPart As String) As String

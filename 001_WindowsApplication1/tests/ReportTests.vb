@@ -81,7 +81,7 @@ Public Class ReportTests
 
     <Fact>
     Public Sub Job28_SelectingALogRowShowsItsFieldsAndSavedLabelImages()
-        ' LoadLogImages draws a region only when its Top is not 0 (Main.5.vb:219-290); the seed stock's
+        ' LoadLogImages draws a region only when its Top is not 0 (Main.FormularySelect.vb:219-290); the seed stock's
         ' label and log label 1 start at 0, so here the stock's regions sit lower on the sheet.
         App.Execute("UPDATE tblLabelDef SET Label1Top = 8, Log1Top = 8, Log2Top = 56")
         Dim main = OpenReport()

@@ -1,7 +1,7 @@
 namespace TBARCODE5Lib
 {
     /// <summary>
-    /// The barcode symbologies the program selects (Main.12.vb:212-259). The numbers are plain
+    /// The barcode symbologies the program selects (Main.BarCode.vb:212-259). The numbers are plain
     /// sequential values, not the component's own codes; callers use the names only.
     /// </summary>
     public enum tag_BarCType

@@ -123,8 +123,8 @@ public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 	public static void aaz(TMetaDraw* p, uint v) { Canvas c = C(p); c.W->field_24 = (int)v; c.Invalidate(); }
 	public static void aay(TMetaDraw* p, uint v) { Canvas c = C(p); c.W->field_28 = (int)v; c.Invalidate(); }
 
-	// Units: logical units throughout, so ScaleUnits converts nothing: SaveLabelImage (Main.9.vb) gives
-	// Clip* the label's pixel numbers while ScaleUnits is Inches (Main.2.vb:259-260).
+	// Units: logical units throughout, so ScaleUnits converts nothing: SaveLabelImage (Main.SaveLabelImage.vb) gives
+	// Clip* the label's pixel numbers while ScaleUnits is Inches (Main.Startup.vb:259-260).
 	public static float pn(CMDrawWrapper* p, int v) { return v; }
 	public static float pp(CMDrawWrapper* p, int v) { return v; }
 	public static int pm(CMDrawWrapper* p, float v) { C(p); return (int)Math.Round(v); }

@@ -1,7 +1,7 @@
 // Stand-in for the TBarCode5 barcode ActiveX control, which AxTBARCODE5Lib.AxTBarCode5 wraps.
 // The COM control cannot run under Mono, so the wrapper hands its properties and calls to this
 // class. SaveImage draws the code with ZXing.Net and writes the image file the program prints.
-// Only the members the program uses are here (Main.12.vb:199-305, Main.11.vb:494-516).
+// Only the members the program uses are here (Main.BarCode.vb:199-305, Main.LabelQtyAndEditing.vb:494-516).
 // ZXing.Net has no writer for GS1 DataBar: eBC_RSS14, eBC_RSSExp and eBC_RSSExpStacked are drawn
 // as GS1-128 (Code 128 with a leading FNC1) instead, like eBC_EAN128, eBC_EAN14 and eBC_SSCC18.
 using System;

@@ -464,7 +464,7 @@ INSERT INTO tblRights (ID, Name, High, Medium, Low) VALUES
   (2, 'Data Fields',   'Manage', 'Edit', 'View'),
   (3, 'Label Pattern', 'Manage', 'Edit', 'View');
 
--- The colour names frmWorkflow offers (Main.18.vb); RGB values (placeholder).
+-- The colour names frmWorkflow offers (Main.RightsAndHelpers.vb); RGB values (placeholder).
 INSERT INTO tblColor (Name, LightRed, LightGreen, LightBlue, DarkRed, DarkGreen, DarkBlue) VALUES
   ('Blue',   204, 229, 255,  51, 102, 204),
   ('Yellow', 255, 255, 204, 204, 170,   0),
@@ -499,7 +499,7 @@ VALUES ('SUP', 'Super', 'User', ' ', 'password', 'HIGH', 0, 0, '2000-01-01 00:00
 -- The stock Main_Load selects. FileName names Resource\MDLLL.bmp (design canvas, 288 x 96),
 -- Layout-MDLLL.bmp, InUse-MDLLL.png, MDLLLvoid.bmp, MDLLLblank.bmp and the report MDLLL.rpt.
 -- Regions in canvas pixels: the label 0..192 x 4..96, log labels 192..288 x 4..48 and 52..96
--- (a region whose Top is 0 counts as absent when the log images are shown, Main.5.vb).
+-- (a region whose Top is 0 counts as absent when the log images are shown, Main.FormularySelect.vb).
 -- Qty, Log1/Log2, geometry and notes (placeholder); printer: the CUPS queue named PDF.
 INSERT INTO tblLabelDef (ID, Name, FileName, Notes, Active, Qty, Log1, Log2, MultiPrint, FixedLog,
                          Label1Top, Label1Left, Label1Bottom, Label1Right,
@@ -529,9 +529,9 @@ INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, B
   (1, 'DataField', 'btnLabel7', 'Arial',  8, 'Black', 'White', 0, 0, 0, 'Left', 70,   8, 0, 0, 0, 5, 0, 0),
   (1, 'DataField', 'btnLabel1', 'Arial',  8, 'Black', 'White', 0, 0, 0, 'Left',  8, 198, 0, 0, 0, 6, 0, 0);
 
--- The symbologies MakeBarCode knows (Main.12.vb). frmBarCodeEdit selects index 17 of the sorted
+-- The symbologies MakeBarCode knows (Main.BarCode.vb). frmBarCodeEdit selects index 17 of the sorted
 -- titles (UCC-128). Provider 'Image': the bar code is printed from the image TBarCode saves
--- (Main.11.vb); 'Font' would need a bar code font.
+-- (Main.LabelQtyAndEditing.vb); 'Font' would need a bar code font.
 INSERT INTO tblBarCodes (Title, Provider) VALUES
   ('Code 39', 'Image'), ('Code 3 of 9', 'Image'), ('USS Code 39', 'Image'), ('USD-3', 'Image'),
   ('Logmars', 'Image'), ('HIBC', 'Image'), ('USS Code 128', 'Image'), ('UCC-128', 'Image'),
