@@ -1,7 +1,7 @@
 Imports System.Linq
 Imports WindowsApplication1
 
-''' <summary>Jobs 31-35, 37, 38 and 40: the administration forms a HIGH user opens from Tools.</summary>
+''' <summary>The administration forms a HIGH user opens from Tools.</summary>
 Public Class AdminTests
     Implements IDisposable
 
@@ -65,7 +65,6 @@ Public Class AdminTests
         Assert.Equal({"Backup", "Export", "Import", "Restore"}, fileTags.OrderBy(Function(s) s).ToArray())
     End Sub
 
-    ' Job 31
     <Fact>
     Public Sub Users_NewUserIsSavedAndCanLogIn()
         App.Start()
@@ -98,7 +97,7 @@ Public Class AdminTests
         Assert.Equal(0L, App.Scalar("SELECT COUNT(*) FROM tblUsers WHERE UserId='GONE'"))
     End Sub
 
-    ' Job 32: the policy is saved from Users > Password Settings; a user who must change the
+    ' The policy is saved from Users > Password Settings; a user who must change the
     ' password is held to its lengths at login.
     <Theory>
     <InlineData("abc", False)>
@@ -135,7 +134,6 @@ Public Class AdminTests
         Assert.Equal(Not accepted, Ui.Messages.Any(Function(m) m.Contains("must be from 6 to 8")))
     End Sub
 
-    ' Job 33
     <Fact>
     Public Sub Workflow_SavedStepsRightsAndTimeOutsReachMain()
         App.Start()
@@ -157,7 +155,6 @@ Public Class AdminTests
                End Sub)
     End Sub
 
-    ' Job 34
     <Fact>
     Public Sub Dates_SavedSettingsReachMain()
         App.Start()
@@ -180,7 +177,7 @@ Public Class AdminTests
                End Sub)
     End Sub
 
-    ' Job 35: Tools opens the Auto-Text list in edit mode; New, Edit and Delete go through
+    ' Tools opens the Auto-Text list in edit mode; New, Edit and Delete go through
     ' frmAutoTextNED.
     <Fact>
     Public Sub AutoText_NewEditDelete()
@@ -210,7 +207,7 @@ Public Class AdminTests
         Assert.Equal(0, Ui.Pending())
     End Sub
 
-    ' Job 37 and the mapping of old values
+    ' Import, and the mapping of old values
     <Fact>
     Public Sub Import_OlderDatabaseIsCountedAndMapped()
         App.NewData()
@@ -247,7 +244,6 @@ Public Class AdminTests
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblUsers WHERE UserId='SUP'"))
     End Sub
 
-    ' Job 38
     <Fact>
     Public Sub Export_UsersToCsv()
         App.Start()
@@ -263,7 +259,6 @@ Public Class AdminTests
         Assert.Contains(lines, Function(l) l.StartsWith("""SUP"",") AndAlso l.EndsWith(",""HIGH"""))
     End Sub
 
-    ' Job 40
     <Fact>
     Public Sub Language_FrenchCfgTranslatesCaptionsAndHelpers()
         App.NewData()

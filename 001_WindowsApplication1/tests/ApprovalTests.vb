@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 25 and 27: submit a label for checking, approve it in Pre-Check so it moves to the Print
+''' Submit a label for checking, approve it in Pre-Check so it moves to the Print
 ''' queue, and approve or reject printed labels in Post-Check (rejected ones show under Show Errors).
 ''' </summary>
 Public Class ApprovalTests
@@ -24,7 +24,7 @@ Public Class ApprovalTests
     End Function
 
     <Fact>
-    Public Sub Job25_SubmitForChecking_ThenPreCheckApproveMovesItToPrint()
+    Public Sub SubmitForChecking_ThenPreCheckApproveMovesItToPrint()
         ' A technician whose submissions need a pre-check.
         App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) " &
                        "VALUES ('TECH', 'Tech', 'One', ' ', 'password', 'HIGH', 0, 0, '2999-01-01 00:00:00', 5)")
@@ -60,7 +60,7 @@ Public Class ApprovalTests
     End Sub
 
     <Fact>
-    Public Sub Job27_PostCheckApprovesAndRejects_RejectedShowUnderShowErrors()
+    Public Sub PostCheckApprovesAndRejects_RejectedShowUnderShowErrors()
         App.Execute("INSERT INTO tblLog (LabelID, Medication, Line2, Label, Pattern, PkgdOn, ExpDate, MfgExp, Approved) VALUES " &
                        "(1, 'Aspirin', '81 mg', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0), " &
                        "(2, 'Heparin', '5000 units', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0)")

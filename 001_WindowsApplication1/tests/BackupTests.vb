@@ -2,7 +2,7 @@ Imports System.Linq
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 36 and 39: backup, restore, the backup schedule, and moving the network data location.
+''' Backup, restore, the backup schedule, and moving the network data location.
 ''' Restore and Network end in Application.Restart. Under Mono it closes every form and starts
 ''' "mono" with this process's command line again, but its first line throws NotSupportedException
 ''' when there is no entry assembly, as in the application domain xunit runs the tests in. The
@@ -34,7 +34,7 @@ Public Class BackupTests
                                                          End Sub, "Backup")
     End Sub
 
-    ' Job 36, and the cfg written back as it was read (the language line included)
+    ' Backup, and the cfg written back as it was read (the language line included)
     <Fact>
     Public Sub Backup_WritesTheFileAndKeepsTheCfg()
         App.NewData()
@@ -96,7 +96,6 @@ Public Class BackupTests
         Assert.Equal({"MILT30-SBU-20200103.mbu", "MILT30-SBU-20200104.mbu", "MILT30-SBU-" & Format(Now, "yyyyMMdd") & ".mbu"}, left)
     End Sub
 
-    ' Job 39
     <Fact>
     Public Sub Network_CopiesTheDataRewritesLogPathsAndRestarts()
         App.Start()

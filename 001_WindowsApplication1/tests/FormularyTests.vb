@@ -2,7 +2,7 @@ Imports System.Reflection
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 6-10 and 14: open, edit, clear, save and delete formulary items from the main window, and
+''' Open, edit, clear, save and delete formulary items from the main window, and
 ''' the data-field menu. Each test starts the program on a fresh data folder holding two items.
 ''' </summary>
 Public Class FormularyTests
@@ -53,7 +53,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job6_OpenItem_FillsFieldsLabelAndCanvas()
+    Public Sub OpenItem_FillsFieldsLabelAndCanvas()
         main = App.Start()
         App.Open(1)
         Ui.Run(Sub()
@@ -77,7 +77,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job7_EditField_CanvasFollowsAndF12AddsAutoText()
+    Public Sub EditField_CanvasFollowsAndF12AddsAutoText()
         main = App.Start()
         App.Open(1)
         Ui.Answer("frmAutoText", Sub(f)
@@ -96,7 +96,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job7_LockedField_LowUserCannotEdit()
+    Public Sub LockedField_LowUserCannotEdit()
         App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge) VALUES ('LOWU', 'Low', 'User', ' ', 'pw', 'LOW', ?)", Now)
         App.Execute("UPDATE tblRights SET Low = 'Edit' WHERE Name = 'Data Fields'")
         App.Execute("UPDATE tblLocks SET Locked = 1 WHERE Label = 'Line2'")
@@ -110,7 +110,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job8_Clear_EmptiesFields()
+    Public Sub Clear_EmptiesFields()
         main = App.Start()
         App.Open(1)
         Ui.Run(Sub()
@@ -123,7 +123,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job9_Save_NewAndOverwrite()
+    Public Sub Save_NewAndOverwrite()
         main = App.Start()
         Ui.Answer("frmSave", Sub(f)
                                  Dim save = CType(f, frmSave)
@@ -154,7 +154,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job9_Save_DefaultLabelAndPatternForSeveral()
+    Public Sub Save_DefaultLabelAndPatternForSeveral()
         main = App.Start()
         Ui.Answer("frmSave", Sub(f) CType(f, frmSave).Button2.PerformClick())
         Ui.Run(Sub()
@@ -168,7 +168,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job9_Save_SeveralWithNoneMarkedIsRefused()
+    Public Sub Save_SeveralWithNoneMarkedIsRefused()
         main = App.Start()
         Ui.Answer("frmSave", AddressOf PressBoxUnder)
         Ui.Run(Sub()
@@ -186,7 +186,7 @@ Public Class FormularyTests
     <InlineData("Last", "MM/dd/yyyy")>
     <InlineData("Off", "MM/dd/yyyy")>
     <InlineData("Today Plus", "MM/yyyy")>
-    Public Sub Job6_OpenItem_ExpiryFollowsDateCalc(ByVal calc As String, ByVal format As String)
+    Public Sub OpenItem_ExpiryFollowsDateCalc(ByVal calc As String, ByVal format As String)
         App.Execute("UPDATE tblSettings SET DateCalc = ?, Days = 2, Months = 1, Years = 1, ""Date"" = ?", calc, format)
         main = App.Start()
         Ui.Run(Sub() main.dtpExpDate.Value = #3/9/2029#)
@@ -204,13 +204,13 @@ Public Class FormularyTests
                End Sub)
     End Sub
 
-    ''' <summary>Job 10: delete one item, then two marked ones, in a workflow step, with their pattern rows.</summary>
+    ''' <summary>Delete one item, then two marked ones, in a workflow step, with their pattern rows.</summary>
     <Theory>
     <InlineData("Create", "tblLabel", "")>
     <InlineData("Pre-Check", "tblLabelApprove", "tblFieldDefApprove")>
     <InlineData("Print", "tblLabelPrint", "tblFieldDefPrint")>
     <InlineData("Report", "tblLog", "")>
-    Public Sub Job10_Delete_OneThenSeveral(ByVal stepName As String, ByVal table As String, ByVal defTable As String)
+    Public Sub Delete_OneThenSeveral(ByVal stepName As String, ByVal table As String, ByVal defTable As String)
         If table <> "tblLabel" Then
             App.Execute("INSERT INTO " & table & " (LabelID, Medication, Line2) VALUES (1, 'Aspirin', '81 mg'), (2, 'Heparin', '5000 units')")
             If table = "tblLog" Then App.Execute("UPDATE tblLog SET Approved = 1, Label = 'Medi-Dose Lid Label Laser - MD240/230 Series', Pattern = 'Pattern 1'")
@@ -242,7 +242,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job14_FieldMenu_RenameLockAndAddToLabel()
+    Public Sub FieldMenu_RenameLockAndAddToLabel()
         main = App.Start()
         App.Open(1)
         Ui.Answer("frmMenu", Sub(f)
@@ -287,7 +287,7 @@ Public Class FormularyTests
     End Sub
 
     <Fact>
-    Public Sub Job14_FieldMenu_OnlyHighRenamesAndLocks()
+    Public Sub FieldMenu_OnlyHighRenamesAndLocks()
         App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, PasswordAge) VALUES ('MED', 'Med', 'User', ' ', 'pw', 'MEDIUM', ?)", Now)
         main = App.Start("MED", "pw")
         Dim enabled As Boolean() = Nothing

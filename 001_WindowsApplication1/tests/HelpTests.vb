@@ -3,7 +3,7 @@ Imports System.ComponentModel
 Imports System.Reflection
 
 ''' <summary>
-''' Jobs 44-47: the help menu, the Show Me! walkthroughs, the introduction tour and the advert link;
+''' The help menu, the Show Me! walkthroughs, the introduction tour and the advert link;
 ''' and the step bounds they rest on. Under Mono 6.8 Process.Start of an address finds no viewer and
 ''' throws Win32Exception, so no browser is started and nothing is left running.
 ''' </summary>
@@ -31,7 +31,7 @@ Public Class HelpTests
     End Sub
 
     <Fact>
-    Public Sub Job44_HelpMenu_AboutDocumentationSupportShowMe()
+    Public Sub HelpMenu_AboutDocumentationSupportShowMe()
         Dim main = App.Start()
         Dim failures As New List(Of Exception)
         Ui.Answer("frmHelp", Sub(f) CType(f, frmHelp).btnAbout.PerformClick())
@@ -65,7 +65,7 @@ Public Class HelpTests
     End Sub
 
     <Fact>
-    Public Sub Job45_ShowMe_StepsThroughAndOutlinesTheControls()
+    Public Sub ShowMe_StepsThroughAndOutlinesTheControls()
         Dim main = App.Start()
         Ui.Run(Sub()
                    main.Button9.PerformClick()
@@ -92,7 +92,7 @@ Public Class HelpTests
     End Sub
 
     <Fact>
-    Public Sub Job45_ShowMe_OutlinesAControlOnAnotherForm()
+    Public Sub ShowMe_OutlinesAControlOnAnotherForm()
         App.Execute("INSERT INTO tblShowMe (ID, Title, Process) VALUES (2, 'Use the tools', 1)")
         App.Execute("INSERT INTO tblShowMeSteps (ShowMeID, Step, Text, Button) VALUES (2, 1, 'Start', 'START'), (2, 2, 'Press Tools.', 'Button7'), (2, 3, 'Press Users.', 'frmTools.Button1'), (2, 4, 'Done', 'END')")
         Dim main = App.Start()
@@ -117,7 +117,7 @@ Public Class HelpTests
     End Sub
 
     <Fact>
-    Public Sub Job46_IntroTour_TenPagesAndNeverAgainClearsTheFlag()
+    Public Sub IntroTour_TenPagesAndNeverAgainClearsTheFlag()
         App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) VALUES ('NEW', 'New', 'User', ' ', 'pw', 'LOW', 1, 0, '2000-01-01 00:00:00', 5)")
         Dim pages As New List(Of String)
         Dim pictures As New List(Of Boolean)
@@ -149,7 +149,7 @@ Public Class HelpTests
     <Theory>
     <InlineData("DEMO", "Think Medi-Dose® and EPS® for all your pharmacy needs!" & vbCrLf & "www.ZalnoTra.example")>
     <InlineData("062964.MLT", "Medi-Dose® / EPS® -- Distributed by SelviNor®" & vbCrLf & "www.SelviNor.example")>
-    Public Sub Job47_AdvertFollowsTheLicenceLine(ByVal licence As String, ByVal text As String)
+    Public Sub AdvertFollowsTheLicenceLine(ByVal licence As String, ByVal text As String)
         Dim cfg = File.ReadAllLines(App.Data & "MILT30.cfg")
         cfg(5) = licence
         File.WriteAllLines(App.Data & "MILT30.cfg", cfg)

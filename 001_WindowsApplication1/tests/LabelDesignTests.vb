@@ -3,7 +3,7 @@ Imports WELRONEX.MetaDraw
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 15-18: the label canvas of the Create step. Stock, pattern and zoom; objects added with
+''' The label canvas of the Create step. Stock, pattern and zoom; objects added with
 ''' frmText, frmShape, an image, frmMenu's controlled-substance symbol and frmFunction; formatting
 ''' from the tool bar and frmColor; arranging and the object info; bar codes from frmBarCodeEdit.
 ''' Each change is checked in Main.lstFields and on MetaDraw1.
@@ -68,7 +68,7 @@ Public Class LabelDesignTests
     End Sub
 
     <Fact>
-    Public Sub Job15_StockPatternAndZoomFillTheCanvas()
+    Public Sub StockPatternAndZoomFillTheCanvas()
         Ui.Run(Sub()
                    Dim md = main.MetaDraw1
                    Assert.Equal("Medi-Dose Lid Label Laser - MD240/230 Series", main.cboTBLabel.Text)
@@ -106,7 +106,7 @@ Public Class LabelDesignTests
     End Sub
 
     <Fact>
-    Public Sub Job16_AddTextShapesImageAndControlledSymbol()
+    Public Sub AddTextShapesImageAndControlledSymbol()
         Ui.Answer("frmText", Sub(f)
                                  CType(f, frmText).txtText.Text = "Keep cold"
                                  CType(f, frmText).btnSave.PerformClick()
@@ -182,7 +182,7 @@ Public Class LabelDesignTests
     End Function
 
     <Fact>
-    Public Sub Job16_FontStyleColourAndAlignReachListAndCanvas()
+    Public Sub FontStyleColourAndAlignReachListAndCanvas()
         Ui.Run(Sub()
                    main.txtLine2.Text = "250 mg"
                    Dim name = Field("btnLabel2")
@@ -245,7 +245,7 @@ Public Class LabelDesignTests
     End Sub
 
     <Fact>
-    Public Sub Job16_RotateOrderDeleteAndNudge()
+    Public Sub RotateOrderDeleteAndNudge()
         ' btnTBRotate is hidden in the designer: a pattern row's Rotate turns the object.
         App.Execute("INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, BackColor, Align, ""Top"", ""Left"", Bottom, ""Right"", Rotate, ""Order"") " &
                     "VALUES (1, 'Shape', 'Rectangle', 'None', 0, 'Black', 'Yellow', 'None', 3, 3, 50, 100, 90, 7)")
@@ -312,7 +312,7 @@ Public Class LabelDesignTests
     End Sub
 
     <Fact>
-    Public Sub Job17_FunctionFieldsAndSettings()
+    Public Sub FunctionFieldsAndSettings()
         For Each fx In New String() {"LID", "QTY", "RND", "PID"}
             Dim name = fx
             Ui.Answer("frmFunction", Sub(f) Ui.Click(f.Controls.Find("btn" & name, True)(0)))
@@ -382,7 +382,7 @@ Public Class LabelDesignTests
     End Function
 
     <Fact>
-    Public Sub Job18_BarCodeIsSavedAndRenderedWithTheGoodMarker()
+    Public Sub BarCodeIsSavedAndRenderedWithTheGoodMarker()
         Ui.Run(Sub() main.txtLine1.Text = "AMOX 250")
         DefineBarCode("Code 39")
         Assert.Equal("Code 39", App.Scalar("SELECT Type FROM tblMyBarCodes WHERE PatternID=1"))

@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 11-13: look up a drug in the formulary or the NDC table by text or by a scanned bar code
+''' Look up a drug in the formulary or the NDC table by text or by a scanned bar code
 ''' (frmLookup, AIscan), the lookup mapping and AI definitions (frmLookupSettings, frmAI), and
 ''' bringing a newer NDC database over the local one (frmUpdateNDC, CheckNDC at start-up).
 ''' </summary>
@@ -71,7 +71,7 @@ Public Class LookupTests
     End Function
 
     <Fact>
-    Public Sub Job11_LookupByText_FormularyAndNdc()
+    Public Sub LookupByText_FormularyAndNdc()
         main = App.Start()
         Dim rows As Integer
         Lookup(0, "hepar", Sub(look)
@@ -98,7 +98,7 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub Job11_LookupByScan_Gs1InFormularyAndManufacturerCodeInNdc()
+    Public Sub LookupByScan_Gs1InFormularyAndManufacturerCodeInNdc()
         ' As shipped, the scan's Batch/Lot is what is searched for.
         main = App.Start()
         Dim split As String = Nothing
@@ -146,7 +146,7 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub Job12_LookupSettings_MapFirmToDirections()
+    Public Sub LookupSettings_MapFirmToDirections()
         main = App.Start()
         Ui.Answer("frmLookupSettings", Sub(f)
                                            Dim settings = CType(f, frmLookupSettings)
@@ -165,7 +165,7 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub Job12_AI_AddSaveDelete_FactoryProtected()
+    Public Sub AI_AddSaveDelete_FactoryProtected()
         main = App.Start()
         Dim factoryLocked As Boolean
         Dim saved As New List(Of Object)
@@ -205,7 +205,7 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub Job13_CheckNdc_CopiesNewerNetworkCopyAtStart()
+    Public Sub CheckNdc_CopiesNewerNetworkCopyAtStart()
         NetworkCopy(#1/1/2020#)
         main = App.Start()
         Assert.Contains(Ui.Messages, Function(m) m.StartsWith("The Network NDC Database is newer"))
@@ -216,7 +216,7 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub Job13_UpdateNdc_FromNetwork()
+    Public Sub UpdateNdc_FromNetwork()
         NetworkCopy(#1/1/1990#)
         main = App.Start()
         Assert.DoesNotContain(Ui.Messages, Function(m) m.StartsWith("The Network NDC Database is newer"))
@@ -235,7 +235,7 @@ Public Class LookupTests
     End Sub
 
     <Fact>
-    Public Sub Job13_UpdateNdc_FromChosenFileIsStampedToday()
+    Public Sub UpdateNdc_FromChosenFileIsStampedToday()
         main = App.Start()
         Dim chosen = App.Data & "new" & Path.DirectorySeparatorChar & "MDNDC.mdb"
         Directory.CreateDirectory(Path.GetDirectoryName(chosen))

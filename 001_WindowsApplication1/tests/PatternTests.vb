@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 19-21: saving, renaming, deleting and defaulting patterns (frmSavePattern, frmDefault),
+''' Saving, renaming, deleting and defaulting patterns (frmSavePattern, frmDefault),
 ''' installing one from the library MILT30.mpd (frmPattern, frmPatternInstall), and turning label
 ''' stocks on and off (frmLabels), each from the main window after login.
 ''' </summary>
@@ -37,7 +37,7 @@ Public Class PatternTests
     End Sub
 
     <Fact>
-    Public Sub Job19_SaveAsDefaultReopenOverwriteAndDelete()
+    Public Sub SaveAsDefaultReopenOverwriteAndDelete()
         ' A changed Pattern 1: a rectangle and a bold dose.
         Ui.Answer("frmShape", Sub(f) CType(f, frmShape).btnRectangle.PerformClick())
         Ui.Run(Sub()
@@ -131,7 +131,7 @@ Public Class PatternTests
     End Sub
 
     <Fact>
-    Public Sub Job20_InstallPatternFromTheLibrary()
+    Public Sub InstallPatternFromTheLibrary()
         InTools(Sub(t) t.Button8.PerformClick())
         Dim browser As frmPattern = Nothing
         Ui.Run(Sub()
@@ -182,7 +182,7 @@ Public Class PatternTests
     End Sub
 
     <Fact>
-    Public Sub Job21_LabelsActivateAndDeactivateStocks()
+    Public Sub LabelsActivateAndDeactivateStocks()
         App.Execute("INSERT INTO tblLabelDef (ID, Name, FileName, Notes, Active, Qty) VALUES (2, 'Test Stock', 'MDLLL', 'A second stock.', 0, 1)")
         Ui.Run(Sub() Assert.Equal(1, main.cboTBLabel.Items.Count))
         Dim toggle = Sub(active As Boolean)

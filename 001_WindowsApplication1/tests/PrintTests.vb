@@ -2,7 +2,7 @@ Imports WindowsApplication1
 Imports System.Linq
 
 ''' <summary>
-''' Jobs 22-24 and 26: print a label to the PDF queue from the Create step and from the Print queue,
+''' Print a label to the PDF queue from the Create step and from the Print queue,
 ''' preview it, align the stock and check packaged against manufacturer expiry; and the rules
 ''' under them (CreateLabelQty's rows and page filling).
 ''' </summary>
@@ -102,7 +102,7 @@ Public Class PrintTests
     End Function
 
     <Fact>
-    Public Sub Job22_PrintFromCreate_GivesAPdfPageLogRowAndImages()
+    Public Sub PrintFromCreate_GivesAPdfPageLogRowAndImages()
         main = App.Start()
         App.Open(1)
         AnswerPrint(3, 1, "btnPrint")
@@ -118,7 +118,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Job22_PrintFromThePrintQueue_PrintsAndEmptiesTheQueue()
+    Public Sub PrintFromThePrintQueue_PrintsAndEmptiesTheQueue()
         main = App.Start()
         App.Open(1)
         AnswerPrint(1, 0, "Button4")
@@ -138,7 +138,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Job23_Preview_ShowsThePageThenReturnsToThePrintMenu()
+    Public Sub Preview_ShowsThePageThenReturnsToThePrintMenu()
         main = App.Start()
         App.Open(1)
         Dim shown As Bitmap = Nothing
@@ -169,7 +169,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Job24_Align_SavesTheOffsetAndShiftsTheNextPrint()
+    Public Sub Align_SavesTheOffsetAndShiftsTheNextPrint()
         main = App.Start()
         App.Open(1)
         AnswerPrint(1, 0, "btnPrint")
@@ -195,7 +195,7 @@ Public Class PrintTests
     <InlineData("2030-01-02", "2030-01-01", True)>
     <InlineData("2030-01-01", "2030-01-01", False)>
     <InlineData("2029-12-31", "2030-01-01", False)>
-    Public Sub Job26_ExpiryLaterThanTheMakersBlocksThePrint(ByVal expiry As String, ByVal maker As String, ByVal blocked As Boolean)
+    Public Sub ExpiryLaterThanTheMakersBlocksThePrint(ByVal expiry As String, ByVal maker As String, ByVal blocked As Boolean)
         App.Execute("UPDATE tblSettings SET MFGDate='Y'")
         main = App.Start()
         App.Open(1)
@@ -219,7 +219,7 @@ Public Class PrintTests
     End Sub
 
     <Fact>
-    Public Sub Job26_ExpiryCheck_CorrectedDatesLetThePrintGo()
+    Public Sub ExpiryCheck_CorrectedDatesLetThePrintGo()
         App.Execute("UPDATE tblSettings SET MFGDate='Y'")
         main = App.Start()
         App.Open(1)

@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 41-43: the pumps edition (cfg licence line 092992.MLT) registers pumps, verifies channels
+''' The pumps edition (cfg licence line 092992.MLT) registers pumps, verifies channels
 ''' and keeps its settings; and the scan rules under them (tblPumpSettings checks, verify branches).
 ''' </summary>
 Public Class PumpTests
@@ -26,7 +26,7 @@ Public Class PumpTests
     End Sub
 
     <Fact>
-    Public Sub Job41_NewPump_RegistersEachChannel()
+    Public Sub NewPump_RegistersEachChannel()
         Dim main = App.Start()
         Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).Button1.PerformClick())
         Ui.Answer("frmPumpNew", Sub(f)
@@ -64,7 +64,7 @@ Public Class PumpTests
     End Sub
 
     <Fact>
-    Public Sub Job42_VerifyChannel_WritesTheLogRow()
+    Public Sub VerifyChannel_WritesTheLogRow()
         TwoChannelPump()
         Dim main = App.Start()
         Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).Button2.PerformClick())
@@ -103,7 +103,7 @@ Public Class PumpTests
     End Sub
 
     <Fact>
-    Public Sub Job43_PumpSettings_Saved()
+    Public Sub PumpSettings_Saved()
         Dim main = App.Start()
         Ui.Answer("frmPumps", Sub(f) CType(f, frmPumps).Button3.PerformClick())
         Ui.Answer("frmPumpSettings", Sub(f)
@@ -126,7 +126,7 @@ Public Class PumpTests
         Assert.True(Ui.Get(Function() main.blnVerify))
     End Sub
 
-    ' Job 42 during printing: with verify-on-print set, WriteLog asks for the channel check; a
+    ' A channel check during printing: with verify-on-print set, WriteLog asks for the channel check; a
     ' cancelled check is logged as not verified.
     <Fact>
     Public Sub VerifyOnPrint_AsksForTheCheckAndLogsACancel()

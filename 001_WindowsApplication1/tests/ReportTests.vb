@@ -2,7 +2,7 @@ Imports WindowsApplication1
 Imports CrystalDecisions.CrystalReports.Engine
 
 ''' <summary>
-''' Jobs 28-30, the Report step: the print log in the tree with each row's saved label images,
+''' The Report step: the print log in the tree with each row's saved label images,
 ''' Show Errors and sorting; frmFilter by a field value or a date range; frmReportList's preview
 ''' and print of the filtered, sorted log under the user's field names.
 ''' </summary>
@@ -80,7 +80,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job28_SelectingALogRowShowsItsFieldsAndSavedLabelImages()
+    Public Sub SelectingALogRowShowsItsFieldsAndSavedLabelImages()
         ' LoadLogImages draws a region only when its Top is not 0 (Main.FormularySelect.vb:219-290); the seed stock's
         ' label and log label 1 start at 0, so here the stock's regions sit lower on the sheet.
         App.Execute("UPDATE tblLabelDef SET Label1Top = 8, Log1Top = 8, Log2Top = 56")
@@ -119,7 +119,7 @@ Public Class ReportTests
     End Sub
 
     <Fact>
-    Public Sub Job29_FilterByAValueThenClearRestoresAllRows()
+    Public Sub FilterByAValueThenClearRestoresAllRows()
         Dim main = OpenReport()
         Filter(main, Sub(f)
                          f.CheckBox1.Checked = True
@@ -191,7 +191,7 @@ Public Class ReportTests
     End Function
 
     <Fact>
-    Public Sub Job30_PreviewShowsFilteredSortedRowsUnderTheUsersNamesAndPrintGoesToThePdfQueue()
+    Public Sub PreviewShowsFilteredSortedRowsUnderTheUsersNamesAndPrintGoesToThePdfQueue()
         App.Execute("UPDATE tblFields SET Line1 = 'Drug' WHERE Type = 'Names'")
         Dim main = OpenReport()
         Filter(main, Sub(f)

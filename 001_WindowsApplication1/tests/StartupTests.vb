@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 1 to 3: the program starts on its data folder (and moves the data there on a first run),
+''' The program starts on its data folder (and moves the data there on a first run),
 ''' shows the login, applies the password policy of tblSettings, and the idle time-out logs out.
 ''' </summary>
 Public Class StartupTests

@@ -1,7 +1,7 @@
 Imports WindowsApplication1
 
 ''' <summary>
-''' Jobs 4 and 5: the workflow tabs switch the step and its tree, and the sort boxes are kept per
+''' The workflow tabs switch the step and its tree, and the sort boxes are kept per
 ''' user and step.
 ''' </summary>
 Public Class WorkflowTests
