@@ -15,7 +15,7 @@ Partial Public Class Main
         ' The object at order 1 is never rotated.
         If MetaDraw1.ObjNumber = 1 Then Exit Sub
 
-        MetaDraw1.Action(Actions.Rotate)
+        MetaDraw1.Action(Actions.RotateRight)
 
         ' The angle cycles 0, 90, 180, 270 and then back to 0. The bounds are read again because a
         ' quarter turn swaps width and height.
@@ -51,9 +51,9 @@ Partial Public Class Main
         MetaDraw1.ObjNumber = 1
         intBottom = MetaDraw1.Current
         MetaDraw1.Current = intCurrent
-        MetaDraw1.Action(Actions.SendBackward)
+        MetaDraw1.Action(Actions.OneDown)
         MetaDraw1.Current = intBottom
-        MetaDraw1.Action(Actions.SendBackward)
+        MetaDraw1.Action(Actions.OneDown)
 
         ' One move changes the order of two objects, so every field's Order is read again. The
         ' selection is restored afterwards.
@@ -74,7 +74,7 @@ Partial Public Class Main
 
         Dim intCurrent As Integer = MetaDraw1.Current
 
-        MetaDraw1.Action(Actions.BringForward)
+        MetaDraw1.Action(Actions.OneUp)
 
         ' As with send back, every stored Order is refreshed because the swap affects a neighbour
         ' too.
@@ -254,14 +254,14 @@ Partial Public Class Main
                 ' starts unrotated.
                 Select Case lstFields(i).Rotate
                     Case 90
-                        MetaDraw1.Action(Actions.Rotate)
+                        MetaDraw1.Action(Actions.RotateRight)
                     Case 180
-                        MetaDraw1.Action(Actions.Rotate)
-                        MetaDraw1.Action(Actions.Rotate)
+                        MetaDraw1.Action(Actions.RotateRight)
+                        MetaDraw1.Action(Actions.RotateRight)
                     Case 270
-                        MetaDraw1.Action(Actions.Rotate)
-                        MetaDraw1.Action(Actions.Rotate)
-                        MetaDraw1.Action(Actions.Rotate)
+                        MetaDraw1.Action(Actions.RotateRight)
+                        MetaDraw1.Action(Actions.RotateRight)
+                        MetaDraw1.Action(Actions.RotateRight)
                 End Select
                 Exit For
 

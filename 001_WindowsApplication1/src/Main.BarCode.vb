@@ -358,8 +358,8 @@ Errtrap:
         f.Filter = "Image Files(*.BMP;*.GIF;*.JPG;*.PNG;*.EMF)|*.BMP;*.JPG;*.GIF;*.PNG;*.EMF"
         ' Cancelling adds nothing, but the pattern is still marked as needing a save.
         If f.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            MetaDraw1.LoadPicture(f.FileName, PictureSource.mdSourceFile)
-            MetaDraw1.AddObject(ObjectTypes.mdObjImage, New Point(10, 10))
+            MetaDraw1.LoadPicture(f.FileName, PictureSource.PictureImage)
+            MetaDraw1.AddObject(ObjectTypes.Image, New Point(10, 10))
             ' Built after AddObject so the bounds and ObjNumber belong to the new image. Adding it
             ' to lstFields keeps it with the pattern.
             Dim fd As New FieldDef(MetaDraw1.Current, 0, intSelectedPatternID, "Image", f.FileName.ToString, "None", 0, "Black", "White", False, False, False, "None", MetaDraw1.ObjTop, MetaDraw1.ObjLeft, MetaDraw1.ObjBottom, MetaDraw1.ObjRight, 0, MetaDraw1.ObjNumber, 0, 0)
@@ -402,7 +402,7 @@ Errtrap:
         For Each dr In ds.Tables("tblLabelDef").Rows
             strName = dr("FileName")
             strSelectedLabel = strEXEPath & "Resource\" & strName & ".bmp"
-            MetaDraw1.LoadPicture(strSelectedLabel, PictureSource.mdSourceAuto, PictureType.mdTypeBitmap)
+            MetaDraw1.LoadPicture(strSelectedLabel, PictureSource.Picture, PictureType.Bitmap)
             ' Read after LoadPicture so it holds the background picture's object.
             PatternIDCurrent = MetaDraw1.Current
             intQtyPerPage = dr("Qty")

@@ -407,7 +407,7 @@ Partial Class Main
         Me.MetaDraw2.Name = "MetaDraw2"
         Me.MetaDraw2.Size = New System.Drawing.Size(94, 38)
         Me.MetaDraw2.TabIndex = 8
-        Me.MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Middle
+        Me.MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Center
         Me.MetaDraw2.Visible = False
         '
         'tlpWorkArea
@@ -2157,7 +2157,7 @@ Partial Class Main
         Me.MetaDraw1.Anchor = CType((((System.Windows.Forms.AnchorStyles.Top Or System.Windows.Forms.AnchorStyles.Bottom) _
                     Or System.Windows.Forms.AnchorStyles.Left) _
                     Or System.Windows.Forms.AnchorStyles.Right), System.Windows.Forms.AnchorStyles)
-        Me.MetaDraw1.EditMode = WELRONEX.MetaDraw.EditMode.Hand
+        Me.MetaDraw1.EditMode = WELRONEX.MetaDraw.EditMode.Select
         Me.MetaDraw1.FillColor = System.Drawing.Color.Gray
         Me.MetaDraw1.Location = New System.Drawing.Point(1, 123)
         Me.MetaDraw1.Margin = New System.Windows.Forms.Padding(1)
@@ -2167,7 +2167,7 @@ Partial Class Main
         Me.MetaDraw1.Size = New System.Drawing.Size(301, 256)
         Me.MetaDraw1.TabIndex = 2
         Me.MetaDraw1.TabStop = False
-        Me.MetaDraw1.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Middle
+        Me.MetaDraw1.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Center
         '
         'tlpWorkLeft
         '

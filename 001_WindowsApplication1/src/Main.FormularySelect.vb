@@ -123,19 +123,19 @@ Partial Public Class Main
                     ' centre. With top 100, bottom 160 and right 300, the point is (305, 118). The
                     ' "/" gives a Double that rounds to even when made an Integer, so top 100 and
                     ' bottom 161 also give 118.
-                    MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(GetQtyLocation("Label1Right", datRows.Item("Label")) + 5, (((GetQtyLocation("Label1Bottom", datRows.Item("Label"))) - GetQtyLocation("Label1Top", datRows.Item("Label"))) / 2) + GetQtyLocation("Label1Top", datRows.Item("Label")) - 12))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(GetQtyLocation("Label1Right", datRows.Item("Label")) + 5, (((GetQtyLocation("Label1Bottom", datRows.Item("Label"))) - GetQtyLocation("Label1Top", datRows.Item("Label"))) / 2) + GetQtyLocation("Label1Top", datRows.Item("Label")) - 12))
                     MetaDraw1.Text = "x " & datRows.Item("QtyLabel")
                     MetaDraw1.FontSize = 15
                     MetaDraw1.FontName = "Arial"
                     MetaDraw1.TextColor = GetSystemColor("Dark Gray")
                     ' Each AddObject is followed by its own Text and font settings. Keep them
                     ' directly after it and in this order.
-                    MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(GetQtyLocation("Log1Right", datRows.Item("Label")) + 5, (((GetQtyLocation("Log1Bottom", datRows.Item("Label"))) - GetQtyLocation("Log1Top", datRows.Item("Label"))) / 2) + GetQtyLocation("Log1Top", datRows.Item("Label")) - 12))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(GetQtyLocation("Log1Right", datRows.Item("Label")) + 5, (((GetQtyLocation("Log1Bottom", datRows.Item("Label"))) - GetQtyLocation("Log1Top", datRows.Item("Label"))) / 2) + GetQtyLocation("Log1Top", datRows.Item("Label")) - 12))
                     MetaDraw1.Text = "x " & datRows.Item("QtyLog1")
                     MetaDraw1.FontSize = 15
                     MetaDraw1.FontName = "Arial"
                     MetaDraw1.TextColor = GetSystemColor("Dark Gray")
-                    MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(GetQtyLocation("Log2Right", datRows.Item("Label")) + 5, ((GetQtyLocation("Log2Bottom", datRows.Item("Label")) - GetQtyLocation("Log2Top", datRows.Item("Label"))) / 2) + GetQtyLocation("Log2Top", datRows.Item("Label")) - 12))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(GetQtyLocation("Log2Right", datRows.Item("Label")) + 5, ((GetQtyLocation("Log2Bottom", datRows.Item("Label")) - GetQtyLocation("Log2Top", datRows.Item("Label"))) / 2) + GetQtyLocation("Log2Top", datRows.Item("Label")) - 12))
                     MetaDraw1.Text = "x " & datRows.Item("QtyLog2")
                     MetaDraw1.FontSize = 15
                     MetaDraw1.FontName = "Arial"
@@ -220,15 +220,15 @@ Partial Public Class Main
                 'loadpicture only if fields have not been imported
                 If strImported = "NO" Then
                     'open milt file and load in report open form
-                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L1.milt", PictureSource.FromFile)
-                    MetaDraw1.AddObject(ObjectTypes.moDevice, New System.Drawing.Point(datRows.Item("Label1Left"), datRows.Item("Label1Top")))
+                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L1.milt", PictureSource.PictureImage)
+                    MetaDraw1.AddObject(ObjectTypes.Image, New System.Drawing.Point(datRows.Item("Label1Left"), datRows.Item("Label1Top")))
                     MetaDraw1.ObjSelected = False
                 End If
 
                 'if there is no label 2 place quantity of label here
                 If datRows.Item("Label2Top") = 0 Then
                     'add a text box to each label starting at right of the label and 12 above the centerline
-                    MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(datRows.Item("Label1Right") + 5, ((datRows.Item("Label1Bottom") - datRows.Item("Label1Top")) / 2) + datRows.Item("Label1Top") - 12))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(datRows.Item("Label1Right") + 5, ((datRows.Item("Label1Bottom") - datRows.Item("Label1Top")) / 2) + datRows.Item("Label1Top") - 12))
                     'set text to quantity
                     MetaDraw1.Text = "x " & QtyLabel
                     'format quantity to 15 pt arial dark gray
@@ -242,11 +242,11 @@ Partial Public Class Main
             If datRows.Item("Label2Top") <> 0 Then
                 If strImported = "NO" Then
                     'open milt file and load in report open form
-                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L2.milt", PictureSource.FromFile)
-                    MetaDraw1.AddObject(ObjectTypes.moDevice, New System.Drawing.Point(datRows.Item("Label2Left"), datRows.Item("Label2Top")))
+                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L2.milt", PictureSource.PictureImage)
+                    MetaDraw1.AddObject(ObjectTypes.Image, New System.Drawing.Point(datRows.Item("Label2Left"), datRows.Item("Label2Top")))
                     MetaDraw1.ObjSelected = False
                 End If
-                MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(datRows.Item("Label2Right") + 5, ((datRows.Item("Label2Bottom") - datRows.Item("Label2Top")) / 2) + datRows.Item("Label2Top") - 12))
+                MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(datRows.Item("Label2Right") + 5, ((datRows.Item("Label2Bottom") - datRows.Item("Label2Top")) / 2) + datRows.Item("Label2Top") - 12))
                 MetaDraw1.Text = "x " & QtyLabel
                 'format quantity to 15 pt arial dark gray
                 MetaDraw1.FontSize = 15
@@ -256,24 +256,24 @@ Partial Public Class Main
             If datRows.Item("Log1Top") <> 0 Then
                 If strImported = "NO" Then
                     'open milt file and load in report open form
-                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L3.milt", PictureSource.FromFile)
-                    MetaDraw1.AddObject(ObjectTypes.moDevice, New System.Drawing.Point(datRows.Item("Log1Left"), datRows.Item("Log1Top")))
+                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L3.milt", PictureSource.PictureImage)
+                    MetaDraw1.AddObject(ObjectTypes.Image, New System.Drawing.Point(datRows.Item("Log1Left"), datRows.Item("Log1Top")))
                     MetaDraw1.ObjSelected = False
                 End If
-                MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(datRows.Item("Log1Right") + 5, ((datRows.Item("Log1Bottom") - datRows.Item("Log1Top")) / 2) + datRows.Item("Log1Top") - 12))
+                MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(datRows.Item("Log1Right") + 5, ((datRows.Item("Log1Bottom") - datRows.Item("Log1Top")) / 2) + datRows.Item("Log1Top") - 12))
                 MetaDraw1.Text = "x " & QtyLog1
                 'format quantity to 15 pt arial dark gray
                 MetaDraw1.FontSize = 15
                 MetaDraw1.FontName = "Arial"
                 MetaDraw1.TextColor = GetSystemColor("Dark Gray")
                 If datRows.Item("Log2Top") = 0 Then
-                    MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(1, datRows.Item("Log1Bottom") + 3))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(1, datRows.Item("Log1Bottom") + 3))
                     MetaDraw1.Text = strBy & strAppBy & " " & strAppOn
                     MetaDraw1.FontSize = 8
                     MetaDraw1.FontName = "Arial"
                     MetaDraw1.TextColor = GetSystemColor("Dark Gray")
                     If strBy = "Rejected: " Then
-                        MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(1, datRows.Item("Log1Bottom") + 15))
+                        MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(1, datRows.Item("Log1Bottom") + 15))
                         MetaDraw1.Text = strRejectedReason & " - " & strRejectedComment
                         MetaDraw1.FontSize = 8
                         MetaDraw1.FontName = "Arial"
@@ -284,23 +284,23 @@ Partial Public Class Main
             If datRows.Item("Log2Top") <> 0 Then
                 If strImported = "NO" Then
                     'open milt file and load in report open form
-                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L4.milt", PictureSource.FromFile)
-                    MetaDraw1.AddObject(ObjectTypes.moDevice, New System.Drawing.Point(datRows.Item("Log2Left"), datRows.Item("Log2Top")))
+                    MetaDraw1.LoadPicture(strPathNet & "Log\" & LabelID & "L4.milt", PictureSource.PictureImage)
+                    MetaDraw1.AddObject(ObjectTypes.Image, New System.Drawing.Point(datRows.Item("Log2Left"), datRows.Item("Log2Top")))
                     MetaDraw1.ObjSelected = False
                 End If
-                MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(datRows.Item("Log2Right") + 5, ((datRows.Item("Log2Bottom") - datRows.Item("Log2Top")) / 2) + datRows.Item("Log2Top") - 12))
+                MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(datRows.Item("Log2Right") + 5, ((datRows.Item("Log2Bottom") - datRows.Item("Log2Top")) / 2) + datRows.Item("Log2Top") - 12))
                 MetaDraw1.Text = "x " & QtyLog2
                 'format quantity to 15 pt arial dark gray
                 MetaDraw1.FontSize = 15
                 MetaDraw1.FontName = "Arial"
                 MetaDraw1.TextColor = GetSystemColor("Dark Gray")
-                MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(1, datRows.Item("Log2Bottom") + 3))
+                MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(1, datRows.Item("Log2Bottom") + 3))
                 MetaDraw1.Text = strBy & strAppBy & " " & strAppOn
                 MetaDraw1.FontSize = 8
                 MetaDraw1.FontName = "Arial"
                 MetaDraw1.TextColor = GetSystemColor("Dark Gray")
                 If strBy = "Rejected: " Then
-                    MetaDraw1.AddObject(ObjectTypes.moTextBox, New System.Drawing.Point(1, datRows.Item("Log2Bottom") + 15))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New System.Drawing.Point(1, datRows.Item("Log2Bottom") + 15))
                     MetaDraw1.Text = strRejectedReason & " - " & strRejectedComment
                     MetaDraw1.FontSize = 8
                     MetaDraw1.FontName = "Arial"

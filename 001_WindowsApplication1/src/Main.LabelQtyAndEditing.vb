@@ -289,10 +289,10 @@ Partial Public Class Main
         Dim lngCount As Int16
         ' The bounds checks below may undo up to four steps in one change.
         MetaDraw1.UndoLevels = 5
-        If e.Type = WELRONEX.MetaDraw.ChangeType.ChangeObjSize Then
+        If e.Type = WELRONEX.MetaDraw.ChangeType.Resized Then
             blnPromptSavePattern = True
             ' Freehand objects are resized without a bounds check and also take the new font size.
-            If MetaDraw1.ObjType = WELRONEX.MetaDraw.ObjectTypes.otFreehand Then
+            If MetaDraw1.ObjType = WELRONEX.MetaDraw.ObjectTypes.Polyline Then
                 For lngCount = 0 To lstFields.Count - 1
                     If lstFields(lngCount).CurrentID = MetaDraw1.Current Then
                         lstFields(lngCount).Top = MetaDraw1.ObjTop
@@ -357,7 +357,7 @@ Partial Public Class Main
                     End If
                 Next
             End If
-        ElseIf e.Type = WELRONEX.MetaDraw.ChangeType.ChangeObjPos Then
+        ElseIf e.Type = WELRONEX.MetaDraw.ChangeType.Moved Then
             blnPromptSavePattern = True
             For lngCount = 0 To lstFields.Count - 1
                 If lstFields(lngCount).CurrentID = MetaDraw1.Current Then
@@ -398,7 +398,7 @@ Partial Public Class Main
                     End If
                 End If
             Next
-        ElseIf e.Type = WELRONEX.MetaDraw.ChangeType.ChangeObjText Then
+        ElseIf e.Type = WELRONEX.MetaDraw.ChangeType.Changed Then
             blnPromptSavePattern = True
             For lngCount = 0 To lstFields.Count - 1
                 If lstFields(lngCount).CurrentID = MetaDraw1.Current Then
@@ -510,7 +510,7 @@ Partial Public Class Main
                 Else
                     MetaDraw1.LoadPicture(strEXEPath & "Resource\BC\BarCodeBad.jpg")
                 End If
-                MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.otPicture, lstFields(lngCount).Left, lstFields(lngCount).Top, lstFields(lngCount).Right, lstFields(lngCount).Bottom)
+                MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Picture, lstFields(lngCount).Left, lstFields(lngCount).Top, lstFields(lngCount).Right, lstFields(lngCount).Bottom)
                 ' AddObject makes a new object, so the field must take the new ID. Otherwise later
                 ' moves and edits would not find it.
                 lstFields(lngCount).CurrentID = MetaDraw1.Current

@@ -33,7 +33,7 @@ Partial Public Class Main
         Select Case strMode
             Case "Report", "Post-Check"
                 MetaDraw1.Picture = Nothing
-                MetaDraw1.LoadPicture(strSelectedLabel, PictureSource.File, PictureType.mdMetaFile)
+                MetaDraw1.LoadPicture(strSelectedLabel, PictureSource.Picture, PictureType.Metafile)
                 Exit Sub
             Case "Print"
                 strTableName = "tblFieldDefPrint"
@@ -56,9 +56,9 @@ Partial Public Class Main
         DatAdapter = New OleDbDataAdapter("SELECT * FROM " & strTableName & " WHERE PatternID = " & CStr(intPattern) & " ORDER BY [Order];", conn)
         dsPatternFields = New DataSet
 
-        MetaDraw1.TextVAlign = TextVAlign.mdTopVert
+        MetaDraw1.TextVAlign = TextVAlign.Top
         ' The label picture is loaded before any field objects are added.
-        MetaDraw1.LoadPicture(strSelectedLabel, PictureSource.File, PictureType.mdMetaFile)
+        MetaDraw1.LoadPicture(strSelectedLabel, PictureSource.Picture, PictureType.Metafile)
 
         ' The rows are filled under the name tblFieldDef whatever table they came from, so the
         ' loop below reads one name in every mode.
@@ -80,14 +80,14 @@ Partial Public Class Main
 
                     ' The x point is the edge or centre the text aligns to, as set by the
                     ' alignment chosen above.
-                    MetaDraw1.AddObject(ObjectTypes.mdText, New Point(intAlign, dr.Item("Top")))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New Point(intAlign, dr.Item("Top")))
                     Select Case dr.Item("Align")
                         Case "Left"
-                            MetaDraw1.TextHAlign = TextHAlign.mdLeftHoriz
+                            MetaDraw1.TextHAlign = TextHAlign.Left
                         Case "Center"
-                            MetaDraw1.TextHAlign = TextHAlign.mdCenterHoriz
+                            MetaDraw1.TextHAlign = TextHAlign.Center
                         Case "Right"
-                            MetaDraw1.TextHAlign = TextHAlign.mdRightHoriz
+                            MetaDraw1.TextHAlign = TextHAlign.Right
                     End Select
                     ' Data names the form input that supplies the text; btnLabel7, 8 and 14 are
                     ' formatted dates. btnLabel16 and btnLabel17 have no case, so such fields get
@@ -133,14 +133,14 @@ Partial Public Class Main
                     ' object unrotated.
                     Select Case dr.Item("Rotate")
                         Case 90
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 180
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 270
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                     End Select
 
                     'Assign the Font attributes
@@ -167,31 +167,31 @@ Partial Public Class Main
                     If Not blnBarSuccess Then
                         ' The file name joins Data and FontSize, e.g. Data X and FontSize 10 give
                         ' BarcodeBadX10.bmp.
-                        MetaDraw1.LoadPicture(strEXEPath & "Resource\BarcodeBad" & dr.Item("Data") & dr.Item("FontSize") & ".bmp", PictureSource.Resource)
+                        MetaDraw1.LoadPicture(strEXEPath & "Resource\BarcodeBad" & dr.Item("Data") & dr.Item("FontSize") & ".bmp", PictureSource.PictureImage)
                     Else
-                        MetaDraw1.LoadPicture(strEXEPath & "Resource\BarcodeGood" & dr.Item("Data") & dr.Item("FontSize") & ".bmp", PictureSource.Resource)
+                        MetaDraw1.LoadPicture(strEXEPath & "Resource\BarcodeGood" & dr.Item("Data") & dr.Item("FontSize") & ".bmp", PictureSource.PictureImage)
                     End If
                     ' The picture object takes the picture loaded just above, so the load has to
                     ' come first.
-                    MetaDraw1.AddObject(ObjectTypes.mdPicture, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                    MetaDraw1.AddObject(ObjectTypes.Picture, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
 
                     ' Barcode, image and shape entries get ID 0 and the selected pattern ID rather
                     ' than the row's own values.
                     FieldDef = New FieldDef(MetaDraw1.Current, 0, intSelectedPatternID, "BarCode", CStr(dr.Item("Data")), CStr(dr.Item("FontName")), CShort(dr.Item("FontSize")), CStr(dr.Item("FontColor")), "None", False, False, False, "Left", MetaDraw1.ObjTop, MetaDraw1.ObjLeft, MetaDraw1.ObjBottom, MetaDraw1.ObjRight, CShort(dr.Item("Rotate")), MetaDraw1.ObjNumber, 0, 0)
                     lstFields.Add(FieldDef)
                 Case "Image"
-                    MetaDraw1.LoadPicture(dr.Item("Data"), PictureSource.Resource)
-                    MetaDraw1.AddObject(ObjectTypes.mdPicture, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                    MetaDraw1.LoadPicture(dr.Item("Data"), PictureSource.PictureImage)
+                    MetaDraw1.AddObject(ObjectTypes.Picture, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                     Select Case dr.Item("Rotate")
                         Case 90
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 180
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 270
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                     End Select
 
                     FieldDef = New FieldDef(MetaDraw1.Current, 0, intSelectedPatternID, "Image", CStr(dr.Item("Data")), "None", 0, "Black", "White", False, False, False, "None", MetaDraw1.ObjTop, MetaDraw1.ObjLeft, MetaDraw1.ObjBottom, MetaDraw1.ObjRight, CShort(dr.Item("Rotate")), MetaDraw1.ObjNumber, 0, 0)
@@ -199,22 +199,22 @@ Partial Public Class Main
                 Case "Shape"
                     Select Case dr.Item("Data")
                         Case "Rectangle"
-                            MetaDraw1.AddObject(ObjectTypes.mdRect, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                            MetaDraw1.AddObject(ObjectTypes.Rectangle, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                         Case "Rounded Rectangle"
-                            MetaDraw1.AddObject(ObjectTypes.mdRRect, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                            MetaDraw1.AddObject(ObjectTypes.RoundRect, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                             ' The row's RoundX and RoundY are passed as the corner size of the
                             ' rounded rectangle.
                             points(0).X = CInt(dr.Item("RoundX"))
                             points(0).Y = CInt(dr.Item("RoundY"))
                             MetaDraw1.ObjSetParams(0, 1, points)
                         Case "Ellipse"
-                            MetaDraw1.AddObject(ObjectTypes.mdEllipse, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                            MetaDraw1.AddObject(ObjectTypes.Ellipse, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                         Case "Line"
-                            MetaDraw1.AddObject(ObjectTypes.mdLine, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                            MetaDraw1.AddObject(ObjectTypes.Line, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                         Case "Triangle"
-                            MetaDraw1.AddObject(ObjectTypes.mdTriangle, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                            MetaDraw1.AddObject(ObjectTypes.Triangle, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                         Case "Star"
-                            MetaDraw1.AddObject(ObjectTypes.mdStar, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
+                            MetaDraw1.AddObject(ObjectTypes.Star, CInt(dr.Item("Left")), CInt(dr.Item("Top")), CInt(dr.Item("Right")), CInt(dr.Item("Bottom")))
                     End Select
                     ' The line width is always 1; the template stores no width.
                     MetaDraw1.LineWidth = 1
@@ -224,14 +224,14 @@ Partial Public Class Main
                     MetaDraw1.FillColor = GetSystemColor(dr.Item("BackColor"))
                     Select Case dr.Item("Rotate")
                         Case 90
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 180
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 270
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                     End Select
 
                     FieldDef = New FieldDef(MetaDraw1.Current, 0, intSelectedPatternID, "Shape", CStr(dr.Item("Data")), "None", 0, CStr(dr.Item("FontColor")), CStr(dr.Item("BackColor")), False, False, False, "None", MetaDraw1.ObjTop, MetaDraw1.ObjLeft, MetaDraw1.ObjBottom, MetaDraw1.ObjRight, CShort(dr.Item("Rotate")), MetaDraw1.ObjNumber, 0, 0)
@@ -245,14 +245,14 @@ Partial Public Class Main
                         Case "Right"
                             intTextLeft = CShort(dr.Item("Right"))
                     End Select
-                    MetaDraw1.AddObject(ObjectTypes.mdText, New Point(intTextLeft, dr.Item("Top")))
+                    MetaDraw1.AddObject(ObjectTypes.Text, New Point(intTextLeft, dr.Item("Top")))
                     Select Case dr.Item("Align")
                         Case "Left"
-                            MetaDraw1.TextHAlign = TextHAlign.mdLeftHoriz
+                            MetaDraw1.TextHAlign = TextHAlign.Left
                         Case "Center"
-                            MetaDraw1.TextHAlign = TextHAlign.mdCenterHoriz
+                            MetaDraw1.TextHAlign = TextHAlign.Center
                         Case "Right"
-                            MetaDraw1.TextHAlign = TextHAlign.mdRightHoriz
+                            MetaDraw1.TextHAlign = TextHAlign.Right
                     End Select
                     ' Text and Function rows print their stored Data as is, not a form value.
                     MetaDraw1.Text = dr.Item("Data")
@@ -264,14 +264,14 @@ Partial Public Class Main
                     MetaDraw1.TextColor = GetSystemColor(dr.Item("FontColor"))
                     Select Case dr.Item("Rotate")
                         Case 90
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 180
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                         Case 270
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
-                            MetaDraw1.Action(Actions.mdRotate)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
+                            MetaDraw1.Action(Actions.RotateRight)
                     End Select
 
                     ' The font values are read back from the canvas, so the entry holds what the

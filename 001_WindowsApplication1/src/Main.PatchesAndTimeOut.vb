@@ -220,8 +220,8 @@ ErrTrapColumn:
                     Case "Center"
                         type = 1
                 End Select
-                MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.ohCurrent)
-                MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.otText, New Point(l, t))
+                MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.Current)
+                MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(l, t))
                 ' The new object has a new ID. Storing it back keeps later lookups matching.
                 lstFields.Item(i).CurrentID = MetaDraw1.Current
                 lstFields.Item(i).Align = JB
@@ -242,14 +242,14 @@ ErrTrapColumn:
                 ' leaves the text unrotated.
                 Select Case lstFields.Item(i).Rotate
                     Case 90
-                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.aRotate90CW)
+                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                     Case 180
-                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.aRotate90CW)
-                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.aRotate90CW)
+                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                     Case 270
-                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.aRotate90CW)
-                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.aRotate90CW)
-                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.aRotate90CW)
+                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                        MetaDraw1.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                 End Select
                 Exit For
             End If

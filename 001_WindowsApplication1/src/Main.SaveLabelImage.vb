@@ -35,9 +35,9 @@ Partial Public Class Main
 
         ' The canvas is reset by loading the blank bitmap, and scale and zoom are set before any
         ' object is added. Every field below is therefore placed under the same settings.
-        MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.vaBaseLine
+        MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Baseline
         MetaDraw2.LoadPicture(strEXEPath & "resource\labelblank.bmp")
-        MetaDraw2.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.amTwips
+        MetaDraw2.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.User
         MetaDraw2.ZoomFactor = 1
 
         ' Used as a forward pass control to get all of the objects in proper Order, NOTE:
@@ -73,18 +73,18 @@ Partial Public Class Main
                                 End Select
                                 ' Need to setup the location and alignment for the text to be entered 
                                 '   into the label editor.
-                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otBanner, _
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, _
                                     New Point(xVal, lstFields(fldCtr).Top))
                                 ' Alignment, text and font are all set after AddObject, so they
                                 ' apply to the banner just created. The same order is used for
                                 ' every text-like field type below.
                                 Select Case lstFields(fldCtr).Align
                                     Case "Left"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaLeft
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Left
                                     Case "Center"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaCenter
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Center
                                     Case "Right"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaRight
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Right
                                 End Select
                                 ' A Data value with no case here, such as btnLabel16 or
                                 ' btnLabel17, leaves Text unassigned by this block.
@@ -151,14 +151,14 @@ Partial Public Class Main
                                     ' 90-degree steps. Any other Rotate value leaves the object
                                     ' unrotated.
                                     Case 90
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 180
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 270
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                 End Select
 
                                 ' Font Information
@@ -172,33 +172,33 @@ Partial Public Class Main
                                 ' This needs to be enterd as an image into the label db
                                 '  NOTE: Do not load the image into the system for saving 
                                 '   later.  Keep only refernce it.
-                                MetaDraw2.LoadPicture(lstFields(fldCtr).Data, WELRONEX.MetaDraw.PictureSource.psObject)
+                                MetaDraw2.LoadPicture(lstFields(fldCtr).Data, WELRONEX.MetaDraw.PictureSource.PictureImage)
                                 ' Unlike text banners, images and shapes take all four edges of
                                 ' the field, so their size comes from the design and not from the
                                 ' content.
-                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otImage, _
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Image, _
                                     lstFields(fldCtr).Left, lstFields(fldCtr).Top, lstFields(fldCtr).Right, _
                                     lstFields(fldCtr).Bottom)
                                 Select Case lstFields(fldCtr).Rotate
                                     Case 90
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 180
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 270
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                 End Select
 
                         Case "Shape"
                                 Select Case lstFields(fldCtr).Data
                                     Case "Rectangle"
-                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otRectangle, _
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Rectangle, _
                                             lstFields(fldCtr).Left, lstFields(fldCtr).Top, _
                                             lstFields(fldCtr).Right, lstFields(fldCtr).Bottom)
                                     Case "Rounded Rectangle"
-                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otRoundRect, _
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.RoundRect, _
                                             lstFields(fldCtr).Left, lstFields(fldCtr).Top, _
                                             lstFields(fldCtr).Right, lstFields(fldCtr).Bottom)
                                         ' Only rounded rectangles carry the corner size. RoundX
@@ -206,21 +206,21 @@ Partial Public Class Main
                                         ' passed to ObjSetParams.
                                         points(0).X = lstFields(fldCtr).RoundX
                                         points(0).Y = lstFields(fldCtr).RoundY
-                                        MetaDraw2.ObjSetParams(0, 1, points, WELRONEX.MetaDraw.SetParamsFlags.sfRoundRectSize)
+                                        MetaDraw2.ObjSetParams(0, 1, points, WELRONEX.MetaDraw.SetParamsFlags.Logical)
                                     Case "Ellipse"
-                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otEllipse, _
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Ellipse, _
                                             lstFields(fldCtr).Left, lstFields(fldCtr).Top, _
                                             lstFields(fldCtr).Right, lstFields(fldCtr).Bottom)
                                     Case "Line"
-                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otLine, _
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Line, _
                                             lstFields(fldCtr).Left, lstFields(fldCtr).Top, _
                                             lstFields(fldCtr).Right, lstFields(fldCtr).Bottom)
                                     Case "Triangle"
-                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otTriangle, _
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Triangle, _
                                             lstFields(fldCtr).Left, lstFields(fldCtr).Top, _
                                             lstFields(fldCtr).Right, lstFields(fldCtr).Bottom)
                                     Case "Star"
-                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otStar, _
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Star, _
                                             lstFields(fldCtr).Left, lstFields(fldCtr).Top, _
                                             lstFields(fldCtr).Right, lstFields(fldCtr).Bottom)
                                 End Select
@@ -234,14 +234,14 @@ Partial Public Class Main
                                 ' Rotate the Shape if it is to be rotated
                                 Select Case lstFields(fldCtr).Rotate
                                     Case 90
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 180
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 270
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                 End Select
 
                         Case "Text"
@@ -258,15 +258,15 @@ Partial Public Class Main
                                 End Select
                                 ' Need to setup the location and alignment for the text to be entered 
                                 '   into the label editor.
-                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otBanner, _
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, _
                                     New Point(xVal2, lstFields(fldCtr).Top))
                                 Select Case lstFields(fldCtr).Align
                                     Case "Left"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaLeft
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Left
                                     Case "Center"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaCenter
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Center
                                     Case "Right"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaRight
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Right
                                 End Select
                                 ' Transfer the data into the label editor
                                 MetaDraw2.Text = lstFields(fldCtr).Data
@@ -293,14 +293,14 @@ Partial Public Class Main
                                 ' Rotate the text if the text is to be rotated
                                 Select Case lstFields(fldCtr).Rotate
                                     Case 90
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 180
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 270
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                 End Select
 
                         Case "Function"
@@ -319,15 +319,15 @@ Partial Public Class Main
                                 End Select
                                 ' Need to setup the location and alignment for the text to be entered 
                                 '   into the label editor.
-                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otBanner, _
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, _
                                     New Point(xVal1, lstFields(fldCtr).Top))
                                 Select Case lstFields(fldCtr).Align
                                     Case "Left"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaLeft
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Left
                                     Case "Center"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaCenter
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Center
                                     Case "Right"
-                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.thaRight
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Right
                                 End Select
                                 ' Transfer the data into the label editor
                                 Select Case lstFields(fldCtr).Data
@@ -376,19 +376,19 @@ Partial Public Class Main
                                 ' Rotate the text if the text is to be rotated
                                 Select Case lstFields(fldCtr).Rotate
                                     Case 90
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 180
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                     Case 270
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
-                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.Rotate90)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateRight)
                                 End Select
                         Case "Control-C"
                                 ' Need to setup the location and alignment for the text to be entered 
                                 '   into the label editor.
-                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otBanner, _
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, _
                                     New Point(lstFields(fldCtr).Left, lstFields(fldCtr).Top))
                                 ' The comparison goes through TranslateNone so that it matches the
                                 ' "(None)" entry as shown in the combo box. Only then is the
@@ -408,7 +408,7 @@ Partial Public Class Main
                         Case "Control-Code"
                                 ' Need to setup the location and alignment for the text to be entered 
                                 '   into the label editor.
-                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otBanner, _
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, _
                                     New Point(lstFields(fldCtr).Left, lstFields(fldCtr).Top))
                                 If cboLine15.Text = TranslateNone("(None)") Then
                                     MetaDraw2.Text = ""
@@ -442,14 +442,14 @@ Partial Public Class Main
         Else
             ' The watermark is added after all design fields, so it is drawn over them. It sits at
             ' a fixed point near the top-left corner.
-            MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.otBanner, New Point(31, 31))
+            MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(31, 31))
             MetaDraw2.Text = "DEMO"
             MetaDraw2.FontSize = "12"
             MetaDraw2.FontName = "Arial"
             MetaDraw2.TextColor = Color.Red
         End If
         ' ******************************************************************************************
-        MetaDraw2.ExportOptions = WELRONEX.MetaDraw.ExportFlags.hideribbon
+        MetaDraw2.ExportOptions = WELRONEX.MetaDraw.ExportFlags.Default
         MetaDraw2.Current = 1
         MetaDraw2.ObjSelected = True
         For Each r1 In dsLD.Tables("tblLabelDef").Rows
@@ -464,7 +464,7 @@ Partial Public Class Main
 
             ' Main Type Label
             ' Save a Hold Image
-            MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+            MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
 
             ' ******************************************************************************************
             ' Block 2
@@ -482,7 +482,7 @@ Partial Public Class Main
                 MetaDraw2.ClipWidth = CType(r1("Label2Right") - r1("Label2Left"), Single)
 
                 ' Save a Hold Image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
 
                 ' ******************************************************************************************
                 ' Block 2
@@ -501,7 +501,7 @@ Partial Public Class Main
                 MetaDraw2.ClipWidth = CType(r1("Label3Right") - r1("Label3Left"), Single)
 
                 ' Save a Hold Image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
 
                 ' ******************************************************************************************
                 ' Block 2
@@ -521,7 +521,7 @@ Partial Public Class Main
                 MetaDraw2.ClipWidth = CType(r1("Label4Right") - r1("Label4Left"), Single)
 
                 ' Save a Hold Image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
 
                 ' ******************************************************************************************
                 ' Block 2
@@ -537,7 +537,7 @@ Partial Public Class Main
             MetaDraw2.ClipHeight = CType(r1("Log1Bottom") - r1("Log1Top"), Single)
             MetaDraw2.ClipWidth = CType(r1("Log1Right") - r1("Log1Left"), Single)
             ' Save a hold image
-            MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+            MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
             MetaDraw2.SavePicture(strPathLocal & "Temp\Log1HOLD.bmp")
 
             ' ******************************************************************************************
@@ -551,7 +551,7 @@ Partial Public Class Main
                 MetaDraw2.ClipHeight = CType(r1("Log2Bottom") - r1("Log2Top"), Single)
                 MetaDraw2.ClipWidth = CType(r1("Log2Right") - r1("Log2Left"), Single)
                 ' Save a hold image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 MetaDraw2.SavePicture(strPathLocal & "Temp\Log2HOLD.bmp")
             End If
             ' ******************************************************************************************
@@ -564,16 +564,16 @@ Partial Public Class Main
                 ' from the canvas. Rotate values map 1 to right, 2 to 180 and 3 to left. A value
                 ' of 0 leaves the file as saved.
                 If r1("Rotate1") > 0 Then
-                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest.bmp", WELRONEX.MetaDraw.PictureSource.psFile, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
                     MetaDraw2.Current = 1
                     MetaDraw2.ObjSelected = True
                     Select Case r1("Rotate1")
                         Case 1
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtRight)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToRight)
                         Case 2
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rt180)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.To180)
                         Case 3
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtLeft)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToLeft)
                     End Select
                     ' After rotation the clip is reset to the whole loaded picture. A 90-degree
                     ' turn swaps width and height, so the full rotated image is written back over
@@ -582,100 +582,100 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Rotate2") > 0 Then
-                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest2.bmp", WELRONEX.MetaDraw.PictureSource.psFile, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest2.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
                     MetaDraw2.Current = 1
                     MetaDraw2.ObjSelected = True
                     Select Case r1("Rotate2")
                         Case 1
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtRight)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToRight)
                         Case 2
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rt180)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.To180)
                         Case 3
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtLeft)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToLeft)
                     End Select
                     MetaDraw2.ClipTop = 0
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Label3Top") = 0 Then
                 Else
-                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest3.bmp", WELRONEX.MetaDraw.PictureSource.psFile, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest3.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
                     MetaDraw2.Current = 1
                     MetaDraw2.ObjSelected = True
                     Select Case r1("Rotate1")
                         Case 1
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtRight)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToRight)
                         Case 2
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rt180)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.To180)
                         Case 3
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtLeft)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToLeft)
                     End Select
                     MetaDraw2.ClipTop = 0
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Label4Top") = 0 Then
                 Else
-                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest4.bmp", WELRONEX.MetaDraw.PictureSource.psFile, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest4.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
                     MetaDraw2.Current = 1
                     MetaDraw2.ObjSelected = True
                     Select Case r1("Rotate1")
                         Case 1
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtRight)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToRight)
                         Case 2
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rt180)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.To180)
                         Case 3
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtLeft)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToLeft)
                     End Select
                     MetaDraw2.ClipTop = 0
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 ' Process the logo's
                 If r1("Rotate3") > 0 Then
-                    MetaDraw2.LoadPicture(strPathLocal & "Temp\Log1.bmp", WELRONEX.MetaDraw.PictureSource.psFile, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.LoadPicture(strPathLocal & "Temp\Log1.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
                     MetaDraw2.Current = 1
                     MetaDraw2.ObjSelected = True
                     Select Case r1("Rotate3")
                         Case 1
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtRight)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToRight)
                         Case 2
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rt180)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.To180)
                         Case 3
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtLeft)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToLeft)
                     End Select
                     MetaDraw2.ClipTop = 0
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Rotate4") > 0 Then
-                    MetaDraw2.LoadPicture(strPathLocal & "Temp\Log2.bmp", WELRONEX.MetaDraw.PictureSource.psFile, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.LoadPicture(strPathLocal & "Temp\Log2.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
                     MetaDraw2.Current = 1
                     MetaDraw2.ObjSelected = True
                     Select Case r1("Rotate4")
                         Case 1
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtRight)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToRight)
                         Case 2
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rt180)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.To180)
                         Case 3
-                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.rtLeft)
+                            MetaDraw2.RotatePicture(WELRONEX.MetaDraw.RotateType.ToLeft)
                     End Select
                     MetaDraw2.ClipTop = 0
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", 2, WELRONEX.MetaDraw.PictureType.ptBmpColor)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
             End If
         Next

@@ -371,10 +371,10 @@ Partial Public Class Main
     ''' </summary>
     Private Sub Button5_Click(sender As System.Object, e As System.EventArgs) Handles Button5.Click
         MetaDraw1.GridColor = Color.Red
-        MetaDraw1.GridStyle = WELRONEX.MetaDraw.GridStyle.Lines
+        MetaDraw1.GridStyle = WELRONEX.MetaDraw.GridStyle.Solid
         MetaDraw1.GridHeight = 25
         MetaDraw1.GridWidth = 25
-        MetaDraw1.GridShow = WELRONEX.MetaDraw.GridView.NoMenu
+        MetaDraw1.GridShow = WELRONEX.MetaDraw.GridView.None
 
     End Sub
 End Class

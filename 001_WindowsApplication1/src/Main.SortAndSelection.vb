@@ -256,7 +256,7 @@ EndSub:
     Private Sub Button8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button8.Click
         Dim intLeft As Int16
         Dim intTop As Int16
-        MetaDraw2.LoadPicture(strEXEPath & "Resource\MD203.bmp", WELRONEX.MetaDraw.PictureSource.btiFromFile, WELRONEX.MetaDraw.PictureType.btiPosterPicture)
+        MetaDraw2.LoadPicture(strEXEPath & "Resource\MD203.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
         MetaDraw2.PicHeight = 216
         MetaDraw2.PicWidth = 216
 
@@ -264,19 +264,19 @@ EndSub:
         ' throw.
         intTop = CType(InputBox("Enter Top", "0"), Int16)
         intLeft = CType(InputBox("Enter Left", "0"), Int16)
-        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.btiText, New Point(intLeft, intTop))
+        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(intLeft, intTop))
         MetaDraw2.Text = "THIS is A test"
         MetaDraw2.FontSize = 12
         MetaDraw2.FontBold = True
         MetaDraw2.FontName = "Arial"
 
-        MetaDraw2.SavePicture(strEXEPath & "Resource\MD203Edited.bmp", WELRONEX.MetaDraw.PictureSource.btiFromFile, WELRONEX.MetaDraw.PictureType.btiPosterPicture)
+        MetaDraw2.SavePicture(strEXEPath & "Resource\MD203Edited.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
     End Sub
 
     Public Sub Controlled_New(ByVal intTop As Int16, ByVal intLeft As Int16, ByVal FontSize As Int16, ByVal FontColor As String)
         Dim fldNew As FieldDef
 
-        MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.btiText, New Point(intLeft, intTop))
+        MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(intLeft, intTop))
         If cboLine15.Text = TranslateNone("(None)") Then
             MetaDraw1.Text = ""
         Else
@@ -328,7 +328,7 @@ EndSub:
         intCharWidth = (MetaDraw1.ObjRight - MetaDraw1.ObjLeft) / 2
         ' This text object at (0,0) exists only to measure the numeral at its final font size
         ' before the real one is placed.
-        MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.btiText, New Point(0, 0))
+        MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(0, 0))
         If cboLine15.Text = TranslateNone("(None)") Then
             MetaDraw1.Text = ""
         Else
@@ -342,7 +342,7 @@ EndSub:
         MetaDraw1.RemoveObject(4)
         ' Centres the numeral on the C. If the C is 40 by 30 (halves 20, 15) and the numeral is 10
         ' by 8 (halves 5, 4), then from left 100 and top 50 it lands at (115, 61).
-        MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.btiText, New Point(intNewLeft + intCharWidth - intCenterX, intNewTop + intCharHeight - intCenterY))
+        MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(intNewLeft + intCharWidth - intCenterX, intNewTop + intCharHeight - intCenterY))
 
         'Now make the roman numeral small
         If cboLine15.Text = TranslateNone("(None)") Then

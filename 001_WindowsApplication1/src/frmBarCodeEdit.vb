@@ -450,10 +450,10 @@ Public Class frmBarCodeEdit
                         strIsDM = ""
                         pSize = 96
                     End If
-                    Main.MetaDraw1.LoadPicture(Main.strEXEPath & "Resource\BC\BarCodeBad.jpg", WELRONEX.MetaDraw.PictureSource.FromFile)
+                    Main.MetaDraw1.LoadPicture(Main.strEXEPath & "Resource\BC\BarCodeBad.jpg", WELRONEX.MetaDraw.PictureSource.PictureImage)
                     ' Position columns are the slot name plus Left or Top, for example Log1Left
                     ' and Log1Top.
-                    Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.PictureObject, New Point(CInt(drBarCodes(frmName & "Left")), CInt(drBarCodes(frmName & "Top"))))
+                    Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Picture, New Point(CInt(drBarCodes(frmName & "Left")), CInt(drBarCodes(frmName & "Top"))))
                     ' The field's bounds come from the picture just added, which is still
                     ' MetaDraw1.Current.
                     newFieldDef = New FieldDef(CInt(Main.MetaDraw1.Current), 0, Main.intSelectedPatternID, "BarCode", strIsDM, frmName, pSize, strFileName, "", False, False, False, "Left", CShort(Main.MetaDraw1.ObjTop), CShort(Main.MetaDraw1.ObjLeft), CShort(Main.MetaDraw1.ObjTop + 30), CShort(Main.MetaDraw1.ObjLeft + pSize), 0, CShort(Main.MetaDraw1.ObjNumber), 0, 0)

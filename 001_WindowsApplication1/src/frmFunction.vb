@@ -150,9 +150,9 @@ Public Class frmFunction
         On Error Resume Next
         ' To ensure it goes on label 1 - Item 27 on the main form (Jun 6, 2006)
         If strName = "fxLID" Or strName = "fxDOD" Then
-            Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Field, New Point(27, 27))
+            Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(27, 27))
         Else
-            Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Field, New Point(3, 3))
+            Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(3, 3))
         End If
         Main.MetaDraw1.Text = strName
 

@@ -197,7 +197,7 @@ Partial Class frmLabels
         'mdwInUse
         '
         Me.mdwInUse.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.mdwInUse.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.Stretched
+        Me.mdwInUse.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.FitToWindow
         Me.mdwInUse.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.mdwInUse.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.mdwInUse.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -210,7 +210,7 @@ Partial Class frmLabels
         Me.mdwInUse.ScrollBars = WELRONEX.MetaDraw.ScrollBarStyle.None
         Me.mdwInUse.Size = New System.Drawing.Size(175, 225)
         Me.mdwInUse.TabIndex = 38
-        Me.mdwInUse.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Middle
+        Me.mdwInUse.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Center
         Me.mdwInUse.ZoomCentering = True
         '
         'TableLayoutPanel4
@@ -257,7 +257,7 @@ Partial Class frmLabels
         'mdwLayout
         '
         Me.mdwLayout.Anchor = System.Windows.Forms.AnchorStyles.None
-        Me.mdwLayout.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.Stretched
+        Me.mdwLayout.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.FitToWindow
         Me.mdwLayout.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         Me.mdwLayout.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.mdwLayout.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
@@ -270,7 +270,7 @@ Partial Class frmLabels
         Me.mdwLayout.ScrollBars = WELRONEX.MetaDraw.ScrollBarStyle.None
         Me.mdwLayout.Size = New System.Drawing.Size(175, 225)
         Me.mdwLayout.TabIndex = 38
-        Me.mdwLayout.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Middle
+        Me.mdwLayout.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Center
         Me.mdwLayout.ZoomCentering = True
         '
         'frmLabels

@@ -123,8 +123,8 @@ Public Class frmLabels
         On Error Resume Next
         Dim drwTemp As DataRow
         For Each drwTemp In dstTemp.Tables("tblLabelDef").Rows
-            mdwLayout.LoadPicture(Main.strEXEPath & "Resource\Layout-" & drwTemp.Item("FileName") & ".bmp", WELRONEX.MetaDraw.PictureSource.Content, WELRONEX.MetaDraw.PictureType.Bitmap)
-            mdwInUse.LoadPicture(Main.strEXEPath & "Resource\InUse-" & drwTemp.Item("FileName") & ".png", WELRONEX.MetaDraw.PictureSource.Content, WELRONEX.MetaDraw.PictureType.Metafile)
+            mdwLayout.LoadPicture(Main.strEXEPath & "Resource\Layout-" & drwTemp.Item("FileName") & ".bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
+            mdwInUse.LoadPicture(Main.strEXEPath & "Resource\InUse-" & drwTemp.Item("FileName") & ".png", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Metafile)
 
             lblLabelName.Text = drwTemp.Item("Name")
             lblDetails.Text = drwTemp.Item("Notes")

@@ -166,12 +166,12 @@ Public Class frmMenu
         Dim FldLst As FieldDef
         Main.MetaDraw1.Current = 1
         Main.MetaDraw1.ObjSelected = False
-        Main.MetaDraw1.TextVAlign = WELRONEX.MetaDraw.TextVAlign.VA_TOP
+        Main.MetaDraw1.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Top
         ' btnLabel15 is added through Controlled_New and is not recorded in lstFields.
         If CType(btnSender, Button).Name = "btnLabel15" Then
             Main.Controlled_New(0, 0, 20, "Black")
         Else
-            Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.ObjText, New System.Drawing.Point(3, 3))
+            Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(3, 3))
             Select Case CType(btnSender, Button).Name
                 Case "btnLabel1"
                     Main.MetaDraw1.Text = Main.txtLine1.Text

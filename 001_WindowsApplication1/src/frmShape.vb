@@ -30,17 +30,17 @@ Public Class frmShape
         ' as the field's shape name.
         Select Case CType(sender, Button).Tag
             Case "Rectangle"
-                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.mdRectangle, 3, 3, 100, 50)
+                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Rectangle, 3, 3, 100, 50)
             Case "Rounded Rectangle"
-                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.mdRoundRect, 3, 3, 100, 50)
+                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.RoundRect, 3, 3, 100, 50)
             Case "Ellipse"
-                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.mdEllipse, 3, 3, 100, 100)
+                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Ellipse, 3, 3, 100, 100)
             Case "Line"
-                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.mdLine, 3, 3, 100, 10)
+                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Line, 3, 3, 100, 10)
             Case "Triangle"
-                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.mdTriangleN, 3, 3, 100, 100)
+                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Triangle, 3, 3, 100, 100)
             Case "Star"
-                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.mdPentagramN, 3, 3, 100, 100)
+                Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Star, 3, 3, 100, 100)
         End Select
 
         Main.MetaDraw1.LineWidth = 1

@@ -40,10 +40,10 @@ Public Class MetaDrawTests
     End Function
 
     Private Sub ResetCanvas()
-        MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.vaBaseLine
+        MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Baseline
         ' Other letter case and backslashes, as the program passes them.
         MetaDraw2.LoadPicture(strPathLocal & "resource\LabelBlank.bmp")
-        MetaDraw2.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.amTwips
+        MetaDraw2.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.User
         MetaDraw2.ZoomFactor = 1
     End Sub
 
@@ -53,8 +53,8 @@ Public Class MetaDrawTests
         Assert.Equal(400, MetaDraw2.PicWidth)
         Assert.Equal(300, MetaDraw2.PicHeight)
 
-        MetaDraw2.AddObject(ObjectTypes.otBanner, New Point(200, 40))
-        MetaDraw2.TextHAlign = TextHAlign.thaCenter
+        MetaDraw2.AddObject(ObjectTypes.Text, New Point(200, 40))
+        MetaDraw2.TextHAlign = TextHAlign.Center
         MetaDraw2.Text = "Amoxicillin"
         MetaDraw2.Text = Space(10) & MetaDraw2.Text & Space(10)
         MetaDraw2.TextColor = Color.Blue
@@ -71,7 +71,7 @@ Public Class MetaDrawTests
         Assert.Equal(40, MetaDraw2.ObjTop)
         Assert.InRange((MetaDraw2.ObjLeft + MetaDraw2.ObjRight) / 2, 199.0, 201.0)
 
-        MetaDraw2.AddObject(ObjectTypes.otRectangle, 20, 150, 120, 250)
+        MetaDraw2.AddObject(ObjectTypes.Rectangle, 20, 150, 120, 250)
         MetaDraw2.LineWidth = 1
         MetaDraw2.LineColor = Color.Black
         MetaDraw2.FillColor = Color.Red
@@ -82,19 +82,19 @@ Public Class MetaDrawTests
         MetaDraw2.Current = textId
         Assert.Equal(Space(10) & "Amoxicillin" & Space(10), MetaDraw2.Text)
 
-        MetaDraw2.ExportOptions = ExportFlags.hideribbon
+        MetaDraw2.ExportOptions = ExportFlags.Default
         MetaDraw2.Current = 1
         MetaDraw2.ObjSelected = True
         MetaDraw2.ClipTop = 140
         MetaDraw2.ClipLeft = 10
         MetaDraw2.ClipHeight = 120
         MetaDraw2.ClipWidth = 150
-        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, PictureType.ptBmpColor)
+        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, PictureType.Bitmap)
         MetaDraw2.ClipTop = 0
         MetaDraw2.ClipLeft = 100
         MetaDraw2.ClipHeight = 80
         MetaDraw2.ClipWidth = 200
-        MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, PictureType.ptBmpColor)
+        MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, PictureType.Bitmap)
 
         Using bmp As Bitmap = ReadBitmap("Temp/ccctest.bmp")
             Assert.Equal(New Size(150, 120), bmp.Size)
@@ -118,16 +118,16 @@ Public Class MetaDrawTests
     Public Sub CurrentRemoveObjectUndo_RestoreTheObject()
         ResetCanvas()
         MetaDraw2.UndoLevels = 5
-        MetaDraw2.AddObject(ObjectTypes.otRectangle, 10, 10, 50, 50)
+        MetaDraw2.AddObject(ObjectTypes.Rectangle, 10, 10, 50, 50)
         Dim rectId As Integer = MetaDraw2.Current
-        MetaDraw2.AddObject(ObjectTypes.otEllipse, 60, 10, 100, 50)
+        MetaDraw2.AddObject(ObjectTypes.Ellipse, 60, 10, 100, 50)
         Dim ellipseId As Integer = MetaDraw2.Current
         Assert.Equal(5, MetaDraw2.UndoLevels)
         Assert.Equal(3, MetaDraw2.get_ObjCount(ObjHandle.Container))      ' the label picture and the two
 
         MetaDraw2.Current = rectId
         Assert.Equal(10, MetaDraw2.ObjLeft)
-        MetaDraw2.RemoveObject(ObjHandle.ohCurrent)
+        MetaDraw2.RemoveObject(ObjHandle.Current)
         Assert.Equal(2, MetaDraw2.get_ObjCount(ObjHandle.Container))
         Assert.Equal(0, MetaDraw2.ObjRight)
 
@@ -144,17 +144,17 @@ Public Class MetaDrawTests
 
     <Fact>
     Public Sub RotatePicture_SwapsWidthAndHeight()
-        MetaDraw2.LoadPicture(strPathLocal & "Resource\labelblank.bmp", PictureSource.psFile, PictureType.ptBmpColor)
+        MetaDraw2.LoadPicture(strPathLocal & "Resource\labelblank.bmp", PictureSource.Picture, PictureType.Bitmap)
         MetaDraw2.Current = 1
         MetaDraw2.ObjSelected = True
-        MetaDraw2.RotatePicture(RotateType.rtRight)
+        MetaDraw2.RotatePicture(RotateType.ToRight)
         Assert.Equal(300, MetaDraw2.PicWidth)
         Assert.Equal(400, MetaDraw2.PicHeight)
         MetaDraw2.ClipTop = 0
         MetaDraw2.ClipLeft = 0
         MetaDraw2.ClipHeight = MetaDraw2.PicHeight
         MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, PictureType.ptBmpColor)
+        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, PictureType.Bitmap)
         Using bmp As Bitmap = ReadBitmap("Temp/ccctest.bmp")
             Assert.Equal(New Size(300, 400), bmp.Size)
             ' A quarter turn right takes the top-left block to the top-right corner.

@@ -22,9 +22,7 @@ namespace WELRONEX.MetaDraw {
 		Dots = 0,
 		Solid = 1,
 		Dotted = 2,
-		Dashed = 3,
-		// Names the program uses for the members above.
-		Lines = Solid
+		Dashed = 3
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -129,17 +127,6 @@ namespace WELRONEX.MetaDraw {
 		Hexagon = 34,
 		Octagon = 35,
 		Triangle = 30,
-		// Names the program uses for the members above.
-		otBanner = Text, otText = Text, mdText = Text, moTextBox = Text, btiText = Text, ObjText = Text, Field = Text,
-		otImage = Image, mdObjImage = Image, moDevice = Image,
-		otPicture = Picture, mdPicture = Picture, PictureObject = Picture,
-		otRectangle = Rectangle, mdRect = Rectangle, mdRectangle = Rectangle,
-		otRoundRect = RoundRect, mdRRect = RoundRect, mdRoundRect = RoundRect,
-		otEllipse = Ellipse, mdEllipse = Ellipse,
-		otLine = Line, mdLine = Line,
-		otTriangle = Triangle, mdTriangle = Triangle, mdTriangleN = Triangle,
-		otStar = Star, mdStar = Star, mdPentagramN = Star,
-		otFreehand = Polyline
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -147,9 +134,7 @@ namespace WELRONEX.MetaDraw {
 	public enum GridView {
 		None = 0,
 		Under = 1,
-		Above = 2,
-		// Names the program uses for the members above.
-		NoMenu = None
+		Above = 2
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -217,9 +202,7 @@ namespace WELRONEX.MetaDraw {
 		DimLine = 22,
 		LinkLine = 23,
 		Zoom = 24,
-		LinkPoly = 25,
-		// Names the program uses for the members above.
-		Hand = Select
+		LinkPoly = 25
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]
@@ -248,9 +231,7 @@ namespace WELRONEX.MetaDraw {
 		Default = 4,
 		Image = 6,
 		MainContainer = 5,
-		Valid = 10,
-		// Names the program uses for the members above.
-		ohCurrent = Current
+		Valid = 10
 	}
 
 	//------------------------------------------------------------------
@@ -347,9 +328,6 @@ namespace WELRONEX.MetaDraw {
 		ImagePicture = 12,
 		ImageSwap = 13,
 		Duplicate = 14,
-		// Names the program uses for the members above.
-		Rotate90 = RotateRight, mdRotate = RotateRight, Rotate = RotateRight, aRotate90CW = RotateRight,
-		SendBackward = OneDown, BringForward = OneUp,
 		// Selects the current object, and makes the current text bold.
 		btiSelect = 15,
 		Bold = 16
@@ -376,9 +354,7 @@ namespace WELRONEX.MetaDraw {
 	{
 		Left = 0,
 		Center = 1,
-		Right = 2,
-		// Names the program uses for the members above.
-		thaLeft = Left, mdLeftHoriz = Left, thaCenter = Center, mdCenterHoriz = Center, thaRight = Right, mdRightHoriz = Right
+		Right = 2
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Constants for vertcal text alignment")]
@@ -387,9 +363,7 @@ namespace WELRONEX.MetaDraw {
 		Top = 0,
 		Center = 1,
 		Bottom = 2,
-		Baseline = 3,
-		// Names the program uses for the members above.
-		Middle = Center, VA_TOP = Top, mdTopVert = Top, vaBaseLine = Baseline
+		Baseline = 3
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Constants for container drawing styles")]
@@ -455,9 +429,7 @@ namespace WELRONEX.MetaDraw {
 		User = 0,
 		Resize = 1,
 		FitToWindow = 2,
-		Original = 3,
-		// Names the program uses for the members above.
-		Stretched = FitToWindow, amTwips = User
+		Original = 3
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Constants for drawing modes")]
@@ -516,9 +488,7 @@ namespace WELRONEX.MetaDraw {
 		PNG = 20,                // PNG image (.png)
 		TIFF = 21,               // Tiff image (.tif)
 		DXF = 13,                // AutoCAD format DXF
-		MetaDraw = 10,
-		// Names the program uses for the members above.
-		ptBmpColor = Bitmap, mdTypeBitmap = Bitmap, btiPosterPicture = Bitmap, mdMetaFile = Metafile
+		MetaDraw = 10
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Additional flags for picture manipulating")]
@@ -555,9 +525,7 @@ namespace WELRONEX.MetaDraw {
 		Bitmap = 0x80,		// if printing show as bitmap
 		Visible = 0x100,		// export only visible objects
 		Background = 0x200,	// export with background objects for only visible
-		Zoom = 0x0008,
-		// Names the program uses for the members above.
-		hideribbon = Default
+		Zoom = 0x0008
 									// you may combine constants for supporting another format properties.
 	};
 	//------------------------------------------------------------------
@@ -575,9 +543,7 @@ namespace WELRONEX.MetaDraw {
 		Logical		= 0x0000,
 		LocalLogic	= 0x0002,
 		Pixels		= 0x0004,
-		Add			= 0x0010,
-		// Names the program uses for the members above.
-		sfRoundRectSize = Logical
+		Add			= 0x0010
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Objects In Rect options")]
@@ -653,9 +619,7 @@ namespace WELRONEX.MetaDraw {
 		Rotated = 10,			// objects was rotated (not resized), object number = target
 		Completed = 11,		// last editing action was finished
 		Edited = 12,			// last end editing operation or deleting			
-		Canceled = 13,			// last action was canceled					
-		// Names the program uses for the members above.
-		ChangeObjPos = Moved, ChangeObjSize = Resized, ChangeObjText = Changed
+		Canceled = 13			// last action was canceled					
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Clipboard Formats")]
@@ -667,10 +631,7 @@ namespace WELRONEX.MetaDraw {
 		CheckClbrFormats = 0x0003,	// check clipboard formats before use
 		BackPicture = 0x0004,		// source is layer background image
 		FillPattern = 0x0005,		// source is layer fill pattern image
-		MouseCursor = 0x0006,
-		// Names the program uses for the members above.
-		File = Picture, psFile = Picture, btiFromFile = Picture, Content = Picture, mdSourceAuto = Picture,
-		FromFile = PictureImage, Resource = PictureImage, psObject = PictureImage, mdSourceFile = PictureImage
+		MouseCursor = 0x0006
 	};
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true), Description("Clipboard Formats")]
@@ -759,9 +720,7 @@ namespace WELRONEX.MetaDraw {
 	public enum RotateType {
 		ToLeft = 0,
 		ToRight = 1,
-		To180 = 2,
-		// Names the program uses for the members above.
-		rtLeft = ToLeft, rtRight = ToRight, rt180 = To180
+		To180 = 2
 	}
 	//------------------------------------------------------------------
 	[Serializable, ComVisible(true)]

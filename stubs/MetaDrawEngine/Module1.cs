@@ -860,7 +860,7 @@ unsafe sealed class Canvas
 		switch (W->field_60)
 		{
 			case 1: sx = fx; sy = fy; break;                      // Resize: fills the window
-			case 2: sx = sy = Math.Min(fx, fy); break;          // FitToWindow (Stretched): whole picture, its shape kept
+			case 2: sx = sy = Math.Min(fx, fy); break;          // FitToWindow: whole picture, its shape kept
 			case 3: sx = sy = 1f; break;                          // Original
 			default: sx = sy = Zoom > 0 ? Zoom : 1f; break;       // User: ZoomFactor
 		}
