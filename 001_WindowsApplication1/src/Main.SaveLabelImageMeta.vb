@@ -51,7 +51,7 @@ Partial Public Class Main
                                 ' Text and image anchors are moved 25 units up and to the left.
                                 ' Shapes and the Control marks use the stored coordinates as they
                                 ' are.
-                                MetaDraw2.AddObject(10, New System.Drawing.Point(CInt(Leftx - 25), CInt(lstFields(I).Top - 25)))
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(Leftx - 25), CInt(lstFields(I).Top - 25)))
                                 Select Case lstFields(I).Align
                                     Case "Left"
                                         MetaDraw2.TextHAlign = 0
@@ -135,7 +135,7 @@ Partial Public Class Main
                                 ' AddObject, so the added box of Left to Bottom, shifted by 25,
                                 ' takes it.
                                 MetaDraw2.LoadPicture(lstFields(I).Data, 1)
-                                MetaDraw2.AddObject(12, lstFields(I).Left - 25, lstFields(I).Top - 25, lstFields(I).Right - 25, lstFields(I).Bottom - 25)
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Image, lstFields(I).Left - 25, lstFields(I).Top - 25, lstFields(I).Right - 25, lstFields(I).Bottom - 25)
                                 Select Case lstFields(I).Rotate
                                     Case 90
                                         MetaDraw2.Action(8)
@@ -150,22 +150,22 @@ Partial Public Class Main
                             Case "Shape"
                                 Select Case lstFields(I).Data
                                     Case "Rectangle"
-                                        MetaDraw2.AddObject(2, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Rectangle, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
                                     Case "Rounded Rectangle"
-                                        MetaDraw2.AddObject(3, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.RoundRect, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
                                         ' RoundX and RoundY go through points(0) to the rounded
                                         ' rectangle that was just added.
                                         points(0).X = CInt(lstFields(I).RoundX)
                                         points(0).Y = CInt(lstFields(I).RoundY)
                                         MetaDraw2.ObjSetParams(0, 1, points, 0)
                                     Case "Ellipse"
-                                        MetaDraw2.AddObject(4, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Ellipse, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
                                     Case "Line"
-                                        MetaDraw2.AddObject(1, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Line, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
                                     Case "Triangle"
-                                        MetaDraw2.AddObject(30, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Triangle, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
                                     Case "Star"
-                                        MetaDraw2.AddObject(33, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
+                                        MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Star, CInt(lstFields(I).Left), CInt(lstFields(I).Top), CInt(lstFields(I).Right), CInt(lstFields(I).Bottom))
                                 End Select
                                 ' Shapes use FontColor for the outline and BackColor for the fill,
                                 ' with a fixed line width of 1.
@@ -193,7 +193,7 @@ Partial Public Class Main
                                     Case "Right"
                                         Leftx = lstFields(I).Right
                                 End Select
-                                MetaDraw2.AddObject(10, New System.Drawing.Point(CInt(Leftx - 25), CInt(lstFields(I).Top - 25)))
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(Leftx - 25), CInt(lstFields(I).Top - 25)))
                                 Select Case lstFields(I).Align
                                     Case "Left"
                                         MetaDraw2.TextHAlign = 0
@@ -229,7 +229,7 @@ Partial Public Class Main
                                         MetaDraw2.Action(8)
                                 End Select
                             Case "Control-C"
-                                MetaDraw2.AddObject(10, New System.Drawing.Point(CInt(lstFields(I).Left), CInt(lstFields(I).Top)))
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(lstFields(I).Left), CInt(lstFields(I).Top)))
                                 ' The "C" mark appears only when a batch other than the none entry
                                 ' is chosen. Otherwise it is added with empty text.
                                 If cboLine15.Text = TranslateNone("(None)") Then
@@ -241,7 +241,7 @@ Partial Public Class Main
                                 MetaDraw2.FontName = "Arial"
                                 MetaDraw2.TextColor = GetSystemColor(lstFields(I).FontColor)
                             Case "Control-Code"
-                                MetaDraw2.AddObject(10, New System.Drawing.Point(CInt(lstFields(I).Left), CInt(lstFields(I).Top)))
+                                MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(lstFields(I).Left), CInt(lstFields(I).Top)))
                                 If cboLine15.Text = TranslateNone("(None)") Then
                                     MetaDraw2.Text = ""
                                 Else
@@ -273,7 +273,7 @@ Partial Public Class Main
         If strLicense = "101462.MLT" Or strLicense = "092992.MLT" Then
         ElseIf strLicense = "062964.MLT" Then
             ' The mark's position is fixed and is not shifted by 25 like text fields.
-            MetaDraw2.AddObject(10, New System.Drawing.Point(26, 26))
+            MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(26, 26))
             MetaDraw2.Text = " Not For Human/Animal Use "
             MetaDraw2.FontSize = "6"
             MetaDraw2.FontName = "Arial"
@@ -281,7 +281,7 @@ Partial Public Class Main
             MetaDraw2.BackColor = Color.Black
             MetaDraw2.TextColor = Color.White
         Else
-            MetaDraw2.AddObject(10, New System.Drawing.Point(31, 31))
+            MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(31, 31))
             MetaDraw2.Text = "DEMO"
             MetaDraw2.FontSize = "12"
             MetaDraw2.FontName = "Arial"

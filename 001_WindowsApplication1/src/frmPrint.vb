@@ -48,7 +48,7 @@ Public Class frmPrint
         Dim ds As DataSet
         Dim objRow As DataRow
 
-        mdwPrintMenu.AutoScale = CType(2, WELRONEX.MetaDraw.AutoScaleMode)
+        mdwPrintMenu.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.FitToWindow
 
         lblLabelName.Text = Main.cboTBLabel.Text
 
@@ -79,7 +79,7 @@ Public Class frmPrint
         ' controls keep their designer visibility. If several rows match, the last one wins.
         For Each objRow In ds.Tables("tblLabelDef").Rows
             strLabelFileName = objRow("FileName")
-            mdwPrintMenu.LoadPicture(Main.strEXEPath & "Resource\" & "InUse-" & strLabelFileName & ".png", CType(0, WELRONEX.MetaDraw.PictureSource), CType(20, WELRONEX.MetaDraw.PictureType))
+            mdwPrintMenu.LoadPicture(Main.strEXEPath & "Resource\" & "InUse-" & strLabelFileName & ".png", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.PNG)
             intPrintLeftMargin = objRow("AlignLabelLeft")
             intPrintLeftMargin = objRow("AlignLabelLeft")
             intPrintTopMargin = objRow("AlignLabelTop")
@@ -104,7 +104,7 @@ Public Class frmPrint
             End If
         Next
 
-        mdwPrintMenu.AutoScale = CType(1, WELRONEX.MetaDraw.AutoScaleMode)
+        mdwPrintMenu.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.Resize
         Me.BackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         mdwPrintMenu.FillColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         btnTitle.FlatAppearance.MouseOverBackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)

@@ -46,7 +46,7 @@ Public Class frmText
         ' the form still closes.
         On Error Resume Next
 
-        Main.MetaDraw1.AddObject(CType(10, WELRONEX.MetaDraw.ObjectTypes), New System.Drawing.Point(3, 3))
+        Main.MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(3, 3))
         Main.MetaDraw1.Text = Me.txtText.Text 'Replaces Textbox field
         ' Option Strict Off lets the combo box text convert to a number here.
         Main.MetaDraw1.FontSize = Main.cboTBsize.Text 'Changes  font size to selected text box combobox
