@@ -95,7 +95,7 @@ Partial Public Class Main
                 'GENERATE RANDOM NUMBER
                 If frmPrint.blnPrint Then strRNDnumber = Make_RND()
 
-                If CBool(chkMultiSelect.Checked) = True Then
+                If chkMultiSelect.Checked = True Then
                     MsgBox(TranslateText("Printing with Multi-Select is not supported.") & vbNewLine & TranslateText("Please turn off Multi-Select and try again."), MsgBoxStyle.OkOnly, "MILT 3.0")
                     Exit Sub
                 ElseIf strMode = "Print" And intSelectedLabel = 0 Then
@@ -230,7 +230,7 @@ Partial Public Class Main
             Case "Save"
 
                 ' Count_Multi refreshes intMulti before the save form opens.
-                If CBool(chkMultiSelect.Checked) Then Count_Multi()
+                If chkMultiSelect.Checked Then Count_Multi()
 
                 'OPEN SAVE FORM
                 frmSave.ShowDialog()
@@ -255,11 +255,11 @@ Partial Public Class Main
                 ' Multi-Select, at least one checked item is needed.
                 Dim blnItemSelected = False
 
-                If CBool(chkMultiSelect.Checked) Then
+                If chkMultiSelect.Checked Then
                     Count_Multi()
                     If intMulti > 0 Then blnItemSelected = True
                 Else
-                    If CBool(intFormularyItem = 0) Then
+                    If intFormularyItem = 0 Then
                         blnItemSelected = False
                     Else
                         blnItemSelected = True
@@ -347,7 +347,7 @@ Partial Public Class Main
 
                 frmReportList.strReportFilter = frmReportList.strReportFilter & ";"
 
-                If CBool(blnViewErrors) = True Then
+                If blnViewErrors = True Then
                     frmReportList.btnTitle.Text = TranslateText("Error Report Menu")
                 Else
                     frmReportList.btnTitle.Text = TranslateText("Log Report Menu")
@@ -369,11 +369,11 @@ Partial Public Class Main
 
                 Dim blnApproved = False
 
-                If CBool(chkMultiSelect.Checked) Then
+                If chkMultiSelect.Checked Then
                     Count_Multi()
                     If intMulti > 0 Then blnApproved = True
                 Else
-                    If CBool(intFormularyItem = 0) Then
+                    If intFormularyItem = 0 Then
                         blnApproved = False
                     Else
                         blnApproved = True
@@ -391,7 +391,7 @@ Partial Public Class Main
 
                 Dim blnRejected = False
 
-                If CBool(chkMultiSelect.Checked) Then
+                If chkMultiSelect.Checked Then
                     Count_Multi()
                     If intMulti > 0 Then
                         blnRejected = True
@@ -400,7 +400,7 @@ Partial Public Class Main
                         frmReject.lblQty.Text = intMulti.ToString
                     End If
                 Else
-                    If CBool(intFormularyItem = 0) Then
+                    If intFormularyItem = 0 Then
                         blnRejected = False
                     Else
                         blnRejected = True

@@ -136,7 +136,7 @@ Public Class frmColor
                         ' outer loop compare against the new ID.
                         If Main.lstFields.Item(x).Type = "Control-C" Then
                             For z As Short = 0 To (Main.lstFields.Count - 1)
-                                If Main.lstFields.Item(z).Data = CType(Main.MetaDraw1.Current, Object).ToString Then
+                                If Main.lstFields.Item(z).Data = Main.MetaDraw1.Current.ToString Then
                                     Main.lstFields.Item(z).FontColor = CStr(CType(sender, Button).Tag)
                                     Main.MetaDraw1.Current = Main.lstFields.Item(z).CurrentID
                                     Main.MetaDraw1.TextColor = selColor

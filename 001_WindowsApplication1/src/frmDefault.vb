@@ -103,7 +103,7 @@ Public Class frmDefault
             Case "Save"
                 SetDefault()
             Case "Help"
-                Help.ShowHelp(CType(Me, Control), Main.strEXEPath & "help\MILT30.chm", HelpNavigator.Topic, "Network.htm")
+                Help.ShowHelp(Me, Main.strEXEPath & "help\MILT30.chm", HelpNavigator.Topic, "Network.htm")
         End Select
 
         Me.Opacity = 1

@@ -410,7 +410,7 @@ Public Class frmLookupSettings
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
         ' "help\" is appended directly, so strEXEPath has to end with a path separator.
-        Help.ShowHelp(CType(Me, Control), Main.strEXEPath & "help\MILT30.chm", HelpNavigator.Topic, "LookupSettingsMenu.htm")
+        Help.ShowHelp(Me, Main.strEXEPath & "help\MILT30.chm", HelpNavigator.Topic, "LookupSettingsMenu.htm")
     End Sub
 
     Private Sub Button5_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button5.Click

@@ -137,7 +137,7 @@ Public Class frmReject
         cmd = New OleDb.OleDbCommand("UPDATE tblLog SET [ApprovedBy]=?, [ApprovedOn]=?, " & _
         "[Approved]=True, [Rejected]=True, [RejectedReason]=?, [RejectedComment]=? " & _
         "WHERE LabelID=?;", Main.conn)
-        cmd.Parameters.AddWithValue("@ApprovedBy", CStr(Main.strCurrentUserID))
+        cmd.Parameters.AddWithValue("@ApprovedBy", Main.strCurrentUserID)
         cmd.Parameters.Add("@ApprovedOn", OleDb.OleDbType.Date).Value = Now()
         cmd.Parameters.AddWithValue("@RejectedReason", cboReason.Text)
         cmd.Parameters.AddWithValue("@RejectedComment", txtComments.Text)

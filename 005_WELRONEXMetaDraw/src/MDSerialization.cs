@@ -49,10 +49,10 @@ namespace WELRONEX.MetaDraw {
 		// ISerializable member methods
 		//-------------------------------------
 		public virtual void GetObjectData(SerializationInfo pInfo, StreamingContext Context) {
-			pInfo.AddValue("VerMajor", (byte)m_ubVerMajor);
-			pInfo.AddValue("VerMinor", (byte)m_ubVerMinor);
-			pInfo.AddValue("VerBuild", (byte)m_ubVerBuild);
-			pInfo.AddValue("Revision", (byte)m_ubRevision);
+			pInfo.AddValue("VerMajor", m_ubVerMajor);
+			pInfo.AddValue("VerMinor", m_ubVerMinor);
+			pInfo.AddValue("VerBuild", m_ubVerBuild);
+			pInfo.AddValue("Revision", m_ubRevision);
 			pInfo.AddValue("PropCount", m_ulCount);
 			pInfo.AddValue("Reserved", m_ulReserved);
 			pInfo.AddValue("SerNumber", m_strSerNum);
