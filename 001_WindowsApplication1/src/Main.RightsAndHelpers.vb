@@ -493,7 +493,6 @@ L0:
         Dim stGen As String
         Dim shtCount As Short
         stGen = ""
-        Make_RND = stGen
         For shtCount = 1 To intRND
             stGen = stGen & (Int(10 * Rnd()) + 1 - 1)
         Next

@@ -2254,25 +2254,13 @@ namespace WELRONEX.MetaDraw
         [Description("Convert logical picture coordinates to the window client area coordinates")]
         public unsafe Point LogicToClient(Point crd)
 		{
-			Point a;
-			TMetaDraw *at;
-            int num;
-			int num1;
-			int num2;
-
 			CMDrawWrapper *pDrawwrapper = m_pMDraw;
 			if (pDrawwrapper == null)
 			{
-				Point p= new Point(0, 0);
-				return p;
+				return new Point(0, 0);
 			}
-			num2 = crd.Y;
-            num = (int)Module1.abn((TMetaDraw*)m_pMDraw, (int)MetaDraw.CoordinateType.ctPicYPos, num2);
-			num1 = crd.X;
-			pDrawwrapper =m_pMDraw;
-			at = (TMetaDraw*)pDrawwrapper;
-			a=new Point((int)Module1.abn(at, (int)MetaDraw.CoordinateType.ctPicXPos, num1), num);
-			return a;
+            int y = (int)Module1.abn((TMetaDraw*)pDrawwrapper, (int)MetaDraw.CoordinateType.ctPicYPos, crd.Y);
+			return new Point((int)Module1.abn((TMetaDraw*)pDrawwrapper, (int)MetaDraw.CoordinateType.ctPicXPos, crd.X), y);
 		}
 		[Description("Convert a logical picture X-coordinate to the window client area coordinate")]
         [Category("Object")]
@@ -2298,24 +2286,13 @@ namespace WELRONEX.MetaDraw
 		[Description("Convert a window client area coordinates to logical picture coordinates")]
 	  	public unsafe Point ClientToLogic(Point pt)
 		{
-			Point a;
-			TMetaDraw *at;
-			int num;
-			int num1;
-			int num2;
 			CMDrawWrapper *pDrawwrapper = m_pMDraw;
 			if (pDrawwrapper == null)
 			{
-				Point p = new Point(0, 0);
-				return p;
+				return new Point(0, 0);
 			}
-			num2 = pt.Y;
-			num = (int)Module1.abn((TMetaDraw *)m_pMDraw, (int)CoordinateType.ctClientYPos, num2);
-			num1 = pt.X;
-			pDrawwrapper = m_pMDraw;
-			at = (TMetaDraw *)pDrawwrapper;
-			a = new Point((int)Module1.abn(at, (int)CoordinateType.ctClientXPos, num1), num);
-			return a;
+			int y = (int)Module1.abn((TMetaDraw *)pDrawwrapper, (int)CoordinateType.ctClientYPos, pt.Y);
+			return new Point((int)Module1.abn((TMetaDraw *)pDrawwrapper, (int)CoordinateType.ctClientXPos, pt.X), y);
 		}
 		
 		[Description("Convert a window client area coordinate to logical picture X-coordinate")]
