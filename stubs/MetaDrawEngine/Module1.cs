@@ -47,23 +47,23 @@ public struct HWND__ { }
 /// <summary>Entry points of the engine; THandle is the control's object handle enum.</summary>
 public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 {
-	static Canvas C(void* p) { return Canvas.Of(p, true); }
-	static THandle H(int v) { return (THandle)Enum.ToObject(typeof(THandle), v); }
-	static int I(THandle h) { return Convert.ToInt32(h); }
+	static Canvas CanvasOf(void* p) { return Canvas.Of(p, true); }
+	static THandle ToHandle(int v) { return (THandle)Enum.ToObject(typeof(THandle), v); }
+	static int ToInt(THandle h) { return Convert.ToInt32(h); }
 
 	// Creation and the members the control adds (MetaDraw's new partial file, FontName/Text setters)
 	public static CMDrawWrapper* Create(Control owner, Action<Control, int> change) { return Canvas.Create(owner, change); }
 	public static void Destroy(CMDrawWrapper* p) { Canvas.Destroy(p); }
-	public static void Paint(TMetaDraw* p, Graphics g) { C(p).Paint(g); }
-	public static void MouseDown(TMetaDraw* p, int x, int y, MouseButtons b) { C(p).MouseDown(x, y, b); }
-	public static void MouseMove(TMetaDraw* p, int x, int y) { C(p).MouseMove(x, y); }
-	public static void MouseUp(TMetaDraw* p) { C(p).MouseUp(); }
-	public static void SetText(TMetaDraw* p, string s) { C(p).SetText(s, false); }
-	public static void SetFontName(TMetaDraw* p, string s) { C(p).SetText(s, true); }
+	public static void Paint(TMetaDraw* p, Graphics g) { CanvasOf(p).Paint(g); }
+	public static void MouseDown(TMetaDraw* p, int x, int y, MouseButtons b) { CanvasOf(p).MouseDown(x, y, b); }
+	public static void MouseMove(TMetaDraw* p, int x, int y) { CanvasOf(p).MouseMove(x, y); }
+	public static void MouseUp(TMetaDraw* p) { CanvasOf(p).MouseUp(); }
+	public static void SetText(TMetaDraw* p, string s) { CanvasOf(p).SetText(s, false); }
+	public static void SetFontName(TMetaDraw* p, string s) { CanvasOf(p).SetText(s, true); }
 	public static void AddObject(TMetaDraw* p, int type, int l, int t, int r, int b, bool atPoint) { Canvas.Of(p, !Canvas.IsPicture(type)).Add(type, l, t, r, b, atPoint); }
-	public static int LoadPicture(TMetaDraw* p, object data, int source, bool deferred) { return C(p).Load(data, source, deferred); }
-	public static void SavePicture(TMetaDraw* p, object data, int source, int type) { C(p).Save(data, source, type); }
-	public static void SetParams(TMetaDraw* p, int start, int count, Point[] pts, int flags) { C(p).SetParams(start, count, pts); }
+	public static int LoadPicture(TMetaDraw* p, object data, int source, bool deferred) { return CanvasOf(p).Load(data, source, deferred); }
+	public static void SavePicture(TMetaDraw* p, object data, int source, int type) { CanvasOf(p).Save(data, source, type); }
+	public static void SetParams(TMetaDraw* p, int start, int count, Point[] pts, int flags) { CanvasOf(p).SetParams(start, count, pts); }
 
 	// Window, life cycle and input: messages go on to Control, which raises the usual events.
 	public static bool qs(CMDrawWrapper* p, int msg, ushort lo) { return false; }
@@ -72,11 +72,11 @@ public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 	public static void re(CMDrawWrapper* p, int hwnd) { }
 	public static void rm(IntPtr* link, Control owner)
 	{
-		C((byte*)link - (long)Marshal.OffsetOf(typeof(CMDrawWrapper), "field_576")).Linked = true;
+		CanvasOf((byte*)link - (long)Marshal.OffsetOf(typeof(CMDrawWrapper), "field_576")).Linked = true;
 	}
-	public static void rf(CMDrawWrapper* p, object owner) { C(p).Linked = owner != null; }
+	public static void rf(CMDrawWrapper* p, object owner) { CanvasOf(p).Linked = owner != null; }
 	public static void ack(TMetaDraw* p) { }
-	public static void acn(TMetaDraw* p) { C(p).Invalidate(); }
+	public static void acn(TMetaDraw* p) { CanvasOf(p).Invalidate(); }
 	public static void acm(TMetaDraw* p) { }
 	public static void aca(TMetaDraw* p, uint key, uint rep, uint mods) { }
 	public static void abz(TMetaDraw* p, uint key, uint rep, uint mods) { }
@@ -104,175 +104,175 @@ public unsafe abstract class Module1<THandle> where THandle : struct, Enum
 	public static void rg(CMDrawWrapper* p) { MessageBox.Show("MetaDraw (engine stand-in)", "About MetaDraw"); }
 
 	// Display settings
-	public static void aaq(TMetaDraw* p, int on) { Canvas c = C(p); c.W->field_296 = on != 0 ? 0 : 1; c.Invalidate(); }
-	public static void abs(TMetaDraw* p, int what, int arg) { C(p).Invalidate(); }
-	public static void aav(TMetaDraw* p, int v) { C(p).W->field_48 = v; }
-	public static void aau(TMetaDraw* p, int v) { Canvas c = C(p); c.W->field_60 = v; c.Invalidate(); }
-	public static float aat(TMetaDraw* p) { return C(p).Zoom; }
-	public static void aas(TMetaDraw* p, float v) { Canvas c = C(p); c.Zoom = v; c.Invalidate(); }
-	public static void aar(TMetaDraw* p, int v) { C(p).W->field_380 = v; }
-	public static void abk(TMetaDraw* p, int v) { C(p).W->field_68 = v; }
-	public static float aax(TMetaDraw* p) { return C(p).MarkerSize; }
-	public static void aaw(TMetaDraw* p, float v) { C(p).MarkerSize = v; }
+	public static void aaq(TMetaDraw* p, int on) { Canvas c = CanvasOf(p); c.W->field_296 = on != 0 ? 0 : 1; c.Invalidate(); }
+	public static void abs(TMetaDraw* p, int what, int arg) { CanvasOf(p).Invalidate(); }
+	public static void aav(TMetaDraw* p, int v) { CanvasOf(p).W->field_48 = v; }
+	public static void aau(TMetaDraw* p, int v) { Canvas c = CanvasOf(p); c.W->field_60 = v; c.Invalidate(); }
+	public static float aat(TMetaDraw* p) { return CanvasOf(p).Zoom; }
+	public static void aas(TMetaDraw* p, float v) { Canvas c = CanvasOf(p); c.Zoom = v; c.Invalidate(); }
+	public static void aar(TMetaDraw* p, int v) { CanvasOf(p).W->field_380 = v; }
+	public static void abk(TMetaDraw* p, int v) { CanvasOf(p).W->field_68 = v; }
+	public static float aax(TMetaDraw* p) { return CanvasOf(p).MarkerSize; }
+	public static void aaw(TMetaDraw* p, float v) { CanvasOf(p).MarkerSize = v; }
 	public static void aao(TMetaDraw* p, int v) { }
 	public static void aam(TMetaDraw* p, int v) { }
-	public static int zg(TMetaDraw* p) { return C(p).Gradient; }
-	public static void zf(TMetaDraw* p, int v) { C(p).Gradient = v; }
-	public static int ze(TMetaDraw* p) { return C(p).BackAlign; }
-	public static void zd(TMetaDraw* p, int v) { C(p).BackAlign = v; }
-	public static void aaz(TMetaDraw* p, uint v) { Canvas c = C(p); c.W->field_24 = (int)v; c.Invalidate(); }
-	public static void aay(TMetaDraw* p, uint v) { Canvas c = C(p); c.W->field_28 = (int)v; c.Invalidate(); }
+	public static int zg(TMetaDraw* p) { return CanvasOf(p).Gradient; }
+	public static void zf(TMetaDraw* p, int v) { CanvasOf(p).Gradient = v; }
+	public static int ze(TMetaDraw* p) { return CanvasOf(p).BackAlign; }
+	public static void zd(TMetaDraw* p, int v) { CanvasOf(p).BackAlign = v; }
+	public static void aaz(TMetaDraw* p, uint v) { Canvas c = CanvasOf(p); c.W->field_24 = (int)v; c.Invalidate(); }
+	public static void aay(TMetaDraw* p, uint v) { Canvas c = CanvasOf(p); c.W->field_28 = (int)v; c.Invalidate(); }
 
 	// Units: logical units throughout, so ScaleUnits converts nothing: SaveLabelImage (Main.SaveLabelImage.vb) gives
 	// Clip* the label's pixel numbers while ScaleUnits is Inches (Main.Startup.vb:259-260).
 	public static float pn(CMDrawWrapper* p, int v) { return v; }
 	public static float pp(CMDrawWrapper* p, int v) { return v; }
-	public static int pm(CMDrawWrapper* p, float v) { C(p); return (int)Math.Round(v); }
-	public static int po(CMDrawWrapper* p, float v) { C(p); return (int)Math.Round(v); }
+	public static int pm(CMDrawWrapper* p, float v) { CanvasOf(p); return (int)Math.Round(v); }
+	public static int po(CMDrawWrapper* p, float v) { CanvasOf(p); return (int)Math.Round(v); }
 
 	// Picture geometry: 0 X offset, 1 Y offset, 2 X size, 3 Y size / 0 left, 1 top, 2 width, 3 height
-	public static int abj(TMetaDraw* p) { return C(p).Geo[0]; }
-	public static int abi(TMetaDraw* p) { return C(p).Geo[1]; }
-	public static int abh(TMetaDraw* p) { return C(p).Geo[2]; }
-	public static int abg(TMetaDraw* p) { return C(p).Geo[3]; }
-	public static void abv(TMetaDraw* p, int v, uint which) { C(p).Geo[which & 3] = v; }
-	public static int abf(TMetaDraw* p) { return C(p).Pic[0]; }
-	public static int abe(TMetaDraw* p) { return C(p).Pic[1]; }
-	public static int abd(TMetaDraw* p) { return C(p).Pic[2]; }
-	public static int abc(TMetaDraw* p) { return C(p).Pic[3]; }
-	public static void abt(TMetaDraw* p, int v, uint which) { Canvas c = C(p); c.Pic[which & 3] = v; c.Invalidate(); }
-	public static int abb(TMetaDraw* p) { return C(p).Orig[0]; }
-	public static int aba(TMetaDraw* p) { return C(p).Orig[1]; }
-	public static void abu(TMetaDraw* p, int v, uint which) { C(p).Orig[which & 1] = v; }
-	public static void* ys(TMetaDraw* p) { return C(p).Main != null ? p : null; }
-	public static int ym(TMContainer* p, int a, int b) { return p == null ? 0 : C(p).Objs.Count; }
+	public static int abj(TMetaDraw* p) { return CanvasOf(p).Geo[0]; }
+	public static int abi(TMetaDraw* p) { return CanvasOf(p).Geo[1]; }
+	public static int abh(TMetaDraw* p) { return CanvasOf(p).Geo[2]; }
+	public static int abg(TMetaDraw* p) { return CanvasOf(p).Geo[3]; }
+	public static void abv(TMetaDraw* p, int v, uint which) { CanvasOf(p).Geo[which & 3] = v; }
+	public static int abf(TMetaDraw* p) { return CanvasOf(p).Pic[0]; }
+	public static int abe(TMetaDraw* p) { return CanvasOf(p).Pic[1]; }
+	public static int abd(TMetaDraw* p) { return CanvasOf(p).Pic[2]; }
+	public static int abc(TMetaDraw* p) { return CanvasOf(p).Pic[3]; }
+	public static void abt(TMetaDraw* p, int v, uint which) { Canvas c = CanvasOf(p); c.Pic[which & 3] = v; c.Invalidate(); }
+	public static int abb(TMetaDraw* p) { return CanvasOf(p).Orig[0]; }
+	public static int aba(TMetaDraw* p) { return CanvasOf(p).Orig[1]; }
+	public static void abu(TMetaDraw* p, int v, uint which) { CanvasOf(p).Orig[which & 1] = v; }
+	public static void* ys(TMetaDraw* p) { return CanvasOf(p).Main != null ? p : null; }
+	public static int ym(TMContainer* p, int a, int b) { return p == null ? 0 : CanvasOf(p).Objs.Count; }
 	public static int ym(uint image, int a, int b) { return image != 0 ? 1 : 0; }
 
 	// Attributes of the current object (or of new objects when no object is current)
-	public static uint st(TMetaDraw* p) { return (uint)C(p).Get(At.DrawMode); }
-	public static void tz(TMetaDraw* p, uint v) { C(p).Set(At.DrawMode, v); }
-	public static int su(TMetaDraw* p) { return (int)C(p).Get(At.BackStyle); }
-	public static void ua(TMetaDraw* p, short v) { C(p).Set(At.BackStyle, v); }
-	public static uint sv(TMetaDraw* p) { return (uint)C(p).Get(At.BackColor); }
-	public static void ub(TMetaDraw* p, uint v) { C(p).Set(At.BackColor, v); }
-	public static int sw(TMetaDraw* p) { return (int)C(p).Get(At.LineStyle); }
-	public static void uc(TMetaDraw* p, short v) { C(p).Set(At.LineStyle, v); }
-	public static float sx(TMetaDraw* p) { return (float)C(p).Get(At.LineWidth); }
-	public static void ud(TMetaDraw* p, float v) { C(p).Set(At.LineWidth, v); }
-	public static uint sy(TMetaDraw* p) { return (uint)C(p).Get(At.LineColor); }
-	public static void ue(TMetaDraw* p, uint v) { C(p).Set(At.LineColor, v); }
-	public static int ta(TMetaDraw* p) { return (int)C(p).Get(At.FillStyle); }
-	public static void uf(TMetaDraw* p, short v) { C(p).Set(At.FillStyle, v); }
-	public static uint tb(TMetaDraw* p) { return (uint)C(p).Get(At.FillColor); }
-	public static void ug(TMetaDraw* p, uint v) { C(p).Set(At.FillColor, v); }
-	public static uint tl(TMetaDraw* p) { return (uint)C(p).Get(At.TextColor); }
-	public static void uq(TMetaDraw* p, uint v) { C(p).Set(At.TextColor, v); }
-	public static int tm(TMetaDraw* p) { return (int)C(p).Get(At.HAlign); }
-	public static void ur(TMetaDraw* p, short v) { C(p).Set(At.HAlign, v); }
-	public static int tn(TMetaDraw* p) { return (int)C(p).Get(At.VAlign); }
-	public static void us(TMetaDraw* p, short v) { C(p).Set(At.VAlign, v); }
-	public static char* aal(TMetaDraw* p) { Canvas c = C(p); return c.Str(0, c.Src.Text); }
-	public static int to(TMetaDraw* p) { return (int)C(p).Get(At.TextStyle); }
-	public static void ut(TMetaDraw* p, short v) { C(p).Set(At.TextStyle, v); }
-	public static float tc(TMetaDraw* p) { return (float)C(p).Get(At.FontOrient); }
-	public static void uh(TMetaDraw* p, float v) { C(p).Set(At.FontOrient, v); }
-	public static int td(TMetaDraw* p) { return (int)C(p).Get(At.Bold); }
-	public static void ui(TMetaDraw* p, int v) { C(p).Set(At.Bold, v); }
-	public static int te(TMetaDraw* p) { return (int)C(p).Get(At.Italic); }
-	public static void uj(TMetaDraw* p, int v) { C(p).Set(At.Italic, v); }
-	public static int tf(TMetaDraw* p) { return (int)C(p).Get(At.Strike); }
-	public static void uk(TMetaDraw* p, int v) { C(p).Set(At.Strike, v); }
-	public static int tg(TMetaDraw* p) { return (int)C(p).Get(At.Underline); }
-	public static void ul(TMetaDraw* p, int v) { C(p).Set(At.Underline, v); }
-	public static float th(TMetaDraw* p) { return (float)C(p).Get(At.FontSize); }
-	public static void um(TMetaDraw* p, float v) { C(p).Set(At.FontSize, v); }
-	public static float ti(TMetaDraw* p) { return (float)C(p).Get(At.FontWidth); }
-	public static void un(TMetaDraw* p, float v) { C(p).Set(At.FontWidth, v); }
-	public static char* tj(TMetaDraw* p) { Canvas c = C(p); return c.Str(1, c.Src.FontName); }
-	public static int tk(TMetaDraw* p) { return (int)C(p).Get(At.CharSet); }
-	public static void up(TMetaDraw* p, short v) { C(p).Set(At.CharSet, v); }
+	public static uint st(TMetaDraw* p) { return (uint)CanvasOf(p).Get(At.DrawMode); }
+	public static void tz(TMetaDraw* p, uint v) { CanvasOf(p).Set(At.DrawMode, v); }
+	public static int su(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.BackStyle); }
+	public static void ua(TMetaDraw* p, short v) { CanvasOf(p).Set(At.BackStyle, v); }
+	public static uint sv(TMetaDraw* p) { return (uint)CanvasOf(p).Get(At.BackColor); }
+	public static void ub(TMetaDraw* p, uint v) { CanvasOf(p).Set(At.BackColor, v); }
+	public static int sw(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.LineStyle); }
+	public static void uc(TMetaDraw* p, short v) { CanvasOf(p).Set(At.LineStyle, v); }
+	public static float sx(TMetaDraw* p) { return (float)CanvasOf(p).Get(At.LineWidth); }
+	public static void ud(TMetaDraw* p, float v) { CanvasOf(p).Set(At.LineWidth, v); }
+	public static uint sy(TMetaDraw* p) { return (uint)CanvasOf(p).Get(At.LineColor); }
+	public static void ue(TMetaDraw* p, uint v) { CanvasOf(p).Set(At.LineColor, v); }
+	public static int ta(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.FillStyle); }
+	public static void uf(TMetaDraw* p, short v) { CanvasOf(p).Set(At.FillStyle, v); }
+	public static uint tb(TMetaDraw* p) { return (uint)CanvasOf(p).Get(At.FillColor); }
+	public static void ug(TMetaDraw* p, uint v) { CanvasOf(p).Set(At.FillColor, v); }
+	public static uint tl(TMetaDraw* p) { return (uint)CanvasOf(p).Get(At.TextColor); }
+	public static void uq(TMetaDraw* p, uint v) { CanvasOf(p).Set(At.TextColor, v); }
+	public static int tm(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.HAlign); }
+	public static void ur(TMetaDraw* p, short v) { CanvasOf(p).Set(At.HAlign, v); }
+	public static int tn(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.VAlign); }
+	public static void us(TMetaDraw* p, short v) { CanvasOf(p).Set(At.VAlign, v); }
+	public static char* aal(TMetaDraw* p) { Canvas c = CanvasOf(p); return c.Str(0, c.Src.Text); }
+	public static int to(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.TextStyle); }
+	public static void ut(TMetaDraw* p, short v) { CanvasOf(p).Set(At.TextStyle, v); }
+	public static float tc(TMetaDraw* p) { return (float)CanvasOf(p).Get(At.FontOrient); }
+	public static void uh(TMetaDraw* p, float v) { CanvasOf(p).Set(At.FontOrient, v); }
+	public static int td(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Bold); }
+	public static void ui(TMetaDraw* p, int v) { CanvasOf(p).Set(At.Bold, v); }
+	public static int te(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Italic); }
+	public static void uj(TMetaDraw* p, int v) { CanvasOf(p).Set(At.Italic, v); }
+	public static int tf(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Strike); }
+	public static void uk(TMetaDraw* p, int v) { CanvasOf(p).Set(At.Strike, v); }
+	public static int tg(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Underline); }
+	public static void ul(TMetaDraw* p, int v) { CanvasOf(p).Set(At.Underline, v); }
+	public static float th(TMetaDraw* p) { return (float)CanvasOf(p).Get(At.FontSize); }
+	public static void um(TMetaDraw* p, float v) { CanvasOf(p).Set(At.FontSize, v); }
+	public static float ti(TMetaDraw* p) { return (float)CanvasOf(p).Get(At.FontWidth); }
+	public static void un(TMetaDraw* p, float v) { CanvasOf(p).Set(At.FontWidth, v); }
+	public static char* tj(TMetaDraw* p) { Canvas c = CanvasOf(p); return c.Str(1, c.Src.FontName); }
+	public static int tk(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.CharSet); }
+	public static void up(TMetaDraw* p, short v) { CanvasOf(p).Set(At.CharSet, v); }
 	/// <summary>Never null: Mono's window creation fails on a null Text.</summary>
 	public static string pf(char* s) { return s == null ? "" : new string(s); }
 	public static string pg(sbyte* s) { return s == null ? "" : new string(s); }
 
 	// Objects
-	public static THandle ve(TMetaDraw* p) { return H(C(p).Current); }
-	public static void abl(TMetaDraw* p, THandle h) { C(p).SetCurrent(I(h)); }
-	public static int aaj(TMetaDraw* p, THandle h) { return C(p).Targets(I(h)).Count; }
-	public static int aai(TMetaDraw* p) { Canvas c = C(p); Obj o = c.Find(c.Current); return o == null ? 0 : c.Objs.IndexOf(o) + 1; }
-	public static void aah(TMetaDraw* p, int n) { Canvas c = C(p); if (n >= 1 && n <= c.Objs.Count) c.Current = c.Objs[n - 1].Id; }
-	public static char* aag(TMetaDraw* p) { C(p); return null; }
-	public static sbyte* aae(TMetaDraw* p) { C(p); return null; }
-	public static int aaa(TMetaDraw* p) { return (int)C(p).Get(At.TagsCount); }
-	public static void zz(TMetaDraw* p, short v) { C(p).Set(At.TagsCount, v); }
-	public static char* zy(TMetaDraw* p, short idx) { C(p); return null; }
-	public static int zu(TMetaDraw* p) { Canvas c = C(p); Obj o = c.Find(c.Current); return o == null ? 0 : o.Type; }
-	public static void zt(TMetaDraw* p, int v) { Canvas c = C(p); Obj o = c.Find(c.Current); if (o != null) { o.Type = v; c.Invalidate(); } }
-	public static int abp(TMetaDraw* p, int flag) { return C(p).GetFlag(flag) ? 1 : 0; }
-	public static void abm(TMetaDraw* p, int flag, int v) { C(p).SetFlag(flag, v != 0); }
-	public static int zs(TMetaDraw* p) { return (int)C(p).Get(At.HotSpot); }
-	public static void zr(TMetaDraw* p, int v) { C(p).Set(At.HotSpot, v); }
-	public static float tp(TMetaDraw* p) { Canvas c = C(p); Obj o = c.Find(c.Current); return o == null ? 0f : o.Quarter * 90f; }
-	public static void uu(TMetaDraw* p, float v) { Canvas c = C(p); Obj o = c.Find(c.Current); if (o != null) c.Rotate(o, (((int)Math.Round(v / 90f) - o.Quarter) % 4 + 4) % 4); }
-	public static int zq(TMetaDraw* p) { return (int)C(p).Get(At.Status); }
-	public static void zp(TMetaDraw* p, int v) { C(p).Set(At.Status, v); }
-	public static int abo(TMetaDraw* p, int side) { Canvas c = C(p); Obj o = c.Find(c.Current); if (o == null) return 0; Rectangle r = o.R; return side == 0 ? r.Left : side == 1 ? r.Top : side == 2 ? r.Right : r.Bottom; }
-	public static int yu(TMetaDraw* p) { return (int)C(p).Get(At.Resolution); }
-	public static void yt(TMetaDraw* p, int v) { C(p).Set(At.Resolution, v); }
-	public static int abn(TMetaDraw* p, int type, int v) { return C(p).Convert(type, v); }
-	public static THandle zl(TMetaDraw* p, short idx) { Canvas c = C(p); return H(idx >= 0 && idx < c.Objs.Count ? c.Objs[idx].Id : 0); }
+	public static THandle ve(TMetaDraw* p) { return ToHandle(CanvasOf(p).Current); }
+	public static void abl(TMetaDraw* p, THandle h) { CanvasOf(p).SetCurrent(ToInt(h)); }
+	public static int aaj(TMetaDraw* p, THandle h) { return CanvasOf(p).Targets(ToInt(h)).Count; }
+	public static int aai(TMetaDraw* p) { Canvas c = CanvasOf(p); Obj o = c.Find(c.Current); return o == null ? 0 : c.Objs.IndexOf(o) + 1; }
+	public static void aah(TMetaDraw* p, int n) { Canvas c = CanvasOf(p); if (n >= 1 && n <= c.Objs.Count) c.Current = c.Objs[n - 1].Id; }
+	public static char* aag(TMetaDraw* p) { CanvasOf(p); return null; }
+	public static sbyte* aae(TMetaDraw* p) { CanvasOf(p); return null; }
+	public static int aaa(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.TagsCount); }
+	public static void zz(TMetaDraw* p, short v) { CanvasOf(p).Set(At.TagsCount, v); }
+	public static char* zy(TMetaDraw* p, short idx) { CanvasOf(p); return null; }
+	public static int zu(TMetaDraw* p) { Canvas c = CanvasOf(p); Obj o = c.Find(c.Current); return o == null ? 0 : o.Type; }
+	public static void zt(TMetaDraw* p, int v) { Canvas c = CanvasOf(p); Obj o = c.Find(c.Current); if (o != null) { o.Type = v; c.Invalidate(); } }
+	public static int abp(TMetaDraw* p, int flag) { return CanvasOf(p).GetFlag(flag) ? 1 : 0; }
+	public static void abm(TMetaDraw* p, int flag, int v) { CanvasOf(p).SetFlag(flag, v != 0); }
+	public static int zs(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.HotSpot); }
+	public static void zr(TMetaDraw* p, int v) { CanvasOf(p).Set(At.HotSpot, v); }
+	public static float tp(TMetaDraw* p) { Canvas c = CanvasOf(p); Obj o = c.Find(c.Current); return o == null ? 0f : o.Quarter * 90f; }
+	public static void uu(TMetaDraw* p, float v) { Canvas c = CanvasOf(p); Obj o = c.Find(c.Current); if (o != null) c.Rotate(o, (((int)Math.Round(v / 90f) - o.Quarter) % 4 + 4) % 4); }
+	public static int zq(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Status); }
+	public static void zp(TMetaDraw* p, int v) { CanvasOf(p).Set(At.Status, v); }
+	public static int abo(TMetaDraw* p, int side) { Canvas c = CanvasOf(p); Obj o = c.Find(c.Current); if (o == null) return 0; Rectangle r = o.R; return side == 0 ? r.Left : side == 1 ? r.Top : side == 2 ? r.Right : r.Bottom; }
+	public static int yu(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Resolution); }
+	public static void yt(TMetaDraw* p, int v) { CanvasOf(p).Set(At.Resolution, v); }
+	public static int abn(TMetaDraw* p, int type, int v) { return CanvasOf(p).Convert(type, v); }
+	public static THandle zl(TMetaDraw* p, short idx) { Canvas c = CanvasOf(p); return ToHandle(idx >= 0 && idx < c.Objs.Count ? c.Objs[idx].Id : 0); }
 
 	// Links and shadows: kept per object, nothing draws them.
-	public static int tu(TMetaDraw* p, int i) { return (int)C(p).Get(Canvas.Link(i, 0)); }
-	public static void uz(TMetaDraw* p, int i, short v) { C(p).Set(Canvas.Link(i, 0), v); }
-	public static float tv(TMetaDraw* p, int i) { return (float)C(p).Get(Canvas.Link(i, 1)); }
-	public static void va(TMetaDraw* p, int i, float v) { C(p).Set(Canvas.Link(i, 1), v); }
-	public static float tw(TMetaDraw* p, int i) { return (float)C(p).Get(Canvas.Link(i, 2)); }
-	public static void vb(TMetaDraw* p, int i, float v) { C(p).Set(Canvas.Link(i, 2), v); }
-	public static int tx(TMetaDraw* p, int i) { return (int)C(p).Get(Canvas.Link(i, 3)); }
-	public static void vc(TMetaDraw* p, int i, short v) { C(p).Set(Canvas.Link(i, 3), v); }
-	public static THandle zn(TMetaDraw* p, int i) { return H((int)C(p).Get(Canvas.Link(i, 4))); }
-	public static void zm(TMetaDraw* p, int i, THandle h) { C(p).Set(Canvas.Link(i, 4), I(h)); }
-	public static uint ty(TMetaDraw* p, int i) { return (uint)C(p).Get(Canvas.Link(i, 5)); }
-	public static void vd(TMetaDraw* p, int i, uint v) { C(p).Set(Canvas.Link(i, 5), v); }
-	public static THandle zj(TMetaDraw* p) { return H((int)C(p).Get(At.LinkLabel)); }
-	public static void zi(TMetaDraw* p, THandle h) { C(p).Set(At.LinkLabel, I(h)); }
-	public static int zk(TMetaDraw* p) { C(p); return 0; }
-	public static int tq(TMetaDraw* p) { return (int)C(p).Get(At.Shadow); }
-	public static void uv(TMetaDraw* p, short v) { C(p).Set(At.Shadow, v); }
-	public static uint tr(TMetaDraw* p) { return (uint)C(p).Get(At.ShadowColor); }
-	public static void uw(TMetaDraw* p, uint v) { C(p).Set(At.ShadowColor, v); }
-	public static int ts(TMetaDraw* p) { return (int)C(p).Get(At.ShadowOfsX); }
-	public static void ux(TMetaDraw* p, int v) { C(p).Set(At.ShadowOfsX, v); }
-	public static int tt(TMetaDraw* p) { return (int)C(p).Get(At.ShadowOfsY); }
-	public static void uy(TMetaDraw* p, int v) { C(p).Set(At.ShadowOfsY, v); }
+	public static int tu(TMetaDraw* p, int i) { return (int)CanvasOf(p).Get(Canvas.Link(i, 0)); }
+	public static void uz(TMetaDraw* p, int i, short v) { CanvasOf(p).Set(Canvas.Link(i, 0), v); }
+	public static float tv(TMetaDraw* p, int i) { return (float)CanvasOf(p).Get(Canvas.Link(i, 1)); }
+	public static void va(TMetaDraw* p, int i, float v) { CanvasOf(p).Set(Canvas.Link(i, 1), v); }
+	public static float tw(TMetaDraw* p, int i) { return (float)CanvasOf(p).Get(Canvas.Link(i, 2)); }
+	public static void vb(TMetaDraw* p, int i, float v) { CanvasOf(p).Set(Canvas.Link(i, 2), v); }
+	public static int tx(TMetaDraw* p, int i) { return (int)CanvasOf(p).Get(Canvas.Link(i, 3)); }
+	public static void vc(TMetaDraw* p, int i, short v) { CanvasOf(p).Set(Canvas.Link(i, 3), v); }
+	public static THandle zn(TMetaDraw* p, int i) { return ToHandle((int)CanvasOf(p).Get(Canvas.Link(i, 4))); }
+	public static void zm(TMetaDraw* p, int i, THandle h) { CanvasOf(p).Set(Canvas.Link(i, 4), ToInt(h)); }
+	public static uint ty(TMetaDraw* p, int i) { return (uint)CanvasOf(p).Get(Canvas.Link(i, 5)); }
+	public static void vd(TMetaDraw* p, int i, uint v) { CanvasOf(p).Set(Canvas.Link(i, 5), v); }
+	public static THandle zj(TMetaDraw* p) { return ToHandle((int)CanvasOf(p).Get(At.LinkLabel)); }
+	public static void zi(TMetaDraw* p, THandle h) { CanvasOf(p).Set(At.LinkLabel, ToInt(h)); }
+	public static int zk(TMetaDraw* p) { CanvasOf(p); return 0; }
+	public static int tq(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.Shadow); }
+	public static void uv(TMetaDraw* p, short v) { CanvasOf(p).Set(At.Shadow, v); }
+	public static uint tr(TMetaDraw* p) { return (uint)CanvasOf(p).Get(At.ShadowColor); }
+	public static void uw(TMetaDraw* p, uint v) { CanvasOf(p).Set(At.ShadowColor, v); }
+	public static int ts(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.ShadowOfsX); }
+	public static void ux(TMetaDraw* p, int v) { CanvasOf(p).Set(At.ShadowOfsX, v); }
+	public static int tt(TMetaDraw* p) { return (int)CanvasOf(p).Get(At.ShadowOfsY); }
+	public static void uy(TMetaDraw* p, int v) { CanvasOf(p).Set(At.ShadowOfsY, v); }
 
 	// Undo
-	public static int zc(TMetaDraw* p) { return C(p).UndoLevels; }
-	public static void zb(TMetaDraw* p, short v) { C(p).UndoLevels = v; }
-	public static int za(TMetaDraw* p) { return C(p).UndoGrouping; }
-	public static void yz(TMetaDraw* p, int v) { C(p).UndoGrouping = v; }
-	public static int yy(TMetaDraw* p) { return C(p).Undos.Count; }
-	public static void yx(TMetaDraw* p, short v) { if (v == 0) C(p).Undos.Clear(); }
-	public static int yw(TMetaDraw* p) { return C(p).Redos.Count; }
-	public static void yv(TMetaDraw* p, short v) { if (v == 0) C(p).Redos.Clear(); }
-	public static int xf(TMetaDraw* p, short levels) { Canvas c = C(p); return c.Step(c.Undos, c.Redos, levels); }
-	public static int xe(TMetaDraw* p, short levels) { Canvas c = C(p); return c.Step(c.Redos, c.Undos, levels); }
+	public static int zc(TMetaDraw* p) { return CanvasOf(p).UndoLevels; }
+	public static void zb(TMetaDraw* p, short v) { CanvasOf(p).UndoLevels = v; }
+	public static int za(TMetaDraw* p) { return CanvasOf(p).UndoGrouping; }
+	public static void yz(TMetaDraw* p, int v) { CanvasOf(p).UndoGrouping = v; }
+	public static int yy(TMetaDraw* p) { return CanvasOf(p).Undos.Count; }
+	public static void yx(TMetaDraw* p, short v) { if (v == 0) CanvasOf(p).Undos.Clear(); }
+	public static int yw(TMetaDraw* p) { return CanvasOf(p).Redos.Count; }
+	public static void yv(TMetaDraw* p, short v) { if (v == 0) CanvasOf(p).Redos.Clear(); }
+	public static int xf(TMetaDraw* p, short levels) { Canvas c = CanvasOf(p); return c.Step(c.Undos, c.Redos, levels); }
+	public static int xe(TMetaDraw* p, short levels) { Canvas c = CanvasOf(p); return c.Step(c.Redos, c.Undos, levels); }
 
 	// Methods
-	public static void zo(TMetaDraw* p, int act) { C(p).Action(act); }
-	public static void xv(TMetaDraw* p) { C(p).Invalidate(); }
-	public static void xu(TMetaDraw* p) { Canvas c = C(p); c.Snapshot(); c.Objs.Clear(); c.Current = 0; c.Invalidate(); }
+	public static void zo(TMetaDraw* p, int act) { CanvasOf(p).Action(act); }
+	public static void xv(TMetaDraw* p) { CanvasOf(p).Invalidate(); }
+	public static void xu(TMetaDraw* p) { Canvas c = CanvasOf(p); c.Snapshot(); c.Objs.Clear(); c.Current = 0; c.Invalidate(); }
 	public static void xt(TMetaDraw* p, int type, int arg) { AddObject(p, type, 0, 0, 0, 0, true); }
-	public static void xs(TMetaDraw* p, THandle h) { C(p).Remove(I(h)); }
-	public static void xm(TMetaDraw* p, int move) { C(p).Move(move); }
-	public static void xl(TMetaDraw* p, THandle src, THandle dst, int type) { C(p); }
-	public static void xj(TMetaDraw* p, short type) { C(p).RotatePicture(type); }
-	public static int xb(TMetaDraw* p, THandle h, short flags) { return C(p).Overlapped(I(h)); }
-	public static int xa(TMetaDraw* p, int delta) { C(p); return 0; }
-	public static int wz(TMetaDraw* p, int mask, int src) { C(p); return 0; }
-	public static int wy(TMetaDraw* p, int mask, int dst) { C(p); return 0; }
-	public static void wr(TMetaDraw* p, int hdc) { C(p); }
+	public static void xs(TMetaDraw* p, THandle h) { CanvasOf(p).Remove(ToInt(h)); }
+	public static void xm(TMetaDraw* p, int move) { CanvasOf(p).Move(move); }
+	public static void xl(TMetaDraw* p, THandle src, THandle dst, int type) { CanvasOf(p); }
+	public static void xj(TMetaDraw* p, short type) { CanvasOf(p).RotatePicture(type); }
+	public static int xb(TMetaDraw* p, THandle h, short flags) { return CanvasOf(p).Overlapped(ToInt(h)); }
+	public static int xa(TMetaDraw* p, int delta) { CanvasOf(p); return 0; }
+	public static int wz(TMetaDraw* p, int mask, int src) { CanvasOf(p); return 0; }
+	public static int wy(TMetaDraw* p, int mask, int dst) { CanvasOf(p); return 0; }
+	public static void wr(TMetaDraw* p, int hdc) { CanvasOf(p); }
 }
 
 /// <summary>Attribute slots of an object (links take 6 slots for each of 5 link indexes from Link0).</summary>
