@@ -498,7 +498,7 @@ Partial Public Class Main
                 intBCWidth = 203
                 intbCHeight = 203
                 MetaDraw1.Current = lstFields(lngCount).CurrentID
-                MetaDraw1.RemoveObject(4)
+                MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.Current)
 
 
                 blnReturn = MakeBarCode(iNumber, intSymb, intBCWidth, intbCHeight, MetaDraw1.Current, GetBarCodeData(lstFields(lngCount).PatternID), lstFields(lngCount).PatternID, lstFields(lngCount).Order, lstFields(lngCount).FontName)

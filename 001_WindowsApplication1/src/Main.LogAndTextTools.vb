@@ -333,12 +333,12 @@ Partial Public Class Main
 
         Select Case cboTBzoom.Text
             Case "Fit"
-                MetaDraw1.AutoScale = 2
+                MetaDraw1.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.FitToWindow
             Case "100% (Actual Size)"
-                MetaDraw1.AutoScale = 0
+                MetaDraw1.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.User
                 MetaDraw1.ZoomFactor = 1
             Case Else
-                MetaDraw1.AutoScale = 0
+                MetaDraw1.AutoScale = WELRONEX.MetaDraw.AutoScaleMode.User
                 MetaDraw1.ZoomFactor = cboTBzoom.Text / 100
         End Select
 
@@ -387,7 +387,7 @@ Partial Public Class Main
             End If
         Next
 
-        MetaDraw1.RemoveObject(4)
+        MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.Current)
         lstFields.RemoveAt(intRemove)
 
         Call ResetTimeOut()

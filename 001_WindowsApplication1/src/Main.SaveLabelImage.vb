@@ -464,7 +464,7 @@ Partial Public Class Main
 
             ' Main Type Label
             ' Save a Hold Image
-            MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+            MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
 
             ' ******************************************************************************************
             ' Block 2
@@ -482,7 +482,7 @@ Partial Public Class Main
                 MetaDraw2.ClipWidth = CType(r1("Label2Right") - r1("Label2Left"), Single)
 
                 ' Save a Hold Image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
 
                 ' ******************************************************************************************
                 ' Block 2
@@ -501,7 +501,7 @@ Partial Public Class Main
                 MetaDraw2.ClipWidth = CType(r1("Label3Right") - r1("Label3Left"), Single)
 
                 ' Save a Hold Image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
 
                 ' ******************************************************************************************
                 ' Block 2
@@ -521,7 +521,7 @@ Partial Public Class Main
                 MetaDraw2.ClipWidth = CType(r1("Label4Right") - r1("Label4Left"), Single)
 
                 ' Save a Hold Image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
 
                 ' ******************************************************************************************
                 ' Block 2
@@ -537,7 +537,7 @@ Partial Public Class Main
             MetaDraw2.ClipHeight = CType(r1("Log1Bottom") - r1("Log1Top"), Single)
             MetaDraw2.ClipWidth = CType(r1("Log1Right") - r1("Log1Left"), Single)
             ' Save a hold image
-            MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+            MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
             MetaDraw2.SavePicture(strPathLocal & "Temp\Log1HOLD.bmp")
 
             ' ******************************************************************************************
@@ -551,7 +551,7 @@ Partial Public Class Main
                 MetaDraw2.ClipHeight = CType(r1("Log2Bottom") - r1("Log2Top"), Single)
                 MetaDraw2.ClipWidth = CType(r1("Log2Right") - r1("Log2Left"), Single)
                 ' Save a hold image
-                MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 MetaDraw2.SavePicture(strPathLocal & "Temp\Log2HOLD.bmp")
             End If
             ' ******************************************************************************************
@@ -582,7 +582,7 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Rotate2") > 0 Then
                     MetaDraw2.LoadPicture(strPathLocal & "Temp\ccctest2.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
@@ -600,7 +600,7 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest2.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Label3Top") = 0 Then
                 Else
@@ -619,7 +619,7 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest3.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Label4Top") = 0 Then
                 Else
@@ -638,7 +638,7 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest4.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 ' Process the logo's
                 If r1("Rotate3") > 0 Then
@@ -657,7 +657,7 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
                 If r1("Rotate4") > 0 Then
                     MetaDraw2.LoadPicture(strPathLocal & "Temp\Log2.bmp", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.Bitmap)
@@ -675,7 +675,7 @@ Partial Public Class Main
                     MetaDraw2.ClipLeft = 0
                     MetaDraw2.ClipHeight = MetaDraw2.PicHeight
                     MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", 2, WELRONEX.MetaDraw.PictureType.Bitmap)
+                    MetaDraw2.SavePicture(strPathLocal & "Temp\Log2.bmp", WELRONEX.MetaDraw.PictureSource.PictureClip, WELRONEX.MetaDraw.PictureType.Bitmap)
                 End If
             End If
         Next

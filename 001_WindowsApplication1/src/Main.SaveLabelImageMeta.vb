@@ -13,16 +13,16 @@ Partial Public Class Main
         Dim dsLabelDef As DataSet
         Dim counter As Short
 
-        MetaDraw2.TextVAlign = 0
+        MetaDraw2.TextVAlign = WELRONEX.MetaDraw.TextVAlign.Top
         MetaDraw2.PicWidth = 0
-        MetaDraw2.LoadPicture(strPathLocal & "resource\" & "MLDT-Label1.jpg", 0, 14)
+        MetaDraw2.LoadPicture(strPathLocal & "resource\" & "MLDT-Label1.jpg", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.JPEG)
 
         ' Scale 3 is used only to read the template's size, which the export step below uses.
         ' Scale 0 is restored so that every placement coordinate is read in scale-0 units.
-        MetaDraw2.ScaleUnits = 3
+        MetaDraw2.ScaleUnits = WELRONEX.MetaDraw.ScaleUnits.Inches
         intImageHeight = MetaDraw2.OrigHeight
         intImageWidth = MetaDraw2.OrigWidth
-        MetaDraw2.ScaleUnits = 0
+        MetaDraw2.ScaleUnits = WELRONEX.MetaDraw.ScaleUnits.Pixels
 
         ' Order sets stacking. Fields are added for Order 0, then 1, and so on up to 500, so
         ' higher orders sit on top. Fields with equal Order keep their list order. A field whose
@@ -54,11 +54,11 @@ Partial Public Class Main
                                 MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(Leftx - 25), CInt(lstFields(I).Top - 25)))
                                 Select Case lstFields(I).Align
                                     Case "Left"
-                                        MetaDraw2.TextHAlign = 0
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Left
                                     Case "Center"
-                                        MetaDraw2.TextHAlign = 1
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Center
                                     Case "Right"
-                                        MetaDraw2.TextHAlign = 2
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Right
                                 End Select
                                 ' Every text, font and colour setting below is made after
                                 ' AddObject, for the object that was just added.
@@ -116,14 +116,14 @@ Partial Public Class Main
                                 ' than 90, 180 or 270, including 0, leaves the object unturned.
                                 Select Case lstFields(I).Rotate
                                     Case 90
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 180
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 270
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                 End Select
                                 MetaDraw2.FontSize = lstFields(I).FontSize
                                 MetaDraw2.FontName = lstFields(I).FontName
@@ -134,18 +134,18 @@ Partial Public Class Main
                                 ' Data holds the picture path here. The picture is loaded before
                                 ' AddObject, so the added box of Left to Bottom, shifted by 25,
                                 ' takes it.
-                                MetaDraw2.LoadPicture(lstFields(I).Data, 1)
+                                MetaDraw2.LoadPicture(lstFields(I).Data, WELRONEX.MetaDraw.PictureSource.PictureImage)
                                 MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Image, lstFields(I).Left - 25, lstFields(I).Top - 25, lstFields(I).Right - 25, lstFields(I).Bottom - 25)
                                 Select Case lstFields(I).Rotate
                                     Case 90
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 180
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 270
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                 End Select
                             Case "Shape"
                                 Select Case lstFields(I).Data
@@ -174,14 +174,14 @@ Partial Public Class Main
                                 MetaDraw2.FillColor = GetSystemColor(lstFields(I).BackColor)
                                 Select Case lstFields(I).Rotate
                                     Case 90
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 180
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 270
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                 End Select
                             Case "Text"
                                 Dim Leftx As Short
@@ -196,11 +196,11 @@ Partial Public Class Main
                                 MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(Leftx - 25), CInt(lstFields(I).Top - 25)))
                                 Select Case lstFields(I).Align
                                     Case "Left"
-                                        MetaDraw2.TextHAlign = 0
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Left
                                     Case "Center"
-                                        MetaDraw2.TextHAlign = 1
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Center
                                     Case "Right"
-                                        MetaDraw2.TextHAlign = 2
+                                        MetaDraw2.TextHAlign = WELRONEX.MetaDraw.TextHAlign.Right
                                 End Select
                                 MetaDraw2.Text = lstFields(I).Data
                                 MetaDraw2.FontSize = lstFields(I).FontSize
@@ -219,14 +219,14 @@ Partial Public Class Main
                                 End Select
                                 Select Case lstFields(I).Rotate
                                     Case 90
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 180
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                     Case 270
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
-                                        MetaDraw2.Action(8)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
+                                        MetaDraw2.Action(WELRONEX.MetaDraw.Actions.RotateLeft)
                                 End Select
                             Case "Control-C"
                                 MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New System.Drawing.Point(CInt(lstFields(I).Left), CInt(lstFields(I).Top)))
@@ -252,7 +252,7 @@ Partial Public Class Main
                                 MetaDraw2.FontSize = (lstFields(I).FontSize) / 3
                                 MetaDraw2.FontName = "Times New Roman"
                                 MetaDraw2.TextColor = GetSystemColor(lstFields(I).FontColor)
-                                MetaDraw2.Action(3)
+                                MetaDraw2.Action(WELRONEX.MetaDraw.Actions.MoveFront)
                         End Select
                     End If
                 End If
@@ -291,18 +291,18 @@ Partial Public Class Main
         With MetaDraw2
             ' Switched back to scale 3 so that ExportWidth and ExportHeight match the units
             ' intImageWidth and intImageHeight were read in.
-            .ScaleUnits = 3
+            .ScaleUnits = WELRONEX.MetaDraw.ScaleUnits.Inches
             ' The size read in scale 3 is multiplied by 192. For example, a template 2 by 1 in
             ' those units exports at 384 by 192.
             .ExportWidth = 192 * intImageWidth
             .ExportHeight = 192 * intImageHeight
             ' The two flags are ORed into the existing options, so options already set are kept.
-            .ExportOptions = .ExportOptions Or 32 Or 2
+            .ExportOptions = .ExportOptions Or WELRONEX.MetaDraw.ExportFlags.Pixels Or WELRONEX.MetaDraw.ExportFlags.ExportRect
             ' The result is written to the same Resource folder as the template, replacing any
             ' earlier file with this name.
-            .SavePicture(strPathLocal & "Resource\300MetaTest.jpg", 0, 14)
+            .SavePicture(strPathLocal & "Resource\300MetaTest.jpg", WELRONEX.MetaDraw.PictureSource.Picture, WELRONEX.MetaDraw.PictureType.JPEG)
             ' Scale 0 is restored for any drawing that follows.
-            .ScaleUnits = 0
+            .ScaleUnits = WELRONEX.MetaDraw.ScaleUnits.Pixels
 
         End With
 

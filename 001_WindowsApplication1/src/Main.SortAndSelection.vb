@@ -339,7 +339,7 @@ EndSub:
         intCenterY = (MetaDraw1.ObjBottom - MetaDraw1.ObjTop) / 2
         intCenterX = (MetaDraw1.ObjRight - MetaDraw1.ObjLeft) / 2
 
-        MetaDraw1.RemoveObject(4)
+        MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.Current)
         ' Centres the numeral on the C. If the C is 40 by 30 (halves 20, 15) and the numeral is 10
         ' by 8 (halves 5, 4), then from left 100 and top 50 it lands at (115, 61).
         MetaDraw1.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(intNewLeft + intCharWidth - intCenterX, intNewTop + intCharHeight - intCenterY))

@@ -418,7 +418,7 @@ Public Class frmBarCodeEdit
             For position2 = 0 To Main.lstFields.Count - 1
                 If Main.lstFields.Item(position2).Type = "BarCode" AndAlso Main.lstFields.Item(position2).FontName = frmName Then
                     Main.MetaDraw1.Current = Main.lstFields.Item(position2).CurrentID
-                    Main.MetaDraw1.RemoveObject(4)
+                    Main.MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.Current)
                     Main.lstFields.RemoveAt(position2)
                     Exit For
                 End If

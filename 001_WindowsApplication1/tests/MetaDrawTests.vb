@@ -89,12 +89,12 @@ Public Class MetaDrawTests
         MetaDraw2.ClipLeft = 10
         MetaDraw2.ClipHeight = 120
         MetaDraw2.ClipWidth = 150
-        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, PictureType.Bitmap)
+        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", PictureSource.PictureClip, PictureType.Bitmap)
         MetaDraw2.ClipTop = 0
         MetaDraw2.ClipLeft = 100
         MetaDraw2.ClipHeight = 80
         MetaDraw2.ClipWidth = 200
-        MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", 2, PictureType.Bitmap)
+        MetaDraw2.SavePicture(strPathLocal & "Temp\Log1.bmp", PictureSource.PictureClip, PictureType.Bitmap)
 
         Using bmp As Bitmap = ReadBitmap("Temp/ccctest.bmp")
             Assert.Equal(New Size(150, 120), bmp.Size)
@@ -154,7 +154,7 @@ Public Class MetaDrawTests
         MetaDraw2.ClipLeft = 0
         MetaDraw2.ClipHeight = MetaDraw2.PicHeight
         MetaDraw2.ClipWidth = MetaDraw2.PicWidth
-        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", 2, PictureType.Bitmap)
+        MetaDraw2.SavePicture(strPathLocal & "Temp\ccctest.bmp", PictureSource.PictureClip, PictureType.Bitmap)
         Using bmp As Bitmap = ReadBitmap("Temp/ccctest.bmp")
             Assert.Equal(New Size(300, 400), bmp.Size)
             ' A quarter turn right takes the top-left block to the top-right corner.
