@@ -35,6 +35,12 @@ Public Class Form1
         Next z
         ' The form disposes itself as it closes, so PrintReport and the viewer cannot be reused
         ' after closing.
+        If PrintReport IsNot Nothing Then
+            CrystalReportViewer1.ReportSource = Nothing
+            PrintReport.Close()
+            PrintReport.Dispose()
+            PrintReport = Nothing
+        End If
         Me.Dispose() 'clear form
 
     End Sub
@@ -203,6 +209,7 @@ Public Class Form1
 
             Label1Bottom = dr("Label1Bottom")
             Label2Bottom = dr("Label2Bottom")
+            Label3Bottom = dr("Label3Bottom")
             Log1Bottom = dr("Log1Bottom")
             Log2Bottom = dr("Log2Bottom")
 
