@@ -129,7 +129,10 @@ Partial Public Class Main
                         SaveLabelImage()
 
                         'CONCATENATE ALL THREE LABEL VIEWS INTO A NEW IMAGE
-                        CreateLabelQty(strPathLocal & "Temp\ccctest.bmp", strPathLocal & "Temp\ccctest2.bmp", strPathLocal & "Temp\ccctest3.bmp", strPathLocal & "Temp\ccctest4.bmp", strPathLocal & "Temp\log1.bmp", strPathLocal & "Temp\log2.bmp")
+                        If Not CreateLabelQty(strPathLocal & "Temp\ccctest.bmp", strPathLocal & "Temp\ccctest2.bmp", strPathLocal & "Temp\ccctest3.bmp", strPathLocal & "Temp\ccctest4.bmp", strPathLocal & "Temp\log1.bmp", strPathLocal & "Temp\log2.bmp") Then
+                            CType(sender, Button).BackColor = Color.White
+                            Exit Sub
+                        End If
 
                         'SET TO PRINT LABELS
                         Form1.blnDoPrint = True
@@ -165,7 +168,10 @@ Partial Public Class Main
                         SaveLabelImage()
 
                         'CONCATENATE ALL THREE LABEL VIEWS INTO A NEW IMAGE
-                        CreateLabelQty(strPathLocal & "Temp\ccctest.bmp", strPathLocal & "Temp\ccctest2.bmp", strPathLocal & "Temp\ccctest3.bmp", strPathLocal & "Temp\ccctest4.bmp", strPathLocal & "Temp\log1.bmp", strPathLocal & "Temp\log2.bmp")
+                        If Not CreateLabelQty(strPathLocal & "Temp\ccctest.bmp", strPathLocal & "Temp\ccctest2.bmp", strPathLocal & "Temp\ccctest3.bmp", strPathLocal & "Temp\ccctest4.bmp", strPathLocal & "Temp\log1.bmp", strPathLocal & "Temp\log2.bmp") Then
+                            CType(sender, Button).BackColor = Color.White
+                            Exit Sub
+                        End If
 
                         'SET TO PREVIEW LABELS
                         Form1.blnDoPrint = False

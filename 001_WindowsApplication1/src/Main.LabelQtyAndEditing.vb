@@ -10,9 +10,8 @@ Partial Public Class Main
     ''' call replaces its contents.
     ''' </summary>
     Function CreateLabelQty(ByVal strLabel1 As String, ByVal strLabel2 As String, ByVal strLabel3 As String, ByVal strLabel4 As String, ByVal strLog1 As String, ByVal strLog2 As String) As Boolean
-        ' A failing step is skipped and the function still returns True. A failed query leaves
-        ' blnFixedLog and the stock flags False.
-        On Error Resume Next
+        ' A failing step stops the function, which then returns False, and the caller prints nothing.
+        On Error GoTo ErrCreateLabelQty
         Dim blnFixedLog As Boolean
         Dim objAdapt As OleDbDataAdapter
         Dim blnLD5000 As Boolean
@@ -272,6 +271,8 @@ Partial Public Class Main
             End If
         End If
         Return True
+ErrCreateLabelQty:
+        Return False
     End Function
 
     Private Sub btnTBbox_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnTBbox.Click
@@ -486,6 +487,7 @@ Partial Public Class Main
         Dim intBCWidth As Int16
         Dim intbCHeight As Int16
         Dim blnReturn As Boolean
+        Dim blnAllGood As Boolean = True
 
         If strMode = "Report" Then Exit Sub
         ' Stays False when no field is a bar code.
@@ -502,9 +504,10 @@ Partial Public Class Main
 
 
                 blnReturn = MakeBarCode(iNumber, intSymb, intBCWidth, intbCHeight, MetaDraw1.Current, GetBarCodeData(lstFields(lngCount).PatternID), lstFields(lngCount).PatternID, lstFields(lngCount).Order, lstFields(lngCount).FontName)
-                ' This is overwritten for each bar code field, so it ends holding the result of
-                ' the last one. CreateLabelQty adds bar code images only when it is True.
-                blnPrintBarCode = blnReturn
+                ' This stays True only while every bar code field so far has succeeded.
+                ' CreateLabelQty adds bar code images only when it is True.
+                blnAllGood = blnAllGood And blnReturn
+                blnPrintBarCode = blnAllGood
                 If blnReturn = True Then
                     MetaDraw1.LoadPicture(strEXEPath & "Resource\BC\BarCodeGood.jpg")
                 Else
