@@ -55,7 +55,7 @@ Partial Public Class Main
                         Case 7
                             strTemp = Format(dtpExpDate.Value, strDateFormat)
                         Case 8
-                            strTemp = dtpExpTime.Value
+                            strTemp = Format(dtpExpTime.Value, strTimeFormat)
                         Case 9
                             strTemp = txtLine9.Text
                         Case 10
@@ -67,7 +67,7 @@ Partial Public Class Main
                         Case 13
                             strTemp = txtLine13.Text
                         Case 14
-                            strTemp = dtpMfgExp.Value
+                            strTemp = Format(dtpMfgExp.Value, strDateFormat)
                         Case 15
                             strTemp = TranslateNone(cboLine15.Text)
                         Case 18
@@ -223,7 +223,7 @@ Partial Public Class Main
                 Case "USS Code 128"
                     tBarTest.BarCode = (tag_BarCType.eBC_Code128C)
                 Case "UCC-128"
-                    tBarTest.BarCode = (tag_BarCType.eBC_Code128)
+                    tBarTest.BarCode = (tag_BarCType.eBC_EAN128)
                 Case "ISBT-128"
                     tBarTest.BarCode = (tag_BarCType.eBC_Code128B)
                 Case "EAN-128"
@@ -247,7 +247,7 @@ Partial Public Class Main
                 Case "UCC 128-A"
                     tBarTest.BarCode = (tag_BarCType.eBC_Code128A)
                 Case "RSS Limited"
-                    tBarTest.BarCode = (tag_BarCType.eBC_RSS14)
+                    tBarTest.BarCode = (tag_BarCType.eBC_RSSLtd)
                 Case "Data Matrix"
                     tBarTest.BarCode = (tag_BarCType.eBC_DataMatrix)
                     ' Data Matrix ignores the caller's size and always renders at 192 x 192.

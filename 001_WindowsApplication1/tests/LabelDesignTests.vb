@@ -426,6 +426,18 @@ Public Class LabelDesignTests
         End If
     End Sub
 
+    ' A field without an AI takes the text the label shows: the expiry time in the time format, the
+    ' manufacturer's expiry in the date format.
+    <Fact>
+    Public Sub BarCodeData_DatesWithoutAnAIAreFormattedAsOnTheLabel()
+        Ui.Run(Sub()
+                   main.dtpExpTime.Value = New Date(2026, 3, 9, 14, 5, 0)
+                   main.dtpMfgExp.Value = New Date(2027, 1, 31)
+               End Sub)
+        DefineBarCode("UCC-128", "Exp. Time|(None)", "Mfg. Exp.|(None)")
+        Assert.Equal(Ui.Get(Function() Format(main.dtpExpTime.Value, main.strTimeFormat) & Format(main.dtpMfgExp.Value, main.strDateFormat)), Decoded().Text)
+    End Sub
+
     <Fact>
     Public Sub BarCodeData_JoinsFieldsWithTheirAIs()
         ' Lot with (10), the expiry date as (17) YYMMDD, the NDC padded to 14 digits as GTIN (01).

@@ -24,6 +24,7 @@ namespace TBARCODE5Lib
         eBC_DataMatrix = 15,
         eBC_PDF417Trunc = 16,
         eBC_CodaBar2 = 17,
+        eBC_RSSLtd = 18,
     }
 
     /// <summary>

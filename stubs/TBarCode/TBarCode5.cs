@@ -2,7 +2,7 @@
 // The COM control cannot run under Mono, so the wrapper hands its properties and calls to this
 // class. SaveImage draws the code with ZXing.Net and writes the image file the program prints.
 // Only the members the program uses are here (Main.BarCode.vb:199-305, Main.LabelQtyAndEditing.vb:494-516).
-// ZXing.Net has no writer for GS1 DataBar: eBC_RSS14, eBC_RSSExp and eBC_RSSExpStacked are drawn
+// ZXing.Net has no writer for GS1 DataBar: eBC_RSS14, eBC_RSSLtd, eBC_RSSExp and eBC_RSSExpStacked are drawn
 // as GS1-128 (Code 128 with a leading FNC1) instead, like eBC_EAN128, eBC_EAN14 and eBC_SSCC18.
 using System;
 using System.Collections.Generic;
@@ -62,6 +62,7 @@ namespace TBarCode
                 case tag_BarCType.eBC_EAN14:
                 case tag_BarCType.eBC_SSCC18:
                 case tag_BarCType.eBC_RSS14:
+                case tag_BarCType.eBC_RSSLtd:
                 case tag_BarCType.eBC_RSSExp:
                 case tag_BarCType.eBC_RSSExpStacked:
                     format = BarcodeFormat.CODE_128; contents = "\u00f1" + contents; break;
