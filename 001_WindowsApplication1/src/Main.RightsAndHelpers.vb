@@ -282,8 +282,8 @@ Partial Public Class Main
 
         'Get the current time.
         strTime = Format(Now, "yyyyMMdd")
-        ' Dates are kept as yyyyMMdd integers, so the gap check below compares these numbers
-        ' directly.
+        ' Dates are kept as yyyyMMdd integers; the gap check below turns them back into dates and
+        ' counts days.
         intTime = CInt(strTime)
 
         'Get the available backups
@@ -299,7 +299,7 @@ Partial Public Class Main
         Next
 
         'Compare the dates
-        If intTime - intLastBackup < intBackupScheduleDays Then Exit Sub
+        If DateDiff(DateInterval.Day, DateTime.ParseExact(CStr(intLastBackup), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture), DateTime.ParseExact(CStr(intTime), "yyyyMMdd", Globalization.CultureInfo.InvariantCulture)) < intBackupScheduleDays Then Exit Sub
 
         'How many do we need to delete
         If shtCounter >= intBackupScheduleKeep Then
@@ -575,6 +575,7 @@ L0:
 L0:
         ' Any failure from here on stops the remaining steps and shows the message at L1. Columns
         ' already added stay in place.
+        On Error GoTo -1
         On Error GoTo L1
 
         '**  MILT 3.003  **
@@ -699,17 +700,17 @@ L0:
         cmdLabelDef.ExecuteNonQuery()
 
         'tblLabelDef
-        strSQL = "UPDATE tblLabelDef SET [Label3Top]=0, [Label3Bottom]=0, [Label3Left]=0, [Label3Right]=0, [Label4Top]=0, [Label4Bottom]=0, [Label4Left]=0, [Label4Right]=0 WHERE [ID] LIKE '*';"
+        strSQL = "UPDATE tblLabelDef SET [Label3Top]=0, [Label3Bottom]=0, [Label3Left]=0, [Label3Right]=0, [Label4Top]=0, [Label4Bottom]=0, [Label4Left]=0, [Label4Right]=0 WHERE [ID] LIKE '%';"
         cmdLabelDef = New OleDbCommand(strSQL, conn)
         cmdLabelDef.ExecuteNonQuery()
 
         'tblMyBarCodes
-        strSQL = "UPDATE tblMyBarCodes SET [Label2]='(None)', [Label3]='(None)', [Label4]='(None)' WHERE [ID] LIKE '*';"
+        strSQL = "UPDATE tblMyBarCodes SET [Label2]='(None)', [Label3]='(None)', [Label4]='(None)' WHERE [ID] LIKE '%';"
         cmdLabelDef = New OleDbCommand(strSQL, conn)
         cmdLabelDef.ExecuteNonQuery()
 
         'tblLog
-        strSQL = "UPDATE tblLog SET [Rejected]=FALSE, [Approved]=TRUE WHERE [ID] LIKE '*';"
+        strSQL = "UPDATE tblLog SET [Rejected]=FALSE, [Approved]=TRUE WHERE [ID] LIKE '%';"
         cmdLabelDef = New OleDbCommand(strSQL, conn)
         cmdLabelDef.ExecuteNonQuery()
 

@@ -96,6 +96,24 @@ Public Class BackupTests
         Assert.Equal({"MILT30-SBU-20200103.mbu", "MILT30-SBU-20200104.mbu", "MILT30-SBU-" & Format(Now, "yyyyMMdd") & ".mbu"}, left)
     End Sub
 
+    ' The gap since the last backup is counted in days across month ends: a backup 40 days old
+    ' under a 60-day schedule is neither followed by a new one nor pruned.
+    <Fact>
+    Public Sub Schedule_CountsTheGapInDays()
+        App.NewData()
+        Dim folder = App.Data & "Scheduled" & Path.DirectorySeparatorChar
+        Directory.CreateDirectory(folder)
+        Dim last = "MILT30-SBU-" & Format(Now.AddDays(-40), "yyyyMMdd") & ".mbu"
+        File.WriteAllText(folder & last, "")
+        Dim lines = Cfg()
+        lines(7) = folder : lines(8) = "60" : lines(9) = "1"
+        File.WriteAllLines(App.Data & "MILT30.cfg", lines)
+        App.Start()
+        App.AnswerLogin("SUP", "password")
+        Ui.Run(Sub() App.Main.Button11.PerformClick())
+        Assert.Equal({last}, Directory.GetFiles(folder).Select(Function(p) Path.GetFileName(p)).ToArray())
+    End Sub
+
     <Fact>
     Public Sub Network_CopiesTheDataRewritesLogPathsAndRestarts()
         App.Start()
