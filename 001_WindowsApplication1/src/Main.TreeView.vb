@@ -79,8 +79,8 @@ Partial Public Class Main
         Dim sglNode2     As Short
         Dim sglNode3     As Short
 
-        ' Errors are not raised to the caller. Each failing statement is skipped and execution
-        ' continues with the next one.
+        ' Errors are not raised to the caller. A failed query is reported and ends the load; any
+        ' other failing statement is skipped and execution continues with the next one.
         On Error Resume Next
 
         ' The expand button is reset before the blnSort check, so it returns to "Expand All" even
@@ -127,7 +127,12 @@ Partial Public Class Main
             strSortField = "SELECT LabelID, [" & strFields & "] FROM " & strTable & strApprovalFilter & " ORDER BY [" & strFields & "];"
 
             cmd = New OleDbDataAdapter(strSortField, conn)
+            Err.Clear()
             cmd.Fill(DS, strTable)
+            If Err.Number <> 0 Then
+                MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+                Exit Sub
+            End If
             sglNode1 = 0
             sglNode2 = 0
 
@@ -172,7 +177,12 @@ Partial Public Class Main
                 strSortField = "SELECT LabelID, [" & strFields & "], [" & strField1 & "] FROM " & strTable & strApprovalFilter & " ORDER BY [" & strFields & "], [" & strField1 & "];"
 
                 cmd = New OleDbDataAdapter(strSortField, conn)
+                Err.Clear()
                 cmd.Fill(DS, strTable)
+                If Err.Number <> 0 Then
+                    MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
                 ' sglNode1 starts at -1 so that the first new group raises it to 0, the index of
                 ' the first top-level node.
                 sglNode1 = -1
@@ -284,7 +294,12 @@ Partial Public Class Main
                 strSortField = "SELECT LabelID, [" & strFields & "], [" & strField1 & "], [" & strField2 & "] FROM " & strTable & strApprovalFilter & " ORDER BY [" & strFields & "], [" & strField1 & "], [" & strField2 & "];"
 
                 cmd = New OleDbDataAdapter(strSortField, conn)
+                Err.Clear()
                 cmd.Fill(DS, strTable)
+                If Err.Number <> 0 Then
+                    MsgBox(Err.Description, MsgBoxStyle.Exclamation)
+                    Exit Sub
+                End If
                 ' Both counters start at -1 so that the first top-level node and the first
                 ' second-level node each get index 0.
                 sglNode1 = -1
