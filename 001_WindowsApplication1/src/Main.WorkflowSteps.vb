@@ -372,6 +372,9 @@ Partial Public Class Main
 
                 Button1.Text = TranslateText("Report")
                 Button1.Tag = "Report"
+                Button1.Enabled = True
+                Button2.Enabled = True
+                Button3.Enabled = True
 
                 tlpTools2.Enabled = False
                 tlpTools3.Enabled = False

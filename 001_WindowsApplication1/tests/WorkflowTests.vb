@@ -45,6 +45,22 @@ Public Class WorkflowTests
                End Sub)
     End Sub
 
+    ' A step the user may not work in turns its buttons off; the Report step turns them on again.
+    <Fact>
+    Public Sub Report_EnablesItsButtonsAfterAStepWithoutRights()
+        App.NewData()
+        App.Execute("INSERT INTO tblUsers (UserID, FirstName, LastName, MiddleInit, Password, Authority, Introduction, MustChange, PasswordAge, Warnings) " &
+                    "VALUES ('TECH', 'Tech', 'One', ' ', 'password', 'HIGH', 0, 0, '2999-01-01 00:00:00', 5)")
+        App.Execute("UPDATE tblWorkflowSteps SET High='Required' WHERE Name='Post-Check'")
+        Dim main = App.Start("TECH", "password")
+        Ui.Run(Sub()
+                   main.btnTab4.PerformClick()
+                   Assert.False(main.Button1.Enabled)
+                   main.btnTab5.PerformClick()
+                   Assert.True(main.Button1.Enabled And main.Button2.Enabled And main.Button3.Enabled)
+               End Sub)
+    End Sub
+
     ''' <summary>A sort choice regroups the tree, is saved for the user and step, and comes back with the step.</summary>
     <Theory>
     <InlineData(1, "Create")>
