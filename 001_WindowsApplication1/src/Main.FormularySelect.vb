@@ -48,6 +48,12 @@ Partial Public Class Main
 
         'Call clear fields macro to set all records to blank
         ClearFields()
+        If strMode = "Print" Or strMode = "Pre-Check" Then
+            frmPrint.nudLabel.Value = frmPrint.nudLabel.Minimum
+            frmPrint.nudLog1.Value = frmPrint.nudLog1.Minimum
+            frmPrint.nudLog2.Value = frmPrint.nudLog2.Minimum
+            intPrintPattern = 0
+        End If
         'transfer database fields to control values
         Dim datRows As DataRow
         Dim strAppBy As String, strAppOn As String, strRejectedReason As String, strRejectedComment As String
@@ -61,7 +67,7 @@ Partial Public Class Main
                 cboTBpattern.Text = datRows.Item("DefaultPattern")
             End If
             ' intFormularyItem is a Short, so a LabelID above 32767 overflows. The error is
-            ' skipped and the old value stays.
+            ' skipped and it stays 0.
             intFormularyItem = datRows.Item("LabelID")
             strMedication = datRows.Item("Medication")
             strLine2 = datRows.Item("Line2")
@@ -109,7 +115,7 @@ Partial Public Class Main
                 End If
                 If strMode = "Print" Or strMode = "Pre-Check" Then
                     ' A NumericUpDown throws when Value is outside its Minimum and Maximum. Here
-                    ' that error is skipped, so the counter keeps its previous value.
+                    ' that error is skipped, so the counter keeps the Minimum set before the loop.
                     frmPrint.nudLabel.Value = datRows.Item("QtyLabel")
                     frmPrint.nudLog1.Value = datRows.Item("QtyLog1")
                     frmPrint.nudLog2.Value = datRows.Item("QtyLog2")
