@@ -88,6 +88,7 @@ Partial Public Class Main
                     'DONT PRINT IF NO BARCODE TEXT
                     If Not blnPrintBarCode Then
                         MsgBox("This label can not be printed because there is no data in your barcode." & vbNewLine & vbNewLine & "Please add data to your barcode or select a pattern without a barcode.", MsgBoxStyle.Information, "No Barcode Data")
+                        CType(sender, Button).BackColor = Color.White
                         Exit Sub
                     End If
                 End If
@@ -97,8 +98,10 @@ Partial Public Class Main
 
                 If chkMultiSelect.Checked = True Then
                     MsgBox(TranslateText("Printing with Multi-Select is not supported.") & vbNewLine & TranslateText("Please turn off Multi-Select and try again."), MsgBoxStyle.OkOnly, "MILT 3.0")
+                    CType(sender, Button).BackColor = Color.White
                     Exit Sub
                 ElseIf strMode = "Print" And intSelectedLabel = 0 Then
+                    CType(sender, Button).BackColor = Color.White
                     Exit Sub
                 Else
 
@@ -186,6 +189,7 @@ Partial Public Class Main
 
                         'RETURN BACK TO PRINT DIALOG
                         Do_ActionButton(sender)
+                        Exit Sub
 
                     End If
 
@@ -498,10 +502,11 @@ Partial Public Class Main
         On Error Resume Next
         Dim cmd As OleDbCommand
 
-        ' Only ApprovedBy is a parameter. OleDb binds by position, so the single placeholder takes
-        ' the user ID, and Nothing becomes an empty string.
-        cmd = New OleDbCommand("UPDATE tblLog SET [ApprovedBy]=?, [ApprovedOn]=#" & Now() & "#, [Approved]=True WHERE LabelID=" & intLogApproveItem & ";", conn)
+        ' ApprovedBy and ApprovedOn are parameters. OleDb binds by position, so the first placeholder
+        ' takes the user ID, and Nothing becomes an empty string.
+        cmd = New OleDbCommand("UPDATE tblLog SET [ApprovedBy]=?, [ApprovedOn]=?, [Approved]=True WHERE LabelID=" & intLogApproveItem & ";", conn)
         cmd.Parameters.AddWithValue("?", If(strCurrentUserID, ""))
+        cmd.Parameters.Add("?", OleDbType.Date).Value = Now()
         cmd.ExecuteNonQuery()
 
     End Sub

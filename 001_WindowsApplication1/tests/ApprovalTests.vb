@@ -31,9 +31,12 @@ Public Class ApprovalTests
         App.Execute("UPDATE tblWorkflowSteps SET High='Required' WHERE Name='Pre-Check'")
         main = App.Start("TECH", "password")
         App.Open(1)
+        ' Previewed first: the print menu opens again, and the submission made there is written once.
+        PrintTests.AnswerPrint(4, 1, "Button2")
+        Ui.Answer("Form1", Sub(f) f.Close())
         PrintTests.AnswerPrint(4, 1, "Button4")
         Ui.Run(Sub() main.Button1.PerformClick())
-        Assert.Contains(Ui.Messages, Function(m) m.Contains("submitted"))
+        Assert.Single(Ui.Messages, Function(m) m.Contains("submitted"))
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLabelApprove WHERE Medication='Aspirin' AND QtyLabel=4"))
         Assert.Equal(0L, App.Scalar("SELECT COUNT(*) FROM tblLabelPrint"))
         Dim submitted = App.Scalar("SELECT LabelID FROM tblLabelApprove")
