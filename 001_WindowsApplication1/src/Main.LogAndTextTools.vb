@@ -360,6 +360,7 @@ Partial Public Class Main
 
         Dim intCount, intCount2, intRemove As Short
         Dim intSave As Integer = MetaDraw1.Current
+        intRemove = -1
 
         '....do not allow to change barcode
         For intCount = 0 To lstFields.Count - 1
@@ -378,6 +379,7 @@ Partial Public Class Main
                         If lstFields.Item(intCount).CurrentID.ToString = lstFields.Item(intCount2).Data Then
                             MetaDraw1.RemoveObject(lstFields.Item(intCount2).CurrentID)
                             lstFields.RemoveAt(intCount2)
+                            If intCount2 < intRemove Then intRemove = intRemove - 1
                             Exit For
                         End If
                     Next
@@ -388,7 +390,7 @@ Partial Public Class Main
         Next
 
         MetaDraw1.RemoveObject(WELRONEX.MetaDraw.ObjHandle.Current)
-        lstFields.RemoveAt(intRemove)
+        If intRemove >= 0 Then lstFields.RemoveAt(intRemove)
 
         Call ResetTimeOut()
     End Sub
