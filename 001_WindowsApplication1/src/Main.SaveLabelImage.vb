@@ -5,15 +5,14 @@ Partial Public Class Main
 
     ''' <summary>
     ''' Draws every field of the current label design onto MetaDraw2, then saves each region of the
-    ''' design named in tblLabelDef as a bitmap under strPathLocal &amp; "Temp\". On Error Resume
-    ''' Next means any failing statement is skipped and the next one runs. A bad file path, a null
-    ''' column or a Short overflow therefore produces no error and can leave a bitmap missing or
-    ''' from an earlier run.
+    ''' design named in tblLabelDef as a bitmap under strPathLocal &amp; "Temp\". A failing
+    ''' statement, such as a bad file path, a null column or a Short overflow, raises its error to
+    ''' the caller.
     ''' </summary>
     Private Sub SaveLabelImage()
         ' Takes all of the items from the label editing window and saves the image for 
         '   refernce
-        On Error Resume Next
+        On Error GoTo 0
 
 
         Dim daLD As OleDb.OleDbDataAdapter
@@ -66,7 +65,7 @@ Partial Public Class Main
                                         ' 100, Right 300 gives 100 + 200 / 2 = 200. The result is
                                         ' a Double rounded into a Short, so Left 100, Right 301
                                         ' gives 200.5, which rounds to 200. A value above 32767
-                                        ' overflows, and the assignment is skipped.
+                                        ' overflows and raises an error.
                                         xVal = lstFields(fldCtr).Left + (lstFields(fldCtr).Right - lstFields(fldCtr).Left) / 2
                                     Case "Right"
                                         xVal = lstFields(fldCtr).Right
