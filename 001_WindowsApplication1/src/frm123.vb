@@ -91,6 +91,11 @@ Public Class frm123
         ' translated " of 10", e.g. "3 of 10".
         lblPage.Text = CStr(intStep) & Main.TranslateText(" of 10")
 
+        ' Releases the previous page's image and its file before the next page loads one.
+        Dim imgOld As Image = pbxPix.Image
+        pbxPix.Image = Nothing
+        If imgOld IsNot Nothing Then imgOld.Dispose()
+
         ' Each page sets only what differs from its neighbours. Back and Next move one step at a
         ' time, so page 1 is left only through page 2, which re-enables Back. Page 10 is left only
         ' through page 9, which re-enables Next and hides the checkbox again. A page reached any
