@@ -103,7 +103,7 @@ Public Class frmAutoText
         tvwList.Select()
     End Sub
     Private Sub tvwList_DoubleClick(sender As Object, e As EventArgs) Handles tvwList.DoubleClick
-        If blnEditMode = False Then
+        If blnEditMode = False AndAlso tvwList.SelectedNode IsNot Nothing Then
             ' Appends to the field rather than replacing it. btnSender must be a TextBox, or the
             ' cast throws.
             CType(btnSender, TextBox).Text = CType(btnSender, TextBox).Text & tvwList.SelectedNode.Text
@@ -111,7 +111,7 @@ Public Class frmAutoText
         End If
     End Sub
     Private Sub tvwList_KeyDown(sender As Object, e As KeyEventArgs) Handles tvwList.KeyDown
-        If blnEditMode = False Then
+        If blnEditMode = False AndAlso tvwList.SelectedNode IsNot Nothing Then
             If e.KeyCode = Keys.Return Then
                 CType(btnSender, TextBox).Text = CType(btnSender, TextBox).Text & tvwList.SelectedNode.Text
                 Me.Close()
@@ -129,6 +129,7 @@ Public Class frmAutoText
         ' This matches on Tag because Text is translated at load.
         Select Case CType(sender, Button).Tag
             Case "Select"
+                If tvwList.SelectedNode Is Nothing Then Exit Select
                 CType(btnSender, TextBox).Text = CType(btnSender, TextBox).Text & tvwList.SelectedNode.Text
                 Me.Close()
             Case "New"
@@ -139,6 +140,7 @@ Public Class frmAutoText
                 frmAutoTextNED.txtAutoText.Text = ""
                 frmAutoTextNED.ShowDialog()
             Case "Edit"
+                If tvwList.SelectedNode Is Nothing Then Exit Select
                 frmAutoTextNED.btnTitle.Text = Main.TranslateText("Edit Menu")
                 frmAutoTextNED.btnAction.Text = Main.TranslateText("Save")
                 frmAutoTextNED.btnAction.Tag = "Save"
@@ -146,6 +148,7 @@ Public Class frmAutoText
                 frmAutoTextNED.txtAutoText.Text = tvwList.SelectedNode.Text
                 frmAutoTextNED.ShowDialog()
             Case "Delete"
+                If tvwList.SelectedNode Is Nothing Then Exit Select
                 frmAutoTextNED.btnTitle.Text = Main.TranslateText("Delete Menu")
                 frmAutoTextNED.btnAction.Text = Main.TranslateText("Delete")
                 frmAutoTextNED.btnAction.Tag = "Delete"
