@@ -95,11 +95,12 @@ Public Class frmBackUpSchedule
     End Sub
 
     Private Sub btnBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnBrowse.Click
-        Dim frm As New FolderBrowserDialog
-        frm.SelectedPath = txt1.Text
-        If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
-            txt1.Text = frm.SelectedPath & "\"
-        End If
+        Using frm As New FolderBrowserDialog
+            frm.SelectedPath = txt1.Text
+            If frm.ShowDialog() = Windows.Forms.DialogResult.OK Then
+                txt1.Text = frm.SelectedPath & "\"
+            End If
+        End Using
     End Sub
 
     Private Sub Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click, Button2.Click
@@ -109,6 +110,7 @@ Public Class frmBackUpSchedule
         CType(sender, Button).BackColor = Color.FromArgb(Main.darkRed, Main.darkGreen, Main.darkBlue)
         Me.Opacity = 0.75
         Me.Refresh()
+        Try
 
         ' Dispatch is by Tag, so these strings must match the designer's Tag values.
         Select Case CType(sender, Button).Tag
@@ -123,8 +125,10 @@ Public Class frmBackUpSchedule
 
         End Select
 
+        Finally
         Me.Opacity = 1
         CType(sender, Button).BackColor = Color.White
+        End Try
 
     End Sub
 
