@@ -204,12 +204,12 @@ Public Class frmBarCodeEdit
             strSQL = "INSERT INTO tblMyBarCodes (Type, Label, Label2, Label3, Label4, Log1, Log2, F1, F2, F3, F4, F5, F6, F7, "
             strSQL &= "A1, A2, A3, A4, A5, A6, A7, [PatternID]) VALUES ("
             strSQL &= "?, "
-            strSQL &= "'FALSE', "
-            strSQL &= "'FALSE', "
-            strSQL &= "'FALSE', "
-            strSQL &= "'FALSE', "
-            strSQL &= "'FALSE', "
-            strSQL &= "'FALSE', "
+            strSQL &= "'False', "
+            strSQL &= "'False', "
+            strSQL &= "'False', "
+            strSQL &= "'False', "
+            strSQL &= "'False', "
+            strSQL &= "'False', "
             strSQL &= "" & cboField1.SelectedIndex & ", "
             strSQL &= "" & cboField2.SelectedIndex & ", "
             strSQL &= "" & cboField3.SelectedIndex & ", "
@@ -318,7 +318,7 @@ Public Class frmBarCodeEdit
             cboAI7.Items.Add(drAI("Title"))
             lstAI.Add(CShort(drAI("Index")))
             ' A duplicate Index in tblAI makes Dictionary.Add throw ArgumentException.
-            dicAI.Add(CShort(drAI("Index")), Main.TranslateText(CStr(drAI("Title"))))
+            dicAI.Add(CShort(drAI("Index")), CStr(drAI("Title")))
         Next
     End Sub
 

@@ -438,6 +438,22 @@ Public Class LabelDesignTests
         Assert.Equal(Ui.Get(Function() Format(main.dtpExpTime.Value, main.strTimeFormat) & Format(main.dtpMfgExp.Value, main.strDateFormat)), Decoded().Text)
     End Sub
 
+    ' Opened and closed unsaved, the editor leaves the pattern a row whose label boxes are all
+    ' unticked when it is opened again.
+    <Fact>
+    Public Sub BarCodeEditor_ReopenedUnsavedTicksNoLabel()
+        Dim ticked As Boolean() = Nothing
+        Ui.Answer("frmBarCodeEdit", Sub(f) f.Close())
+        Ui.Run(Sub() main.btnTBbarcode.PerformClick())
+        Ui.Answer("frmBarCodeEdit", Sub(f)
+                                        Dim b = CType(f, frmBarCodeEdit)
+                                        ticked = {b.chkLabel1.Checked, b.chkLabel2.Checked, b.chkLabel3.Checked, b.chkLabel4.Checked, b.chkLog1.Checked, b.chkLog2.Checked}
+                                        f.Close()
+                                    End Sub)
+        Ui.Run(Sub() main.btnTBbarcode.PerformClick())
+        Assert.Equal(New Boolean(5) {}, ticked)
+    End Sub
+
     <Fact>
     Public Sub BarCodeData_JoinsFieldsWithTheirAIs()
         ' Lot with (10), the expiry date as (17) YYMMDD, the NDC padded to 14 digits as GTIN (01).

@@ -203,7 +203,7 @@ CREATE TABLE tblMyBarCodes (                 -- bar code layout of a pattern
   ID        INTEGER PRIMARY KEY AUTOINCREMENT,
   PatternID INTEGER DEFAULT 0,               -- tblPatternDef.ID
   Type      TEXT COLLATE NOCASE,             -- a tblBarCodes.Title, e.g. 'Code 39', 'Data Matrix'
-  Label     TEXT COLLATE NOCASE,             -- 'True'/'False' text ('FALSE' on insert, '(None)' after Patch_3003)
+  Label     TEXT COLLATE NOCASE,             -- 'True'/'False' text ('(None)' after Patch_3003)
   Label2    TEXT COLLATE NOCASE,
   Label3    TEXT COLLATE NOCASE,
   Label4    TEXT COLLATE NOCASE,
