@@ -92,9 +92,9 @@ Public Class frmDelete
         ' Stays the table when Main.strMode matches none of the cases below.
         Dim strTable As String = "tblLabel"
 
-        ' From here on, any failing statement is skipped and the next one runs. One failed delete
-        ' therefore does not stop the loop, and the form still closes.
-        On Error Resume Next
+        ' From here on, a failing statement stops the deletes, reports the error and leaves the
+        ' form open.
+        On Error GoTo DeleteFailed
         'Select Case 
         Select Case Main.strMode
             Case "Create"
@@ -136,11 +136,11 @@ Public Class frmDelete
                                             ' the LabelID. The item count is refreshed after every
                                             ' removed label, and only in Print and Pre-Check
                                             ' modes.
-                                            Call Delete_Def("tblFieldDefPrint", CShort(Main.TreeView1.Nodes(i).Nodes(j).Nodes(k).Name))
+                                            Call Delete_Def("tblFieldDefPrint", CInt(Main.TreeView1.Nodes(i).Nodes(j).Nodes(k).Name))
                                             Call Main.UpdateCountOfItems()
                                         End If
                                         If Main.strMode = "Pre-Check" Then
-                                            Call Delete_Def("tblFieldDefApprove", CShort(Main.TreeView1.Nodes(i).Nodes(j).Nodes(k).Name))
+                                            Call Delete_Def("tblFieldDefApprove", CInt(Main.TreeView1.Nodes(i).Nodes(j).Nodes(k).Name))
                                             Call Main.UpdateCountOfItems()
                                         End If
                                     End If
@@ -161,11 +161,11 @@ Public Class frmDelete
                                         cmdDelete.ExecuteNonQuery()
                                         '
                                         If Main.strMode = "Print" Then
-                                            Call Delete_Def("tblFieldDefPrint", CShort(Main.TreeView1.Nodes(j).Nodes(k).Name))
+                                            Call Delete_Def("tblFieldDefPrint", CInt(Main.TreeView1.Nodes(j).Nodes(k).Name))
                                             Call Main.UpdateCountOfItems()
                                         End If
                                         If Main.strMode = "Pre-Check" Then
-                                            Call Delete_Def("tblFieldDefApprove", CShort(Main.TreeView1.Nodes(j).Nodes(k).Name))
+                                            Call Delete_Def("tblFieldDefApprove", CInt(Main.TreeView1.Nodes(j).Nodes(k).Name))
                                             Call Main.UpdateCountOfItems()
                                         End If
                                     End If
@@ -182,11 +182,11 @@ Public Class frmDelete
                                     cmdDelete.ExecuteNonQuery()
                                     '
                                     If Main.strMode = "Print" Then
-                                        Call Delete_Def("tblFieldDefPrint", CShort(Main.TreeView1.Nodes(i).Name))
+                                        Call Delete_Def("tblFieldDefPrint", CInt(Main.TreeView1.Nodes(i).Name))
                                         Call Main.UpdateCountOfItems()
                                     End If
                                     If Main.strMode = "Pre-Check" Then
-                                        Call Delete_Def("tblFieldDefApprove", CShort(Main.TreeView1.Nodes(i).Name))
+                                        Call Delete_Def("tblFieldDefApprove", CInt(Main.TreeView1.Nodes(i).Name))
                                         Call Main.UpdateCountOfItems()
                                     End If
                                 End If
@@ -216,11 +216,14 @@ Public Class frmDelete
                 ' the DeleteMenu.htm topic.
                 Windows.Forms.Help.ShowHelp(Me, Main.strEXEPath & "help\MILT30.chm", HelpNavigator.Topic, "DeleteMenu.htm")
         End Select
+        Exit Sub
+DeleteFailed:
+        MsgBox(Err.Description, MsgBoxStyle.OkOnly, "MILT 3.0")
     End Sub
     ''' <summary>
     ''' Removes every row in strTable whose PatternID equals the given label's ID.
     ''' </summary>
-    Private Sub Delete_Def(ByVal strTable As String, ByVal intPatternID As Short)
+    Private Sub Delete_Def(ByVal strTable As String, ByVal intPatternID As Integer)
         Dim cmdDelete As OleDb.OleDbCommand
 
         cmdDelete = New OleDb.OleDbCommand("DELETE * FROM " _
