@@ -152,20 +152,20 @@ Public Class frmExport
 
             For Each dr In ds.Tables("tblLabel").Rows
                 s = """" & dr.Item("LabelId") & """," _
-                    & """" & dr.Item("Medication") & """,""" _
-                    & dr.Item("Line2") & """,""" _
-                    & dr.Item("Line3") & """,""" _
-                    & dr.Item("Line4") & """,""" _
-                    & dr.Item("Line5") & """,""" _
-                    & dr.Item("Line6") & """,""" _
-                    & dr.Item("Note1") & """,""" _
-                    & dr.Item("Note2") & """,""" _
-                    & dr.Item("Note3") & """,""" _
-                    & dr.Item("Note4") & """,""" _
-                    & dr.Item("Note5") & """,""" _
-                    & dr.Item("NarcType") & """,""" _
-                    & dr.Item("DefaultLabel") & """,""" _
-                    & dr.Item("DefaultPattern") & """"
+                    & """" & CsvField(dr.Item("Medication")) & """,""" _
+                    & CsvField(dr.Item("Line2")) & """,""" _
+                    & CsvField(dr.Item("Line3")) & """,""" _
+                    & CsvField(dr.Item("Line4")) & """,""" _
+                    & CsvField(dr.Item("Line5")) & """,""" _
+                    & CsvField(dr.Item("Line6")) & """,""" _
+                    & CsvField(dr.Item("Note1")) & """,""" _
+                    & CsvField(dr.Item("Note2")) & """,""" _
+                    & CsvField(dr.Item("Note3")) & """,""" _
+                    & CsvField(dr.Item("Note4")) & """,""" _
+                    & CsvField(dr.Item("Note5")) & """,""" _
+                    & CsvField(dr.Item("NarcType")) & """,""" _
+                    & CsvField(dr.Item("DefaultLabel")) & """,""" _
+                    & CsvField(dr.Item("DefaultPattern")) & """"
 
                 sw.WriteLine(s)
             Next
@@ -173,6 +173,10 @@ Public Class frmExport
         End Using
 
     End Sub
+
+    Private Function CsvField(ByVal value As Object) As String
+        Return Replace("" & value, """", """""")
+    End Function
 
     Private Sub WriteLog()
 
@@ -220,21 +224,21 @@ Public Class frmExport
 
             For Each dr In ds.Tables("tblLog").Rows
                 s = """" & dr.Item("LabelId") & """," _
-                    & """" & dr.Item("Medication") & """,""" _
-                    & dr.Item("Line2") & """,""" _
-                    & dr.Item("Line3") & """,""" _
-                    & dr.Item("Line4") & """,""" _
-                    & dr.Item("Line5") & """,""" _
-                    & dr.Item("Line6") & """,""" _
+                    & """" & CsvField(dr.Item("Medication")) & """,""" _
+                    & CsvField(dr.Item("Line2")) & """,""" _
+                    & CsvField(dr.Item("Line3")) & """,""" _
+                    & CsvField(dr.Item("Line4")) & """,""" _
+                    & CsvField(dr.Item("Line5")) & """,""" _
+                    & CsvField(dr.Item("Line6")) & """,""" _
                     & Format(dr.Item("ExpDate"), Main.strDateFormat) & """,""" _
                     & dr.Item("ExpTime") & """,""" _
-                    & dr.Item("Note1") & """,""" _
-                    & dr.Item("Note2") & """,""" _
-                    & dr.Item("Note3") & """,""" _
-                    & dr.Item("Note4") & """,""" _
-                    & dr.Item("Note5") & """,""" _
+                    & CsvField(dr.Item("Note1")) & """,""" _
+                    & CsvField(dr.Item("Note2")) & """,""" _
+                    & CsvField(dr.Item("Note3")) & """,""" _
+                    & CsvField(dr.Item("Note4")) & """,""" _
+                    & CsvField(dr.Item("Note5")) & """,""" _
                     & dr.Item("MfgExp") & """,""" _
-                    & dr.Item("NarcType") & """,""" _
+                    & CsvField(dr.Item("NarcType")) & """,""" _
                     & Format(dr.Item("PkgdOn"), Main.strDateFormat & " " & Main.strTimeFormat) & """,""" _
                     & dr.Item("PkgdBy") & """,""" _
                     & dr.Item("Approved") & """,""" _
@@ -242,12 +246,12 @@ Public Class frmExport
                     & dr.Item("ApprovedOn") & """,""" _
                     & dr.Item("ApprovedBy") & """,""" _
                     & dr.Item("RejectedReason") & """,""" _
-                    & dr.Item("RejectedComment") & """,""" _
+                    & CsvField(dr.Item("RejectedComment")) & """,""" _
                     & dr.Item("QtyLabel") & """,""" _
                     & dr.Item("QtyLog1") & """,""" _
                     & dr.Item("QtyLog2") & """,""" _
-                    & dr.Item("Label") & """,""" _
-                    & dr.Item("Pattern") & """"
+                    & CsvField(dr.Item("Label")) & """,""" _
+                    & CsvField(dr.Item("Pattern")) & """"
 
                 sw.WriteLine(s)
             Next
