@@ -30,7 +30,7 @@ Public Class frmFilter
 
     Private Sub frmFilter_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         'Set the location
-        Me.Top = CInt(Main.curY - Cursor.Position.Y / 2)
+        Me.Top = CInt(Main.curY - Me.Height / 2)
         Me.Left = Main.curX
 
         'Translate
