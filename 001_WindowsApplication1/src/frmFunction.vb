@@ -7,6 +7,8 @@ Public Class frmFunction
     Private Const HTCLIENT As Integer = 1
     Private Const HTCAPTION As Integer = 2
 
+    Private toolTip1 As ToolTip
+
     ''' <summary>
     ''' The form has no border, so non-client hit tests on the bare client area are reported as
     ''' caption hits, letting the user drag the menu by its orange frame.
@@ -31,7 +33,7 @@ Public Class frmFunction
     End Sub
 
     Private Sub frmFunction_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim toolTip1 As New ToolTip()   ' Create ToolTip object.
+        toolTip1 = New ToolTip()   ' Create ToolTip object.
 
         ' The menu opens with its right edge at the cursor position stored in Main.curX and
         ' Main.curY.
@@ -83,6 +85,13 @@ Public Class frmFunction
             frmShowMeTop.Show()
         End If
 
+    End Sub
+
+    Private Sub frmFunction_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles MyBase.FormClosed
+        If toolTip1 IsNot Nothing Then
+            toolTip1.Dispose()
+            toolTip1 = Nothing
+        End If
     End Sub
 
     Private Sub btnHelp_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnHelp.Click
