@@ -213,11 +213,11 @@ Public Class frmImport
         MyStr = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=" & txtFile.Text
 
         DATAconnection.ConnectionString = MyStr
-        DATAconnection.Open()
 
-        ' From here a failing query, such as a missing tblLog, jumps to L0. This run then does not
+        ' From here a failing open or query, such as a missing tblLog, jumps to L0. This run then does not
         ' reveal step 4 or the Import button.
         On Error GoTo L0
+        DATAconnection.Open()
 
         DA2 = New OleDb.OleDbDataAdapter("SELECT LabelID FROM tblLabel;", DATAconnection)
         tblLabels = New DataSet
@@ -271,6 +271,8 @@ Public Class frmImport
 L0:
         lbl3Results.Text = Main.TranslateText("Unable to Connect to this Database.")
         lbl3Results.Visible = True
+        DATAconnection.Close()
+        DATAconnection.Dispose()
     End Sub
 
     ''' <summary>
@@ -489,7 +491,7 @@ L0:
                 Case Is = "M"
                     Importx = "ZalnoTra Lid Label Laser - MD240/230 Series"
                 Case Is = "L"
-                    Importx = "LiquiDoses Laser - LD130 Series"
+                    Importx = "LiquiDose Laser - LD130 Series"
                 Case Is = "A"
                     Importx = "Mini-LiquiDose Laser - LD1100"
                 Case Else
@@ -839,6 +841,9 @@ L0:
         NewRecord = "UPDATE tblLog SET tblLog.Image4 = '" & Main.strPathLocal & "Log\BLANK.jpg' WHERE (((tblLog.Image4) Is Null));"
         CMD = New OleDb.OleDbCommand(NewRecord, Main.conn)
         CMD.ExecuteNonQuery()
+
+        DATAconnection.Close()
+        DATAconnection.Dispose()
 
         MsgBox(Main.TranslateText("Your data has been imported."), MsgBoxStyle.OkOnly Or MsgBoxStyle.DefaultButton1, "MILT 3.0")
 

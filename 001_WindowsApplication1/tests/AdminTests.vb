@@ -233,7 +233,7 @@ Public Class AdminTests
         Assert.Contains("Your data has been imported.", Ui.Messages)
         Assert.Equal(labels + 1, App.Scalar("SELECT COUNT(*) FROM tblLabel"))
         Assert.Equal("II", App.Scalar("SELECT NarcType FROM tblLabel WHERE Medication='Old`s Med'"))
-        Assert.Equal("LiquiDoses Laser - LD130 Series", App.Scalar("SELECT DefaultLabel FROM tblLabel WHERE Medication='Old`s Med'"))
+        Assert.Equal("LiquiDose Laser - LD130 Series", App.Scalar("SELECT DefaultLabel FROM tblLabel WHERE Medication='Old`s Med'"))
         Assert.Equal("(None)", App.Scalar("SELECT NarcType FROM tblLog WHERE Medication='Old Med'"))
         Assert.Equal("AB", App.Scalar("SELECT PkgdBy FROM tblLog WHERE Medication='Old Med'"))
         Assert.Equal(True, App.Scalar("SELECT Approved FROM tblLog WHERE Medication='Old Med'"))
