@@ -131,6 +131,8 @@ Public Class frmNetwork
     End Sub
 
     Private Sub SaveDirectory()
+        Dim strOldPath As String = Main.strPathNet
+        Dim blnRecordsUpdated As Boolean = False
         Try
             ' If the data file already exists at the chosen folder, nothing is copied and only the
             ' stored location changes. The path is built by plain concatenation, so the folder
@@ -147,6 +149,7 @@ Public Class frmNetwork
                 TableLayoutPanel1.Refresh()
                 ' Record paths are rewritten before MILT30.mdb is copied below, so a copy taken
                 ' from the same file carries the new paths.
+                blnRecordsUpdated = True
                 UpdateRecords()
                 lblDone1.Visible = True
 
@@ -201,6 +204,17 @@ Public Class frmNetwork
             Application.Restart()
 
         Catch ex As Exception
+            ' Put the record paths back so they match the stored location.
+            If blnRecordsUpdated Then
+                Try
+                    Main.strPathNet = txtNet.Text
+                    txtNet.Text = strOldPath
+                    UpdateRecords()
+                Catch
+                End Try
+                txtNet.Text = Main.strPathNet
+                Main.strPathNet = strOldPath
+            End If
             MsgBox(Main.TranslateText("There was an error publishing your data.") & ControlChars.NewLine & _
                    Main.TranslateText("Make sure you have full rights to the new directory and try again."), _
                    MsgBoxStyle.Critical, "MILT 3.0")
@@ -230,10 +244,10 @@ Public Class frmNetwork
             cmdLog = New OleDb.OleDbCommand(strLog, Main.conn)
             ' Replace changes every occurrence, not just a leading prefix. An empty image path
             ' makes Replace return Nothing, so the If turns it back into "".
-            cmdLog.Parameters.AddWithValue("@Image1", If(Replace(drLog("Image1"), Main.strPathNet, txtNet.Text), ""))
-            cmdLog.Parameters.AddWithValue("@Image2", If(Replace(drLog("Image2"), Main.strPathNet, txtNet.Text), ""))
-            cmdLog.Parameters.AddWithValue("@Image3", If(Replace(drLog("Image3"), Main.strPathNet, txtNet.Text), ""))
-            cmdLog.Parameters.AddWithValue("@Image4", If(Replace(drLog("Image4"), Main.strPathNet, txtNet.Text), ""))
+            cmdLog.Parameters.AddWithValue("@Image1", If(IsDBNull(drLog("Image1")), CObj(DBNull.Value), If(Replace(drLog("Image1"), Main.strPathNet, txtNet.Text), "")))
+            cmdLog.Parameters.AddWithValue("@Image2", If(IsDBNull(drLog("Image2")), CObj(DBNull.Value), If(Replace(drLog("Image2"), Main.strPathNet, txtNet.Text), "")))
+            cmdLog.Parameters.AddWithValue("@Image3", If(IsDBNull(drLog("Image3")), CObj(DBNull.Value), If(Replace(drLog("Image3"), Main.strPathNet, txtNet.Text), "")))
+            cmdLog.Parameters.AddWithValue("@Image4", If(IsDBNull(drLog("Image4")), CObj(DBNull.Value), If(Replace(drLog("Image4"), Main.strPathNet, txtNet.Text), "")))
             cmdLog.Parameters.AddWithValue("@LabelID", drLog("LabelID"))
             cmdLog.ExecuteNonQuery()
 
