@@ -251,6 +251,7 @@ Public Class frmPattern
     Private Sub TreeView1_AfterSelect(ByVal sender As Object, ByVal e As System.Windows.Forms.TreeViewEventArgs) Handles TreeView1.AfterSelect
         'Show ID of selected "pattern" item
 
+        Dim intPrevItem As Short = intSelectedItem
         On Error GoTo Error1
         ' Selecting a group node keeps the previous pattern and preview. Any error here or in
         ' TreeView_Select, including a Name that does not fit in a Short, jumps to Error1 and is
@@ -259,8 +260,10 @@ Public Class frmPattern
 
         intSelectedItem = TreeView1.SelectedNode.Name
         TreeView_Select()
+        Exit Sub
 
 Error1:
+        intSelectedItem = intPrevItem
 
     End Sub
 
@@ -277,13 +280,17 @@ Error1:
 
         'Loop through resultset and load values into form fields
         For Each row As DataRow In ds.Tables("tblPatterns").Rows
-            PictureBox2.ImageLocation = Main.strEXEPath & "\Resource\PatternBrowser\" & row("Image")
-            ' These assignments fail on a null column. That error reaches the On Error handler in
+            ' These reads fail on a null column. That error reaches the On Error handler in
             ' TreeView1_AfterSelect, so the selection is ignored.
-            strLabelName = row("LabelType")
-            strPatternName = row("PatternName")
-            strLabelFullName = row("LabelName")
-            strBarcodeType = row("Barcode")
+            Dim strNewLabelName As String = row("LabelType")
+            Dim strNewPatternName As String = row("PatternName")
+            Dim strNewLabelFullName As String = row("LabelName")
+            Dim strNewBarcodeType As String = row("Barcode")
+            PictureBox2.ImageLocation = Main.strEXEPath & "\Resource\PatternBrowser\" & row("Image")
+            strLabelName = strNewLabelName
+            strPatternName = strNewPatternName
+            strLabelFullName = strNewLabelFullName
+            strBarcodeType = strNewBarcodeType
             PictureBox2.Refresh()
         Next row
 
