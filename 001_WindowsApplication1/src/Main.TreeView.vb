@@ -12,7 +12,7 @@ Partial Public Class Main
     ''' searched. That depth must match how Load_TreeView built the tree: a flat list when cboSort2
     ''' is at index 17, two levels when only cboSort3 is at 17, otherwise three.
     ''' </summary>
-    Public Sub Select_Node(ByVal intNode As Short)
+    Public Sub Select_Node(ByVal intNode As Integer)
 
         Dim intO, intI, intC As Short
 

@@ -99,7 +99,7 @@ Public Class frmPumpNew
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim intLabel As Int16 = 0
+        Dim intLabel As Integer = 0
         If blnLengthCheck = True AndAlso (Len(txtPump.Text) < intLengthLow Or _
                 Len(txtPump.Text) > intLengthHigh) Then
             MsgBox("Invalid number of characters in the Pump Scan field.", MsgBoxStyle.Critical, "Invalid Pump Scan")
@@ -166,7 +166,7 @@ Public Class frmPumpNew
         ' created. That row's ID is the node selected in the tree.
         cmdInsert = New OleDb.OleDbCommand("SELECT LabelID FROM tblLabel WHERE Line5=? AND Line4='A';", Main.conn)
         cmdInsert.Parameters.AddWithValue("@Line5", txtPump.Text)
-        intLabel = CShort(cmdInsert.ExecuteScalar)
+        intLabel = CInt(cmdInsert.ExecuteScalar)
         ' The tree must be reloaded before Select_Node so that the new rows exist as nodes.
         Main.Load_TreeView("tblLabel")
         Main.Select_Node(intLabel)
