@@ -126,9 +126,9 @@ Public Class frmReject
     End Sub
 
     ''' <summary>
-    ''' Node names convert to Int16 here, so only numeric IDs from 0 to 32767 reach the update.
+    ''' Node names convert to Integer here, so only numeric IDs reach the update.
     ''' </summary>
-    Private Sub RejectProcess(ByVal intLogRejectItem As Int16)
+    Private Sub RejectProcess(ByVal intLogRejectItem As Integer)
         Dim cmd As OleDb.OleDbCommand
 
         On Error Resume Next
