@@ -21,8 +21,8 @@ Public Class frmRepair
 
     Private Sub frmRepair_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         With Me
-            ' Half the cursor's screen Y is subtracted; curY 500 with cursor Y 300 gives Top 350.
-            .Top = Main.curY - (Cursor.Position.Y / 2)
+            ' Half the form height is subtracted so the form is vertically centred on curY.
+            .Top = Main.curY - (Me.Height \ 2)
 
             .Left = Main.curX
         End With
