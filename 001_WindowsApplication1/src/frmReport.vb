@@ -8,6 +8,10 @@ Public Class frmReport
         ' Empties the shared dataset so the next report opened from the list does not show these
         ' rows.
         frmReportList.dsReport.Clear()
+        If ReportDoc IsNot Nothing Then
+            ReportDoc.Close()
+            ReportDoc.Dispose()
+        End If
         Me.Dispose()
     End Sub
 
@@ -24,13 +28,15 @@ Public Class frmReport
         ' The report file is looked up in the Resource folder under Main.strEXEPath.
         fnReportName = Main.strEXEPath & "Resource\" & frmReportList.strReportName
 
-        ' Every failure from here on is skipped and the next statement runs, so a missing report
-        ' file or a misnamed object does not raise an error.
-        On Error Resume Next
+        ' A failure to load or bind the report is shown to the user. After that, every failure is
+        ' skipped and the next statement runs, so a misnamed object does not raise an error.
+        On Error GoTo ReportLoadError
 
         ReportDoc = New CrystalDecisions.CrystalReports.Engine.ReportDocument
         ReportDoc.Load(fnReportName)
         ReportDoc.SetDataSource(frmReportList.dsReport)
+
+        On Error Resume Next
 
         CrystalReportViewer1.ReportSource = ReportDoc
 
@@ -134,7 +140,10 @@ Public Class frmReport
             text1.Height = 0
         End If
 
+        Exit Sub
 
+ReportLoadError:
+        MessageBox.Show(Err.Description)
     End Sub
 
     Private Sub CrystalReportViewer1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles CrystalReportViewer1.Load
