@@ -122,6 +122,7 @@ Public Class frmReportList
     Private Sub Create_Data()
         ' Fill the dataset adapter with the Query data
         adpReport = New OleDbDataAdapter(strReportFilter, Main.conn)
+        If dsReport.Tables.Contains("tblLog") Then dsReport.Tables("tblLog").Clear()
         adpReport.Fill(dsReport, "tblLog")
         ' Cells(1) is the hidden FileName column, so this depends on the column order in
         ' Load_Reports. It needs a current row in the grid.
