@@ -155,6 +155,7 @@ Public Class frmSavePattern
         intOldPatternID = Main.intSelectedPatternID
 
         If CType(sender, Button).Tag = "Save" Then        'Overwrite
+            strNewName = Main.cboTBpattern.Text
             'Remove all fields for this pattern and rewrite below.
             insertCommand = New OleDbCommand("DELETE * FROM tblFieldDef WHERE PatternID=" & Main.intSelectedPatternID & ";", Main.conn)
             insertCommand.ExecuteNonQuery()
@@ -170,6 +171,7 @@ Public Class frmSavePattern
             While reader.Read
                 Main.intSelectedPatternID = reader.GetInt32(0)
             End While
+            reader.Close()
             intNewPatternID = Main.intSelectedPatternID
             Copy_Barcode(intOldPatternID, intNewPatternID)
         End If
@@ -217,7 +219,7 @@ Public Class frmSavePattern
         Main.blnPromptSavePattern = False        'Change this so it does not pop up when the save option is selected in the combobox
         Main.Load_cboTBlabel()
         Main.cboTBLabel.Text = sCurrentCboLabelText
-        Main.cboTBpattern.Text = txtSaveAs.Text
+        Main.cboTBpattern.Text = strNewName
 
     End Sub
     ''' <summary>

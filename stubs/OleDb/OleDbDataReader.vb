@@ -20,6 +20,13 @@ Namespace Global.System.Data.OleDb
             Return Convert.ToInt32(rows.Rows(current)(ordinal))
         End Function
 
+        ''' <summary>
+        ''' The rows were read whole, so closing only ends the walk.
+        ''' </summary>
+        Public Sub Close()
+            current = rows.Rows.Count
+        End Sub
+
     End Class
 
 End Namespace
