@@ -120,6 +120,7 @@ Public Class frmShowMe
             Case "Select"
                 ' This needs a current row, which exists only when the query returned at least one
                 ' guide. CShort limits IDs to 32767.
+                If dgvList.CurrentRow Is Nothing Then Exit Sub
                 Main.ShowMeOpen(CShort(dgvList.CurrentRow.Cells(1).Value))
                 Me.Close()
             Case "Help"
@@ -136,7 +137,7 @@ Public Class frmShowMe
 
     Private Sub dgvList_KeyDown(ByVal sender As System.Object, _
                             ByVal e As System.Windows.Forms.KeyEventArgs) Handles dgvList.KeyDown
-        If e.KeyCode = Keys.Enter Then
+        If e.KeyCode = Keys.Enter AndAlso dgvList.CurrentRow IsNot Nothing Then
             Main.ShowMeOpen(CShort(dgvList.CurrentRow.Cells(1).Value))
             Me.Close()
         End If
