@@ -224,8 +224,11 @@ ExitCase:
 
         txtUserID.Text = UCase(txtUserID.Text)
 
+        Dim trans As OleDb.OleDbTransaction = Main.conn.BeginTransaction()
+        Try
         'delete same userId if it exists
         Dim cmd As New OleDb.OleDbCommand("DELETE * FROM tblUsers WHERE UserID=?;", Main.conn)
+        cmd.Transaction = trans
         cmd.Parameters.AddWithValue("?", UCase(txtUserID.Text))
         cmd.ExecuteNonQuery()
 
@@ -251,12 +254,18 @@ ExitCase:
         strInsert = strInsert & "'" & Main.TranslateUserLevel(cboAuthority.Text) & "', "
         strInsert = strInsert & chkIntro.Checked & ", "
         strInsert = strInsert & chkMustChangePassword.Checked & ", "
-        strInsert = strInsert & "#" & Now() & "#, "
+        strInsert = strInsert & "#" & Now().ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#, "
         strInsert = strInsert & passAge & ");"
 
         cmd = New OleDb.OleDbCommand(strInsert, Main.conn)
+        cmd.Transaction = trans
         cmd.Parameters.AddWithValue("?", txtMI.Text)
         cmd.ExecuteNonQuery()
+        trans.Commit()
+        Catch ex As Exception
+            trans.Rollback()
+            Throw
+        End Try
 
         Load_Users()
         txtUserID.ReadOnly = True

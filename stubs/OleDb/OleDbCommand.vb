@@ -10,6 +10,7 @@ Namespace Global.System.Data.OleDb
 
         Public Property CommandText As String
         Public Property Connection As OleDbConnection
+        Public Property Transaction As OleDbTransaction
         Public ReadOnly Property Parameters As New OleDbParameterCollection
 
         Public Sub New()
@@ -86,6 +87,7 @@ Namespace Global.System.Data.OleDb
         ''' </summary>
         Private Function Build(ByVal sql As String) As SqliteCommand
             Dim cmd As New SqliteCommand(sql, Connection.Database)
+            If Transaction IsNot Nothing Then cmd.Transaction = Transaction.Database
             For Each parameter As OleDbParameter In Parameters
                 Dim bound As New SqliteParameter()
                 bound.Value = parameter.SqliteValue()

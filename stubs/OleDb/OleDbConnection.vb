@@ -44,6 +44,16 @@ Namespace Global.System.Data.OleDb
             sqlite = opened
         End Sub
 
+        ''' <summary>
+        ''' Starts a transaction on the open database; the commands given it run inside it.
+        ''' </summary>
+        Public Function BeginTransaction() As OleDbTransaction
+            If sqlite Is Nothing Then
+                Throw New InvalidOperationException("BeginTransaction requires an open and available Connection. The connection's current state is closed.")
+            End If
+            Return New OleDbTransaction(sqlite.BeginTransaction())
+        End Function
+
         Public Sub Close()
             If sqlite IsNot Nothing Then
                 sqlite.Dispose()
@@ -104,6 +114,24 @@ Namespace Global.System.Data.OleDb
             Next
             Return found
         End Function
+
+    End Class
+
+    Public Class OleDbTransaction
+
+        Friend ReadOnly Database As SqliteTransaction
+
+        Friend Sub New(ByVal database As SqliteTransaction)
+            Me.Database = database
+        End Sub
+
+        Public Sub Commit()
+            Database.Commit()
+        End Sub
+
+        Public Sub Rollback()
+            Database.Rollback()
+        End Sub
 
     End Class
 
