@@ -467,21 +467,21 @@ Partial Public Class Main
                 For i = 0 To TreeView1.Nodes.Count - 1
                     For j = 0 To TreeView1.Nodes(i).Nodes.Count - 1
                         For k = 0 To TreeView1.Nodes(i).Nodes(j).Nodes.Count - 1
-                            ' Node Name holds the LabelID. A name that does not convert to Short
+                            ' Node Name holds the LabelID. A name that does not convert to Integer
                             ' raises an error inside this If, so the call is skipped.
-                            If TreeView1.Nodes(i).Nodes(j).Nodes(k).Checked Then PostApproveProcess(CShort(TreeView1.Nodes(i).Nodes(j).Nodes(k).Name))
+                            If TreeView1.Nodes(i).Nodes(j).Nodes(k).Checked Then PostApproveProcess(CInt(TreeView1.Nodes(i).Nodes(j).Nodes(k).Name))
                         Next k
                     Next j
                 Next i
             ElseIf cboSort2.SelectedIndex <> 17 Then
                 For i = 0 To TreeView1.Nodes.Count - 1
                     For j = 0 To TreeView1.Nodes(i).Nodes.Count - 1
-                        If TreeView1.Nodes(i).Nodes(j).Checked Then PostApproveProcess(CShort(TreeView1.Nodes(i).Nodes(j).Name))
+                        If TreeView1.Nodes(i).Nodes(j).Checked Then PostApproveProcess(CInt(TreeView1.Nodes(i).Nodes(j).Name))
                     Next j
                 Next i
             Else
                 For i = 0 To TreeView1.Nodes.Count - 1
-                    If TreeView1.Nodes(i).Checked Then PostApproveProcess(CShort(TreeView1.Nodes(i).Name))
+                    If TreeView1.Nodes(i).Checked Then PostApproveProcess(CInt(TreeView1.Nodes(i).Name))
                 Next i
             End If
 
@@ -497,7 +497,7 @@ Partial Public Class Main
         UpdateCountOfItems()
     End Sub
 
-    Private Sub PostApproveProcess(ByVal intLogApproveItem As Short)
+    Private Sub PostApproveProcess(ByVal intLogApproveItem As Integer)
 
         On Error Resume Next
         Dim cmd As OleDbCommand
