@@ -63,6 +63,10 @@ Public Module App
 
     ''' <summary>Closes the program and forgets the data folder, so the next Start begins afresh.</summary>
     Public Sub [Stop]()
+        ' A login closed without logging in ends the program from frmLogin's timer. It is let run
+        ' here, or it would close the main form of the next start.
+        Ui.WaitUntil(Function() Ui.Get(Function() Global.WindowsApplication1.My.MyProject.Forms.m_Main Is Nothing OrElse Main.IsDisposed OrElse Not Main.blnCloseMILT),
+                     "the program did not end after its login was closed", 10)
         Ui.Run(Sub()
                    If Global.WindowsApplication1.My.MyProject.Forms.m_Main IsNot Nothing AndAlso Not Main.IsDisposed Then Main.Close()
                End Sub)
