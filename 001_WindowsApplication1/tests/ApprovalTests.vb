@@ -75,7 +75,7 @@ Public Class ApprovalTests
         App.Open(1)
         Ui.Run(Sub() main.Button1.PerformClick())
         Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE LabelID=1 AND Approved=1 AND Rejected=0 AND ApprovedBy='SUP'"))
-        ' ApprovedOn is written as a #date# literal of Now (Main.ActionButton.vb PostApproveProcess).
+        ' ApprovedOn is bound as a Date parameter of Now (Main.ActionButton.vb PostApproveProcess).
         Assert.Equal(Date.Today, CDate(App.Scalar("SELECT ApprovedOn FROM tblLog WHERE LabelID=1")).Date)
 
         App.Open(2)
