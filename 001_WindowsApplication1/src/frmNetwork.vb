@@ -150,7 +150,7 @@ Public Class frmNetwork
                 ' Record paths are rewritten before MILT30.mdb is copied below, so a copy taken
                 ' from the same file carries the new paths.
                 blnRecordsUpdated = True
-                UpdateRecords()
+                UpdateRecords(Main.strPathNet, txtNet.Text)
                 lblDone1.Visible = True
 
                 lblStep2.Visible = True
@@ -207,12 +207,9 @@ Public Class frmNetwork
             ' Put the record paths back so they match the stored location.
             If blnRecordsUpdated Then
                 Try
-                    Main.strPathNet = txtNet.Text
-                    txtNet.Text = strOldPath
-                    UpdateRecords()
+                    UpdateRecords(txtNet.Text, strOldPath)
                 Catch
                 End Try
-                txtNet.Text = Main.strPathNet
                 Main.strPathNet = strOldPath
             End If
             MsgBox(Main.TranslateText("There was an error publishing your data.") & ControlChars.NewLine & _
@@ -222,7 +219,7 @@ Public Class frmNetwork
 
     End Sub
 
-    Private Sub UpdateRecords()
+    Private Sub UpdateRecords(ByVal strFromPath As String, ByVal strToPath As String)
         Dim daLog As New OleDb.OleDbDataAdapter("SELECT * FROM tblLog;", Main.conn)
         Dim cmdLog As OleDb.OleDbCommand
         Dim dsLog As New DataSet
@@ -244,10 +241,10 @@ Public Class frmNetwork
             cmdLog = New OleDb.OleDbCommand(strLog, Main.conn)
             ' Replace changes every occurrence, not just a leading prefix. An empty image path
             ' makes Replace return Nothing, so the If turns it back into "".
-            cmdLog.Parameters.AddWithValue("@Image1", If(IsDBNull(drLog("Image1")), CObj(DBNull.Value), If(Replace(drLog("Image1"), Main.strPathNet, txtNet.Text), "")))
-            cmdLog.Parameters.AddWithValue("@Image2", If(IsDBNull(drLog("Image2")), CObj(DBNull.Value), If(Replace(drLog("Image2"), Main.strPathNet, txtNet.Text), "")))
-            cmdLog.Parameters.AddWithValue("@Image3", If(IsDBNull(drLog("Image3")), CObj(DBNull.Value), If(Replace(drLog("Image3"), Main.strPathNet, txtNet.Text), "")))
-            cmdLog.Parameters.AddWithValue("@Image4", If(IsDBNull(drLog("Image4")), CObj(DBNull.Value), If(Replace(drLog("Image4"), Main.strPathNet, txtNet.Text), "")))
+            cmdLog.Parameters.AddWithValue("@Image1", If(IsDBNull(drLog("Image1")), CObj(DBNull.Value), If(Replace(drLog("Image1"), strFromPath, strToPath), "")))
+            cmdLog.Parameters.AddWithValue("@Image2", If(IsDBNull(drLog("Image2")), CObj(DBNull.Value), If(Replace(drLog("Image2"), strFromPath, strToPath), "")))
+            cmdLog.Parameters.AddWithValue("@Image3", If(IsDBNull(drLog("Image3")), CObj(DBNull.Value), If(Replace(drLog("Image3"), strFromPath, strToPath), "")))
+            cmdLog.Parameters.AddWithValue("@Image4", If(IsDBNull(drLog("Image4")), CObj(DBNull.Value), If(Replace(drLog("Image4"), strFromPath, strToPath), "")))
             cmdLog.Parameters.AddWithValue("@LabelID", drLog("LabelID"))
             cmdLog.ExecuteNonQuery()
 
