@@ -66,8 +66,6 @@ Partial Public Class Main
                 cboTBLabel.Text = datRows.Item("DefaultLabel")
                 cboTBpattern.Text = datRows.Item("DefaultPattern")
             End If
-            ' intFormularyItem is a Short, so a LabelID above 32767 overflows. The error is
-            ' skipped and it stays 0.
             intFormularyItem = datRows.Item("LabelID")
             strMedication = datRows.Item("Medication")
             strLine2 = datRows.Item("Line2")

@@ -66,7 +66,7 @@ Partial Public Class Main
     Private points As Point()
     Public strName As String
     Public intQtyPerPage As Int16
-    Public intFormularyItem As Int16
+    Public intFormularyItem As Integer
     Public strMedication As String
 
     Public strLine2 As String

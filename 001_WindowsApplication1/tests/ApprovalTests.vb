@@ -65,18 +65,19 @@ Public Class ApprovalTests
     <Fact>
     Public Sub PostCheckApprovesAndRejects_RejectedShowUnderShowErrors()
         App.Execute("INSERT INTO tblLog (LabelID, Medication, Line2, Label, Pattern, PkgdOn, ExpDate, MfgExp, Approved) VALUES " &
-                       "(1, 'Aspirin', '81 mg', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0), " &
+                       "(40000, 'Aspirin', '81 mg', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0), " &
                        "(2, 'Heparin', '5000 units', 'Medi-Dose Lid Label Laser - MD240/230 Series', 'Pattern 1', '2026-01-02 10:00:00', '2030-05-17 00:00:00', '2031-01-31 00:00:00', 0)")
         main = App.Start()
         Ui.Run(Sub()
                    Assert.Equal("4. Post-Check (2)", main.btnTab4.Text)
                    main.btnTab4.PerformClick()
                End Sub)
-        App.Open(1)
+        ' Log IDs run past 32767 once enough labels are printed.
+        App.Open(40000)
         Ui.Run(Sub() main.Button1.PerformClick())
-        Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE LabelID=1 AND Approved=1 AND Rejected=0 AND ApprovedBy='SUP'"))
+        Assert.Equal(1L, App.Scalar("SELECT COUNT(*) FROM tblLog WHERE LabelID=40000 AND Approved=1 AND Rejected=0 AND ApprovedBy='SUP'"))
         ' ApprovedOn is bound as a Date parameter of Now (Main.ActionButton.vb PostApproveProcess).
-        Assert.Equal(Date.Today, CDate(App.Scalar("SELECT ApprovedOn FROM tblLog WHERE LabelID=1")).Date)
+        Assert.Equal(Date.Today, CDate(App.Scalar("SELECT ApprovedOn FROM tblLog WHERE LabelID=40000")).Date)
 
         App.Open(2)
         Ui.Answer("frmReject", Sub(f)
@@ -91,10 +92,10 @@ Public Class ApprovalTests
         Ui.Run(Sub() Assert.Equal("4. Post-Check (0)", main.btnTab4.Text))
 
         Ui.Run(Sub() main.btnTab5.PerformClick())
-        Assert.True(Listed(1))
+        Assert.True(Listed(40000))
         Assert.False(Listed(2))
         Ui.Run(Sub() main.Button3.PerformClick())
-        Assert.False(Listed(1))
+        Assert.False(Listed(40000))
         Assert.True(Listed(2))
     End Sub
 End Class
