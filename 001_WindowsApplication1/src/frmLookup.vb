@@ -547,10 +547,12 @@ err_handler:
 
                                 datDateTest = CDate(strDateValue)
 
-                                ' Adding a month and taking off a day moves the first of the month
-                                ' to its last day.
-                                datDateTest = DateAdd(DateInterval.Month, 1, datDateTest)
-                                datDateTest = DateAdd(DateInterval.Day, -1, datDateTest)
+                                ' A scan without a day gives the first of the month. Adding a month
+                                ' and taking off a day moves it to the month's last day.
+                                If Len(strSearchAI) = 16 Then
+                                    datDateTest = DateAdd(DateInterval.Month, 1, datDateTest)
+                                    datDateTest = DateAdd(DateInterval.Day, -1, datDateTest)
+                                End If
                                 strDateValue = Format(datDateTest, "MM/dd/yyyy")
                                 newAIData = New AIscan(strDateValue, "Mfg. Exp", False, 14)
                                 lstAIscan.Add(newAIData)

@@ -127,6 +127,7 @@ Public Class LookupTests
     <InlineData("XYZXYZXYZXYZ", "Bar Code = XYZXYZXYZXYZ")>
     <InlineData("3" & "1234567891" & "1" & "0629", "Mfg. Exp = 06/30/2029|NDC = 01234567891")>
     <InlineData("3" & "1234567891" & "2" & "0629", "Mfg. Exp = 06/30/2029|NDC = 12345067891")>
+    <InlineData("3" & "1234567891" & "1" & "062915", "Mfg. Exp = 06/15/2029|NDC = 01234567891")>
     <InlineData("3" & "1234567891" & "3", "NDC = 12345678901")>
     Public Sub Scan_IsSplitIntoParts(ByVal scan As String, ByVal expected As String)
         main = App.Start()
