@@ -110,8 +110,8 @@ Partial Public Class Main
             If dlgSetLocation.ShowDialog = Windows.Forms.DialogResult.OK Then
                 strFile = FindFile(dlgSetLocation.FileName)
                 strPath = FindPath(dlgSetLocation.FileName)
-                ' A chosen file for "NDC Database" matches no Case, so no setting changes. Only
-                ' the strPath and strFile copies in this loop point to it.
+                ' The NDC database has no folder of its own: only its file name is kept, and it is
+                ' looked for in the network and local folders.
                 Select Case strType
                     Case "Local Database"
                         strDBLocal = strFile
@@ -119,6 +119,8 @@ Partial Public Class Main
                     Case "Network Database"
                         strDBNet = strFile
                         strPathNet = strPath
+                    Case "NDC Database"
+                        strNDCFile = strFile
                 End Select
                 CFG_Write()
             End If

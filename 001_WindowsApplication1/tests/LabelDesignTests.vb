@@ -140,11 +140,7 @@ Public Class LabelDesignTests
         Next
 
         Dim image = Path.Combine(AppDomain.CurrentDomain.BaseDirectory, "Resource", "MDLLLblank.bmp")
-        Ui.Answer("", Sub(f)
-                          Dim box = FindAll(Of ComboBox)(f).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown)
-                          box.Text = image
-                          FindAll(Of Button)(f).First(Function(b) b.Text.Contains("Open")).PerformClick()
-                      End Sub)
+        Ui.Answer("", Sub(f) ChooseFile(f, image))
         Ui.Run(Sub() main.btnTBimage.PerformClick())
         Ui.Run(Sub()
                    Dim fd = Field("Image")
@@ -170,6 +166,12 @@ Public Class LabelDesignTests
                    Assert.Equal("IV", main.MetaDraw1.Text)
                    Assert.Equal(1, main.lstFields.FindAll(Function(f) f.Type = "Control-Code").Count)
                End Sub)
+    End Sub
+
+    ''' <summary>Types the file's path into an open-file dialog and presses Open.</summary>
+    Friend Shared Sub ChooseFile(ByVal dialog As Form, ByVal file As String)
+        FindAll(Of ComboBox)(dialog).First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = file
+        FindAll(Of Button)(dialog).First(Function(b) b.Text.Contains("Open")).PerformClick()
     End Sub
 
     Private Shared Function FindAll(Of T As Control)(ByVal parent As Control) As List(Of T)

@@ -86,6 +86,18 @@ Public Class StartupTests
         Ui.Run(Sub() Assert.Equal("SUP", main.strCurrentUserID))
     End Sub
 
+    ''' <summary>The NDC database is not where the cfg says: the file browsed to is kept.</summary>
+    <Fact>
+    Public Sub Start_MissingNdcDatabaseIsFoundByBrowsing()
+        App.NewData()
+        File.Move(App.Data & "MDNDC.mdb", App.Data & "NDC2.mdb")
+        Ui.AnswerBox("unable to open the NDC Database file", DialogResult.Yes)
+        Ui.Answer("", Sub(f) LabelDesignTests.ChooseFile(f, App.Data & "NDC2.mdb"))
+        Dim main = App.Start()
+        Ui.Run(Sub() Assert.Equal("NDC2.mdb", main.strNDCFile))
+        Assert.Equal("NDC2.mdb", File.ReadAllLines(App.Data & "MILT30.cfg")(4))
+    End Sub
+
     <Fact>
     Public Sub Login_WrongPasswordIsRefused()
         Dim user As String = "?"
