@@ -354,7 +354,7 @@ EndSub:
         MetaDraw1.FontName = "Times New Roman"
 
         ' If no field has the anchor's ID, the numeral keeps the Black default in strColor.
-        For i = 1 To lstFields.Count - 1
+        For i = 0 To lstFields.Count - 1
             If lstFields.Item(i).CurrentID = intCodeCurrent Then
                 MetaDraw1.TextColor = GetSystemColor(lstFields.Item(i).FontColor)
                 strColor = lstFields.Item(i).FontColor

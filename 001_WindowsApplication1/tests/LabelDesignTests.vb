@@ -166,6 +166,16 @@ Public Class LabelDesignTests
                    Assert.Equal("IV", main.MetaDraw1.Text)
                    Assert.Equal(1, main.lstFields.FindAll(Function(f) f.Type = "Control-Code").Count)
                End Sub)
+
+        ' A red C that a pattern lists first: its numeral takes its colour.
+        App.Execute("INSERT INTO tblFieldDef (PatternID, Type, Data, FontName, FontSize, FontColor, BackColor, Align, ""Top"", ""Left"", Bottom, ""Right"", Rotate, ""Order"") " &
+                    "VALUES (1, 'Control-C', 'C', 'Arial', 20, 'Red', 'White', 'None', 40, 200, 70, 220, 0, 1)")
+        Ui.Run(Sub()
+                   main.cboTBpattern.Text = "Blank"
+                   main.cboTBpattern.Text = "Pattern 1"
+                   Assert.Equal("Control-C", main.lstFields(0).Type)
+                   Assert.Equal("Red", Field("Control-Code").FontColor)
+               End Sub)
     End Sub
 
     ''' <summary>Types the file's path into an open-file dialog and presses Open.</summary>
