@@ -260,10 +260,10 @@ EndSub:
         MetaDraw2.PicHeight = 216
         MetaDraw2.PicWidth = 216
 
-        ' Empty or non-numeric input, or a value outside the Int16 range, makes this conversion
-        ' throw.
-        intTop = CType(InputBox("Enter Top", "0"), Int16)
-        intLeft = CType(InputBox("Enter Left", "0"), Int16)
+        ' Each prompt offers 0; empty or cancelled input reads as 0. A value outside the Int16
+        ' range makes this conversion throw.
+        intTop = CType(Val(InputBox("Enter Top", , "0")), Int16)
+        intLeft = CType(Val(InputBox("Enter Left", , "0")), Int16)
         MetaDraw2.AddObject(WELRONEX.MetaDraw.ObjectTypes.Text, New Point(intLeft, intTop))
         MetaDraw2.Text = "THIS is A test"
         MetaDraw2.FontSize = 12
