@@ -55,7 +55,7 @@ Partial Public Class Main
         strSQL = strSQL & "'" & NixApos(txtLine11.Text) & "', "
         strSQL = strSQL & "'" & NixApos(txtLine12.Text) & "', "
         strSQL = strSQL & "'" & NixApos(txtLine13.Text) & "', "
-        strSQL = strSQL & "#" & dtpMfgExp.Value.ToString("MM\/dd\/yyyy HH\:mm\:ss", Globalization.CultureInfo.InvariantCulture) & "#, "
+        strSQL = strSQL & "#" & DateLiteral(dtpMfgExp.Value) & "#, "
         strSQL = strSQL & "'" & NixApos(TranslateNone(cboLine15.Text)) & "', "
         strSQL = strSQL & "'" & NixApos(cboTBLabel.Text) & "', "
         strSQL = strSQL & "'" & NixApos(cboTBpattern.Text) & "', "

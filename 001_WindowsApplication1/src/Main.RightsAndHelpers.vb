@@ -204,6 +204,14 @@ Partial Public Class Main
     End Function
 
     ''' <summary>
+    ''' A date as the text of a #...# SQL literal, month first whatever the culture: 3 September
+    ''' 2026 14:05 gives "09/03/2026 14:05:00".
+    ''' </summary>
+    Public Function DateLiteral(ByVal dtDate As Date) As String
+        Return dtDate.ToString("MM\/dd\/yyyy HH\:mm\:ss", Globalization.CultureInfo.InvariantCulture)
+    End Function
+
+    ''' <summary>
     ''' Swaps each period for a space without changing length, so "2.5mg" becomes "2 5mg".
     ''' </summary>
     Public Function NixPeriod(ByVal stString As String) As String

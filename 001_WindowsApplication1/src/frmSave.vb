@@ -156,13 +156,13 @@ Public Class frmSave
             strSQL = strSQL & "Line4=?, "
             strSQL = strSQL & "Line5=?, "
             strSQL = strSQL & "Line6=?, "
-            strSQL = strSQL & "ExpDate=#" & Main.dtpExpDate.Value.ToString("MM\/dd\/yyyy HH\:mm\:ss", Globalization.CultureInfo.InvariantCulture) & "#, "
+            strSQL = strSQL & "ExpDate=#" & Main.DateLiteral(Main.dtpExpDate.Value) & "#, "
             strSQL = strSQL & "Note1=?, "
             strSQL = strSQL & "Note2=?, "
             strSQL = strSQL & "Note3=?, "
             strSQL = strSQL & "Note4=?, "
             strSQL = strSQL & "Note5=?, "
-            strSQL = strSQL & "MfgExp=#" & Main.dtpMfgExp.Value.ToString("MM\/dd\/yyyy HH\:mm\:ss", Globalization.CultureInfo.InvariantCulture) & "#, "
+            strSQL = strSQL & "MfgExp=#" & Main.DateLiteral(Main.dtpMfgExp.Value) & "#, "
             strSQL = strSQL & "NarcType=? "
             ' Report mode leaves DefaultLabel and DefaultPattern unchanged, so it adds two fewer
             ' parameters.

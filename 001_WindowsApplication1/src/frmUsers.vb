@@ -254,7 +254,7 @@ ExitCase:
         strInsert = strInsert & "'" & Main.TranslateUserLevel(cboAuthority.Text) & "', "
         strInsert = strInsert & chkIntro.Checked & ", "
         strInsert = strInsert & chkMustChangePassword.Checked & ", "
-        strInsert = strInsert & "#" & Now().ToString("yyyy-MM-dd HH:mm:ss", System.Globalization.CultureInfo.InvariantCulture) & "#, "
+        strInsert = strInsert & "#" & Main.DateLiteral(Now()) & "#, "
         strInsert = strInsert & passAge & ");"
 
         cmd = New OleDb.OleDbCommand(strInsert, Main.conn)
